@@ -1,0 +1,568 @@
+Namespace Carnet_de_volDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=8.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class TotalreportTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        Private _connection As Global.System.Data.OleDb.OleDbConnection
+        
+        Private _transaction As Global.System.Data.OleDb.OleDbTransaction
+        
+        Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As Global.System.Data.OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.OleDb.OleDbCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Transaction() As Global.System.Data.OleDb.OleDbTransaction
+            Get
+                Return Me._transaction
+            End Get
+            Set
+                Me._transaction = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    Me.CommandCollection(i).Transaction = Me._transaction
+                    i = (i + 1)
+                Loop
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                    Me.Adapter.InsertCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.OleDb.OleDbCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "Totalreport"
+            tableMapping.ColumnMappings.Add("SEQJtxt", "SEQJtxt")
+            tableMapping.ColumnMappings.Add("SEQNtxt", "SEQNtxt")
+            tableMapping.ColumnMappings.Add("SJDCtxt", "SJDCtxt")
+            tableMapping.ColumnMappings.Add("SJSOLOtxt", "SJSOLOtxt")
+            tableMapping.ColumnMappings.Add("SNDCtxt", "SNDCtxt")
+            tableMapping.ColumnMappings.Add("SNSOLOtxt", "SNSOLOtxt")
+            tableMapping.ColumnMappings.Add("SMJDCtxt", "SMJDCtxt")
+            tableMapping.ColumnMappings.Add("SMJCBtxt", "SMJCBtxt")
+            tableMapping.ColumnMappings.Add("SMJCPtxt", "SMJCPtxt")
+            tableMapping.ColumnMappings.Add("SMNDCtxt", "SMNDCtxt")
+            tableMapping.ColumnMappings.Add("SMNCBtxt", "SMNCBtxt")
+            tableMapping.ColumnMappings.Add("SMNCPtxt", "SMNCPtxt")
+            tableMapping.ColumnMappings.Add("SINSDCtxt", "SINSDCtxt")
+            tableMapping.ColumnMappings.Add("SINSSOLOtxt", "SINSSOLOtxt")
+            tableMapping.ColumnMappings.Add("SITTtxt", "SITTtxt")
+            tableMapping.ColumnMappings.Add("SATTERROtxt", "SATTERROtxt")
+            tableMapping.ColumnMappings.Add("SIFRtxt", "SIFRtxt")
+            tableMapping.ColumnMappings.Add("SSIMUtxt", "SSIMUtxt")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.OleDb.OleDbConnection()
+            Me._connection.ConnectionString = My.MySettings.Default.Carnet_de_volConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(5) {}
+            Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT        cstr(SUM(fix(iif(isnull(EQJ), 0, EQJ))) + fix(SUM(cint(iif(isnull(EQJ), 0, EQJ) * 100) - 100 * fix(iif(isnull(EQJ), 0, EQJ))) / 60)) "&Chr(13)&Chr(10)& _ 
+                "                         + 'h' + format(cstr(SUM(cint(iif(isnull(EQJ), 0, EQJ) * 100) - 100 * fix(iif(isnull(EQJ), 0, EQJ))) - 60 * fix(SUM(cint(iif(isnull(EQJ), 0, EQJ) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(EQJ), 0, EQJ))) / 60)), '00') AS SEQJtxt, cstr(SUM(fix(iif(isnull(EQN), 0, EQN))) + fix(SUM(cint(iif(isnull(EQN), 0, EQN) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(EQN), 0, EQN))) / 60)) + 'h' + format(cstr(SUM(cint(iif(isnull(EQN), 0, EQN) * 100) - 100 * fix(iif(isnull(EQN), 0, EQN))) "&Chr(13)&Chr(10)& _ 
+                "                         - 60 * fix(SUM(cint(iif(isnull(EQN), 0, EQN) * 100) - 100 * fix(iif(isnull(EQN), 0, EQN))) / 60)), '00') AS SEQNtxt, cstr(SUM(fix(iif(isnull(JDC), 0, JDC))) "&Chr(13)&Chr(10)& _ 
+                "                         + fix(SUM(cint(iif(isnull(JDC), 0, JDC) * 100) - 100 * fix(iif(isnull(JDC), 0, JDC))) / 60)) + 'h' + format(cstr(SUM(cint(iif(isnull(JDC), 0, JDC) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(JDC), 0, JDC))) - 60 * fix(SUM(cint(iif(isnull(JDC), 0, JDC) * 100) - 100 * fix(iif(isnull(JDC), 0, JDC))) / 60)), '00') AS SJDCtxt, "&Chr(13)&Chr(10)& _ 
+                "                         cstr(SUM(fix(iif(isnull(JSOLO), 0, JSOLO))) + fix(SUM(cint(iif(isnull(JSOLO), 0, JSOLO) * 100) - 100 * fix(iif(isnull(JSOLO), 0, JSOLO))) / 60)) "&Chr(13)&Chr(10)& _ 
+                "                         + 'h' + format(cstr(SUM(cint(iif(isnull(JSOLO), 0, JSOLO) * 100) - 100 * fix(iif(isnull(JSOLO), 0, JSOLO))) - 60 * fix(SUM(cint(iif(isnull(JSOLO), 0, JSOLO) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(JSOLO), 0, JSOLO))) / 60)), '00') AS SJSOLOtxt, cstr(SUM(fix(iif(isnull(NDC), 0, NDC))) + fix(SUM(cint(iif(isnull(NDC), 0, NDC) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(NDC), 0, NDC))) / 60)) + 'h' + format(cstr(SUM(cint(iif(isnull(NDC), 0, NDC) * 100) - 100 * fix(iif(isnull(NDC), 0, NDC))) "&Chr(13)&Chr(10)& _ 
+                "                         - 60 * fix(SUM(cint(iif(isnull(NDC), 0, NDC) * 100) - 100 * fix(iif(isnull(NDC), 0, NDC))) / 60)), '00') AS SNDCtxt, cstr(SUM(fix(iif(isnull(NSOLO), 0, NSOLO))) "&Chr(13)&Chr(10)& _ 
+                "                         + fix(SUM(cint(iif(isnull(NSOLO), 0, NSOLO) * 100) - 100 * fix(iif(isnull(NSOLO), 0, NSOLO))) / 60)) + 'h' + format(cstr(SUM(cint(iif(isnull(NSOLO), 0, NSOLO) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(NSOLO), 0, NSOLO))) - 60 * fix(SUM(cint(iif(isnull(NSOLO), 0, NSOLO) * 100) - 100 * fix(iif(isnull(NSOLO), 0, NSOLO))) / 60)), '00') "&Chr(13)&Chr(10)& _ 
+                "                         AS SNSOLOtxt, cstr(SUM(fix(iif(isnull(MJDC), 0, MJDC))) + fix(SUM(cint(iif(isnull(MJDC), 0, MJDC) * 100) - 100 * fix(iif(isnull(MJDC), 0, MJDC))) / 60)) "&Chr(13)&Chr(10)& _ 
+                "                         + 'h' + format(cstr(SUM(cint(iif(isnull(MJDC), 0, MJDC) * 100) - 100 * fix(iif(isnull(MJDC), 0, MJDC))) - 60 * fix(SUM(cint(iif(isnull(MJDC), 0, MJDC) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(MJDC), 0, MJDC))) / 60)), '00') AS SMJDCtxt, cstr(SUM(fix(iif(isnull(MJCB), 0, MJCB))) + fix(SUM(cint(iif(isnull(MJCB), 0, MJCB) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(MJCB), 0, MJCB))) / 60)) + 'h' + format(cstr(SUM(cint(iif(isnull(MJCB), 0, MJCB) * 100) - 100 * fix(iif(isnull(MJCB), 0, MJCB))) "&Chr(13)&Chr(10)& _ 
+                "                         - 60 * fix(SUM(cint(iif(isnull(MJCB), 0, MJCB) * 100) - 100 * fix(iif(isnull(MJCB), 0, MJCB))) / 60)), '00') AS SMJCBtxt, cstr(SUM(fix(iif(isnull(MJCP), 0, MJCP))) "&Chr(13)&Chr(10)& _ 
+                "                         + fix(SUM(cint(iif(isnull(MJCP), 0, MJCP) * 100) - 100 * fix(iif(isnull(MJCP), 0, MJCP))) / 60)) + 'h' + format(cstr(SUM(cint(iif(isnull(MJCP), 0, MJCP) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(MJCP), 0, MJCP))) - 60 * fix(SUM(cint(iif(isnull(MJCP), 0, MJCP) * 100) - 100 * fix(iif(isnull(MJCP), 0, MJCP))) / 60)), '00') AS SMJCPtxt, "&Chr(13)&Chr(10)& _ 
+                "                         cstr(SUM(fix(iif(isnull(MNDC), 0, MNDC))) + fix(SUM(cint(iif(isnull(MNDC), 0, MNDC) * 100) - 100 * fix(iif(isnull(MNDC), 0, MNDC))) / 60)) "&Chr(13)&Chr(10)& _ 
+                "                         + 'h' + format(cstr(SUM(cint(iif(isnull(MNDC), 0, MNDC) * 100) - 100 * fix(iif(isnull(MNDC), 0, MNDC))) - 60 * fix(SUM(cint(iif(isnull(MNDC), 0, MNDC) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(MNDC), 0, MNDC))) / 60)), '00') AS SMNDCtxt, cstr(SUM(fix(iif(isnull(MNCB), 0, MNCB))) + fix(SUM(cint(iif(isnull(MNCB), 0, MNCB) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(MNCB), 0, MNCB))) / 60)) + 'h' + format(cstr(SUM(cint(iif(isnull(MNCB), 0, MNCB) * 100) - 100 * fix(iif(isnull(MNCB), 0, MNCB))) "&Chr(13)&Chr(10)& _ 
+                "                         - 60 * fix(SUM(cint(iif(isnull(MNCB), 0, MNCB) * 100) - 100 * fix(iif(isnull(MNCB), 0, MNCB))) / 60)), '00') AS SMNCBtxt, cstr(SUM(fix(iif(isnull(MNCP), 0, MNCP))) "&Chr(13)&Chr(10)& _ 
+                "                         + fix(SUM(cint(iif(isnull(MNCP), 0, MNCP) * 100) - 100 * fix(iif(isnull(MNCP), 0, MNCP))) / 60)) + 'h' + format(cstr(SUM(cint(iif(isnull(MNCP), 0, MNCP) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(MNCP), 0, MNCP))) - 60 * fix(SUM(cint(iif(isnull(MNCP), 0, MNCP) * 100) - 100 * fix(iif(isnull(MNCP), 0, MNCP))) / 60)), '00') AS SMNCPtxt, "&Chr(13)&Chr(10)& _ 
+                "                         cstr(SUM(fix(iif(isnull(INSDC), 0, INSDC))) + fix(SUM(cint(iif(isnull(INSDC), 0, INSDC) * 100) - 100 * fix(iif(isnull(INSDC), 0, INSDC))) / 60)) "&Chr(13)&Chr(10)& _ 
+                "                         + 'h' + format(cstr(SUM(cint(iif(isnull(INSDC), 0, INSDC) * 100) - 100 * fix(iif(isnull(INSDC), 0, INSDC))) - 60 * fix(SUM(cint(iif(isnull(INSDC), 0, INSDC) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(INSDC), 0, INSDC))) / 60)), '00') AS SINSDCtxt, cstr(SUM(fix(iif(isnull(INSSOLO), 0, INSSOLO))) + fix(SUM(cint(iif(isnull(INSSOLO), 0, "&Chr(13)&Chr(10)& _ 
+                "                         INSSOLO) * 100) - 100 * fix(iif(isnull(INSSOLO), 0, INSSOLO))) / 60)) + 'h' + format(cstr(SUM(cint(iif(isnull(INSSOLO), 0, INSSOLO) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(INSSOLO), 0, INSSOLO))) - 60 * fix(SUM(cint(iif(isnull(INSSOLO), 0, INSSOLO) * 100) - 100 * fix(iif(isnull(INSSOLO), 0, INSSOLO))) / 60)), '00') "&Chr(13)&Chr(10)& _ 
+                "                         AS SINSSOLOtxt, cstr(SUM(fix(iif(isnull(SIMU), 0, SIMU))) + fix(SUM(cint(iif(isnull(SIMU), 0, SIMU) * 100) - 100 * fix(iif(isnull(SIMU), 0, SIMU))) / 60)) "&Chr(13)&Chr(10)& _ 
+                "                         + 'h' + format(cstr(SUM(cint(iif(isnull(SIMU), 0, SIMU) * 100) - 100 * fix(iif(isnull(SIMU), 0, SIMU))) - 60 * fix(SUM(cint(iif(isnull(SIMU), 0, SIMU) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(SIMU), 0, SIMU))) / 60)), '00') AS SSIMUtxt, cstr(SUM(fix(iif(isnull(ITT), 0, ITT))) + fix(SUM(cint(iif(isnull(ITT), 0, ITT) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(ITT), 0, ITT))) / 60)) + 'h' + format(cstr(SUM(cint(iif(isnull(ITT), 0, ITT) * 100) - 100 * fix(iif(isnull(ITT), 0, ITT))) - 60 * fix(SUM(cint(iif(isnull(ITT), 0, "&Chr(13)&Chr(10)& _ 
+                "                         ITT) * 100) - 100 * fix(iif(isnull(ITT), 0, ITT))) / 60)), '00') AS SITTtxt, cstr(SUM(iif(isnull(ATTERRO), 0, ATTERRO))) AS SATTERROtxt, cstr(SUM(iif(isnull(IFR), 0, "&Chr(13)&Chr(10)& _ 
+                "                         IFR))) AS SIFRtxt"&Chr(13)&Chr(10)& _ 
+                "FROM            Pagecdv"&Chr(13)&Chr(10)& _ 
+                "WHERE        (P_AGE <= ?) AND (NMRCARNET = ?) OR"&Chr(13)&Chr(10)& _ 
+                "                         (NMRCARNET < ?)"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("P_AGE", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(15,Byte), CType(0,Byte), "P_AGE", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET1", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT        mid(format(TEQJ, '0.00'), 1, instr(format(TEQJ, '0.00'), '.') - 1) + 'h ' + mid(format(TEQJ, '0.00'), instr(format(TEQJ, '0.00'), '.') + 1) AS SEQJtxt, mid(format(TEQN, "&Chr(13)&Chr(10)& _ 
+                "                         '0.00'), 1, instr(format(TEQN, '0.00'), '.') - 1) + 'h ' + mid(format(TEQN, '0.00'), instr(format(TEQN, '0.00'), '.') + 1) AS SEQNtxt, mid(format(TJ_DC, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TJ_DC, '0.00'), '.') - 1) + 'h ' + mid(format(TJ_DC, '0.00'), instr(format(TJ_DC, '0.00'), '.') + 1) AS SJDCtxt, mid(format(TJ_SOLO, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TJ_SOLO, '0.00'), '.') - 1) + 'h ' + mid(format(TJ_SOLO, '0.00'), instr(format(TJ_SOLO, '0.00'), '.') + 1) AS SJSOLOtxt, mid(format(TN_DC, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TN_DC, '0.00'), '.') - 1) + 'h ' + mid(format(TN_DC, '0.00'), instr(format(TN_DC, '0.00'), '.') + 1) AS SNDCtxt, mid(format(TN_SOLO, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TN_SOLO, '0.00'), '.') - 1) + 'h ' + mid(format(TN_SOLO, '0.00'), instr(format(TN_SOLO, '0.00'), '.') + 1) AS SNSOLOtxt, mid(format(TMJ_DC, '0.00'), 1,"&Chr(13)&Chr(10)& _ 
+                "                          instr(format(TMJ_DC, '0.00'), '.') - 1) + 'h ' + mid(format(TMJ_DC, '0.00'), instr(format(TMJ_DC, '0.00'), '.') + 1) AS SMJDCtxt, mid(format(TMJ_CB, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TMJ_CB, '0.00'), '.') - 1) + 'h ' + mid(format(TMJ_CB, '0.00'), instr(format(TMJ_CB, '0.00'), '.') + 1) AS SMJCBtxt, mid(format(TMJ_CP, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TMJ_CP, '0.00'), '.') - 1) + 'h ' + mid(format(TMJ_CP, '0.00'), instr(format(TMJ_CP, '0.00'), '.') + 1) AS SMJCPtxt, mid(format(TMN_DC, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TMN_DC, '0.00'), '.') - 1) + 'h ' + mid(format(TMN_DC, '0.00'), instr(format(TMN_DC, '0.00'), '.') + 1) AS SMNDCtxt, mid(format(TMN_CB, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TMN_CB, '0.00'), '.') - 1) + 'h ' + mid(format(TMN_CB, '0.00'), instr(format(TMN_CB, '0.00'), '.') + 1) AS SMNCBtxt, mid(format(TMN_CP, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TMN_CP, '0.00'), '.') - 1) + 'h ' + mid(format(TMN_CP, '0.00'), instr(format(TMN_CP, '0.00'), '.') + 1) AS SMNCPtxt, mid(format(TINSDC, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TINSDC, '0.00'), '.') - 1) + 'h ' + mid(format(TINSDC, '0.00'), instr(format(TINSDC, '0.00'), '.') + 1) AS SINSDCtxt, mid(format(TINSSOLO, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TINSSOLO, '0.00'), '.') - 1) + 'h ' + mid(format(TINSSOLO, '0.00'), instr(format(TINSSOLO, '0.00'), '.') + 1) AS SINSSOLOtxt, mid(format(TSIMU, "&Chr(13)&Chr(10)& _ 
+                "                         '0.00'), 1, instr(format(TSIMU, '0.00'), '.') - 1) + 'h ' + mid(format(TSIMU, '0.00'), instr(format(TSIMU, '0.00'), '.') + 1) AS SSIMUtxt, mid(format(TITT, '0.00'), 1, "&Chr(13)&Chr(10)& _ 
+                "                         instr(format(TITT, '0.00'), '.') - 1) + 'h ' + mid(format(TITT, '0.00'), instr(format(TITT, '0.00'), '.') + 1) AS SITTtxt, cstr(T_ATT) AS SATTERROtxt, cstr(TIFR) "&Chr(13)&Chr(10)& _ 
+                "                         AS SIFRtxt"&Chr(13)&Chr(10)& _ 
+                "FROM            Pagecdv"&Chr(13)&Chr(10)& _ 
+                "WHERE        (P_AGE = ?) AND (NMRCARNET = ?) AND (LIGNE = 14)"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("P_AGE", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(15,Byte), CType(0,Byte), "P_AGE", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(2).Connection = Me.Connection
+            Me._commandCollection(2).CommandText = "SELECT        '' AS SEQJtxt, '' AS SEQNtxt, '' AS SJDCtxt, '' AS SJSOLOtxt, '' AS SNDCtxt, '' AS SNSOLOtxt, '' AS SMJDCtxt, '' AS SMJCBtxt, '' AS SMJCPtxt, '' AS SMNDCtxt, "&Chr(13)&Chr(10)& _ 
+                "                         '' AS SMNCBtxt, '' AS SMNCPtxt, '' AS SINSDCtxt, '' AS SINSSOLOtxt, '' AS SSIMUtxt, '' AS SITTtxt, '' AS SATTERROtxt, '' AS SIFRtxt"&Chr(13)&Chr(10)& _ 
+                "FROM            Pagecdv"&Chr(13)&Chr(10)& _ 
+                "WHERE        ((P_AGE < ?) and nmrcarnet=?) or nmrcarnet<?"
+            Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("P_AGE", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(15,Byte), CType(0,Byte), "P_AGE", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET1", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(3) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(3).Connection = Me.Connection
+            Me._commandCollection(3).CommandText = "SELECT        format(TEQJ, '0.00') AS SEQJtxt, format(TEQN, '0.00') AS SEQNtxt, format(TJ_DC, '0.00') AS SJDCtxt, format(TJ_SOLO, '0.00') AS SJSOLOtxt, format(TN_DC, "&Chr(13)&Chr(10)& _ 
+                "                         '0.00') AS SNDCtxt, format(TN_SOLO, '0.00') AS SNSOLOtxt, format(TMJ_DC, '0.00') AS SMJDCtxt, format(TMJ_CB, '0.00') AS SMJCBtxt, format(TMJ_CP, '0.00') "&Chr(13)&Chr(10)& _ 
+                "                         AS SMJCPtxt, format(TMN_DC, '0.00') AS SMNDCtxt, format(TMN_CB, '0.00') AS SMNCBtxt, format(TMN_CP, '0.00') AS SMNCPtxt, format(TINSDC, '0.00') "&Chr(13)&Chr(10)& _ 
+                "                         AS SINSDCtxt, format(TINSSOLO, '0.00') AS SINSSOLOtxt, format(TSIMU, '0.00') AS SSIMUtxt, format(TITT, '0.00') AS SITTtxt, cstr(T_ATT) AS SATTERROtxt, "&Chr(13)&Chr(10)& _ 
+                "                         cstr(TIFR) AS SIFRtxt"&Chr(13)&Chr(10)& _ 
+                "FROM            Pagecdv"&Chr(13)&Chr(10)& _ 
+                "WHERE        (NMRCARNET = ?) AND (P_AGE = ?) AND (LIGNE = 14)"
+            Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("P_AGE", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(15,Byte), CType(0,Byte), "P_AGE", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(4) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(4).Connection = Me.Connection
+            Me._commandCollection(4).CommandText = "SELECT"&Chr(13)&Chr(10)& _ 
+                "SUM(fix(iif(isnull(EQJ),0,EQJ))) + fix(SUM(cint(iif(isnull(EQJ),0,EQJ) * 100) - 100 * fix(iif(isnull(EQJ),0,EQJ))) / 60) "&Chr(13)&Chr(10)& _ 
+                "+ SUM(fix(iif(isnull(EQN),0,EQN))) + fix(SUM(cint(iif(isnull(EQN),0,EQN) * 100) - 100 * fix(iif(isnull(EQN),0,EQN))) / 60) "&Chr(13)&Chr(10)& _ 
+                "+ SUM(fix(iif(isnull(JDC),0,JDC)))+ fix(SUM(cint(iif(isnull(JDC),0,JDC) * 100) - 100 * fix(iif(isnull(JDC),0,JDC))) / 60) "&Chr(13)&Chr(10)& _ 
+                "+ SUM(fix(iif(isnull(JSOLO),0,JSOLO))) + fix(SUM(cint(iif(isnull(JSOLO),0,JSOLO) * 100) - 100 * fix(iif(isnull(JSOLO),0,JSOLO))) / 60) "&Chr(13)&Chr(10)& _ 
+                "+ SUM(fix(iif(isnull(NDC),0,NDC)))+ fix(SUM(cint(iif(isnull(NDC),0,NDC) * 100) - 100 * fix(iif(isnull(NDC),0,NDC))) / 60) "&Chr(13)&Chr(10)& _ 
+                "+ SUM(fix(iif(isnull(NSOLO),0,NSOLO))) + fix(SUM(cint(iif(isnull(NSOLO),0,NSOLO) * 100) - 100 * fix(iif(isnull(NSOLO),0,NSOLO))) / 60) + SUM(fix(iif(isnull(MJDC),0,MJDC)))"&Chr(13)&Chr(10)& _ 
+                "+ fix(SUM(cint(iif(isnull(MJDC),0,MJDC) * 100) - 100 * fix(iif(isnull(MJDC),0,MJDC))) / 60) + SUM(fix(iif(isnull(MJCB),0,MJCB))) + fix(SUM(cint(iif(isnull(MJCB),0,MJCB) * 100) - 100 * fix(iif(isnull(MJCB),0,MJCB))) / 60) + SUM(fix(iif(isnull(MJCP),0,MJCP)))"&Chr(13)&Chr(10)& _ 
+                "+ fix(SUM(cint(iif(isnull(MJCP),0,MJCP) * 100) - 100 * fix(iif(isnull(MJCP),0,MJCP))) / 60) + SUM(fix(iif(isnull(MNDC),0,MNDC))) + fix(SUM(cint(iif(isnull(MNDC),0,MNDC) * 100) - 100 * fix(iif(isnull(MNDC),0,MNDC))) / 60) + SUM(fix(iif(isnull(MNCB),0,MNCB)))"&Chr(13)&Chr(10)& _ 
+                "+ fix(SUM(cint(iif(isnull(MNCB),0,MNCB) * 100) - 100 * fix(iif(isnull(MNCB),0,MNCB))) / 60) + SUM(fix(iif(isnull(MNCP),0,MNCP))) + fix(SUM(cint(iif(isnull(MNCP),0,MNCP) * 100) - 100 * fix(iif(isnull(MNCP),0,MNCP))) / 60) + SUM(fix(iif(isnull(INSDC),0,INSDC)))"&Chr(13)&Chr(10)& _ 
+                "+ fix(SUM(cint(iif(isnull(INSDC),0,INSDC) * 100) - 100 * fix(iif(isnull(INSDC),0,INSDC))) / 60) + SUM(fix(iif(isnull(INSSOLO),0,INSSOLO))) + fix(SUM(cint(iif(isnull(INSSOLO),0,INSSOLO) * 100) - 100 * fix(iif(isnull(INSSOLO),0,INSSOLO))) / 60) + SUM(fix(iif(isnull(SIMU),0,SIMU)))"&Chr(13)&Chr(10)& _ 
+                "+ fix(SUM(cint(iif(isnull(SIMU),0,SIMU) * 100) - 100 * fix(iif(isnull(SIMU),0,SIMU))) / 60) AS Expr1"&Chr(13)&Chr(10)& _ 
+                "FROM            Pagecdv"&Chr(13)&Chr(10)& _ 
+                "WHERE        (P_AGE <= ?) AND (NMRCARNET = ?) OR"&Chr(13)&Chr(10)& _ 
+                "                         (NMRCARNET < ?)"
+            Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("P_AGE", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(15,Byte), CType(0,Byte), "P_AGE", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET1", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(5) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(5).Connection = Me.Connection
+            Me._commandCollection(5).CommandText = "SELECT        ((((((((((((((SUM(cint(iif(isnull(EQJ), 0, EQJ) * 100) - 100 * fix(iif(isnull(EQJ), 0, EQJ))) - 60 * fix(SUM(cint(iif(isnull(EQJ), 0, EQJ) * 100) - 100 * fix(iif(isnull(EQJ), 0, "&Chr(13)&Chr(10)& _ 
+                "                         EQJ))) / 60) + SUM(cint(iif(isnull(EQN), 0, EQN) * 100) - 100 * fix(iif(isnull(EQN), 0, EQN)))) - 60 * fix(SUM(cint(iif(isnull(EQN), 0, EQN) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(EQN), 0, EQN))) / 60) + SUM(cint(iif(isnull(JDC), 0, JDC) * 100) - 100 * fix(iif(isnull(JDC), 0, JDC)))) - 60 * fix(SUM(cint(iif(isnull(JDC), 0, JDC) "&Chr(13)&Chr(10)& _ 
+                "                         * 100) - 100 * fix(iif(isnull(JDC), 0, JDC))) / 60) + SUM(cint(iif(isnull(JSOLO), 0, JSOLO) * 100) - 100 * fix(iif(isnull(JSOLO), 0, JSOLO)))) "&Chr(13)&Chr(10)& _ 
+                "                         - 60 * fix(SUM(cint(iif(isnull(JSOLO), 0, JSOLO) * 100) - 100 * fix(iif(isnull(JSOLO), 0, JSOLO))) / 60) + SUM(cint(iif(isnull(NDC), 0, NDC) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(NDC), 0, NDC)))) - 60 * fix(SUM(cint(iif(isnull(NDC), 0, NDC) * 100) - 100 * fix(iif(isnull(NDC), 0, NDC))) / 60) + SUM(cint(iif(isnull(NSOLO), 0, "&Chr(13)&Chr(10)& _ 
+                "                         NSOLO) * 100) - 100 * fix(iif(isnull(NSOLO), 0, NSOLO)))) - 60 * fix(SUM(cint(iif(isnull(NSOLO), 0, NSOLO) * 100) - 100 * fix(iif(isnull(NSOLO), 0, NSOLO))) / 60) "&Chr(13)&Chr(10)& _ 
+                "                         + SUM(cint(iif(isnull(MJDC), 0, MJDC) * 100) - 100 * fix(iif(isnull(MJDC), 0, MJDC)))) - 60 * fix(SUM(cint(iif(isnull(MJDC), 0, MJDC) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(MJDC), 0, MJDC))) / 60) + SUM(cint(iif(isnull(MJCB), 0, MJCB) * 100) - 100 * fix(iif(isnull(MJCB), 0, MJCB)))) "&Chr(13)&Chr(10)& _ 
+                "                         - 60 * fix(SUM(cint(iif(isnull(MJCB), 0, MJCB) * 100) - 100 * fix(iif(isnull(MJCB), 0, MJCB))) / 60) + SUM(cint(iif(isnull(MJCP), 0, MJCP) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(MJCP), 0, MJCP)))) - 60 * fix(SUM(cint(iif(isnull(MJCP), 0, MJCP) * 100) - 100 * fix(iif(isnull(MJCP), 0, MJCP))) / 60) + SUM(cint(iif(isnull(MNDC),"&Chr(13)&Chr(10)& _ 
+                "                          0, MNDC) * 100) - 100 * fix(iif(isnull(MNDC), 0, MNDC)))) - 60 * fix(SUM(cint(iif(isnull(MNDC), 0, MNDC) * 100) - 100 * fix(iif(isnull(MNDC), 0, MNDC))) / 60) "&Chr(13)&Chr(10)& _ 
+                "                         + SUM(cint(iif(isnull(MNCB), 0, MNCB) * 100) - 100 * fix(iif(isnull(MNCB), 0, MNCB)))) - 60 * fix(SUM(cint(iif(isnull(MNCB), 0, MNCB) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(MNCB), 0, MNCB))) / 60) + SUM(cint(iif(isnull(MNCP), 0, MNCP) * 100) - 100 * fix(iif(isnull(MNCP), 0, MNCP)))) "&Chr(13)&Chr(10)& _ 
+                "                         - 60 * fix(SUM(cint(iif(isnull(MNCP), 0, MNCP) * 100) - 100 * fix(iif(isnull(MNCP), 0, MNCP))) / 60) + SUM(cint(iif(isnull(INSDC), 0, INSDC) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(INSDC), 0, INSDC)))) - 60 * fix(SUM(cint(iif(isnull(INSDC), 0, INSDC) * 100) - 100 * fix(iif(isnull(INSDC), 0, INSDC))) / 60) "&Chr(13)&Chr(10)& _ 
+                "                         + SUM(cint(iif(isnull(INSSOLO), 0, INSSOLO) * 100) - 100 * fix(iif(isnull(INSSOLO), 0, INSSOLO)))) - 60 * fix(SUM(cint(iif(isnull(INSSOLO), 0, INSSOLO) * 100) "&Chr(13)&Chr(10)& _ 
+                "                         - 100 * fix(iif(isnull(INSSOLO), 0, INSSOLO))) / 60) + SUM(cint(iif(isnull(SIMU), 0, SIMU) * 100) - 100 * fix(iif(isnull(SIMU), 0, SIMU)))) "&Chr(13)&Chr(10)& _ 
+                "                         - 60 * fix(SUM(cint(iif(isnull(SIMU), 0, SIMU) * 100) - 100 * fix(iif(isnull(SIMU), 0, SIMU))) / 60) AS Expr1"&Chr(13)&Chr(10)& _ 
+                "FROM            Pagecdv"&Chr(13)&Chr(10)& _ 
+                "WHERE        (P_AGE <= ?) AND (NMRCARNET = ?) OR"&Chr(13)&Chr(10)& _ 
+                "                         (NMRCARNET < ?)"
+            Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("P_AGE", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(15,Byte), CType(0,Byte), "P_AGE", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET1", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As Carnet_de_volDataSet.TotalreportDataTable, ByVal P_AGE As Global.System.Nullable(Of Decimal), ByVal NMRCARNET As Global.System.Nullable(Of Integer), ByVal NMRCARNET1 As Global.System.Nullable(Of Integer)) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (P_AGE.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(P_AGE.Value,Decimal)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(NMRCARNET.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET1.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(NMRCARNET1.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData(ByVal P_AGE As Global.System.Nullable(Of Decimal), ByVal NMRCARNET As Global.System.Nullable(Of Integer), ByVal NMRCARNET1 As Global.System.Nullable(Of Integer)) As Carnet_de_volDataSet.TotalreportDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (P_AGE.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(P_AGE.Value,Decimal)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(NMRCARNET.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET1.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(NMRCARNET1.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            Dim dataTable As Carnet_de_volDataSet.TotalreportDataTable = New Carnet_de_volDataSet.TotalreportDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillByPerf(ByVal dataTable As Carnet_de_volDataSet.TotalreportDataTable, ByVal P_AGE As Global.System.Nullable(Of Decimal), ByVal NMRCARNET As Global.System.Nullable(Of Integer)) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (P_AGE.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(P_AGE.Value,Decimal)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(NMRCARNET.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function GetDataByPerf(ByVal P_AGE As Global.System.Nullable(Of Decimal), ByVal NMRCARNET As Global.System.Nullable(Of Integer)) As Carnet_de_volDataSet.TotalreportDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (P_AGE.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(P_AGE.Value,Decimal)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(NMRCARNET.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            Dim dataTable As Carnet_de_volDataSet.TotalreportDataTable = New Carnet_de_volDataSet.TotalreportDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillByRien(ByVal dataTable As Carnet_de_volDataSet.TotalreportDataTable, ByVal P_AGE As Global.System.Nullable(Of Decimal), ByVal NMRCARNET As Global.System.Nullable(Of Integer), ByVal NMRCARNET1 As Global.System.Nullable(Of Integer)) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(2)
+            If (P_AGE.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(P_AGE.Value,Decimal)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(NMRCARNET.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET1.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(NMRCARNET1.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function GetDataByRien(ByVal P_AGE As Global.System.Nullable(Of Decimal), ByVal NMRCARNET As Global.System.Nullable(Of Integer), ByVal NMRCARNET1 As Global.System.Nullable(Of Integer)) As Carnet_de_volDataSet.TotalreportDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(2)
+            If (P_AGE.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(P_AGE.Value,Decimal)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(NMRCARNET.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET1.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(NMRCARNET1.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            Dim dataTable As Carnet_de_volDataSet.TotalreportDataTable = New Carnet_de_volDataSet.TotalreportDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function fperf(ByVal dataTable As Carnet_de_volDataSet.TotalreportDataTable, ByVal NMRCARNET As Global.System.Nullable(Of Integer), ByVal P_AGE As Global.System.Nullable(Of Decimal)) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(3)
+            If (NMRCARNET.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(NMRCARNET.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (P_AGE.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(P_AGE.Value,Decimal)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function gperf(ByVal NMRCARNET As Global.System.Nullable(Of Integer), ByVal P_AGE As Global.System.Nullable(Of Decimal)) As Carnet_de_volDataSet.TotalreportDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(3)
+            If (NMRCARNET.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(NMRCARNET.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (P_AGE.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(P_AGE.Value,Decimal)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            Dim dataTable As Carnet_de_volDataSet.TotalreportDataTable = New Carnet_de_volDataSet.TotalreportDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function GetTotalHeures(ByVal P_AGE As Global.System.Nullable(Of Decimal), ByVal NMRCARNET As Global.System.Nullable(Of Integer), ByVal NMRCARNET1 As Global.System.Nullable(Of Integer)) As Object
+            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(4)
+            If (P_AGE.HasValue = true) Then
+                command.Parameters(0).Value = CType(P_AGE.Value,Decimal)
+            Else
+                command.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET.HasValue = true) Then
+                command.Parameters(1).Value = CType(NMRCARNET.Value,Integer)
+            Else
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET1.HasValue = true) Then
+                command.Parameters(2).Value = CType(NMRCARNET1.Value,Integer)
+            Else
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Object
+            Try 
+                returnValue = command.ExecuteScalar
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            If ((returnValue Is Nothing)  _
+                        OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
+                Return Nothing
+            Else
+                Return CType(returnValue,Object)
+            End If
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function GetTotalMinutes(ByVal P_AGE As Global.System.Nullable(Of Decimal), ByVal NMRCARNET As Global.System.Nullable(Of Integer), ByVal NMRCARNET1 As Global.System.Nullable(Of Integer)) As Object
+            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(5)
+            If (P_AGE.HasValue = true) Then
+                command.Parameters(0).Value = CType(P_AGE.Value,Decimal)
+            Else
+                command.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET.HasValue = true) Then
+                command.Parameters(1).Value = CType(NMRCARNET.Value,Integer)
+            Else
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET1.HasValue = true) Then
+                command.Parameters(2).Value = CType(NMRCARNET1.Value,Integer)
+            Else
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Object
+            Try 
+                returnValue = command.ExecuteScalar
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            If ((returnValue Is Nothing)  _
+                        OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
+                Return Nothing
+            Else
+                Return CType(returnValue,Object)
+            End If
+        End Function
+    End Class
+    
+End Namespace

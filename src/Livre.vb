@@ -1,0 +1,81 @@
+Public Class Livre
+
+    Private Sub Livre_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.LivreTableAdapter.Fill(Me.Carnet_de_volDataSet.Livre)
+        'positionner le curseur sur le dernier enregistrement
+        Dim largeur As Long
+        largeur = Me.Carnet_de_volDataSet.Livre.Count.ToString
+        ' The position is set to the row count, one past the last index, and the binding source
+        ' clamps it to the last row.
+        CType(DataGridView1.DataSource, BindingSource).Position() = largeur
+    End Sub
+
+    Private Sub Livre_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
+        ' Validate and EndEdit commit the pending cell edit to the table before it is saved.
+        Me.Validate()
+        Me.LivreBindingSource.EndEdit()
+        Me.TableAdapterManager1.UpdateAll(Me.Carnet_de_volDataSet)
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' Only rows whose page cell is empty may be deleted.
+        If DataGridView1.CurrentRow.Cells("PAGEDataGridViewTextBoxColumn").Value.Equals(DBNull.Value) = False Then ' il ne s'agit pas d'un enregistrement de mouvement donc '
+            MsgBox("Ce n'est pas un mouvement de régularisation, suppression impossible", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
+            Return
+        End If
+        Dim intResultat As MsgBoxResult
+        intResultat = MessageBox.Show("Etes vous sûr de vouloir supprimer cet enregistrement ?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2, MessageBoxOptions.DefaultDesktopOnly, False)
+        If intResultat = MsgBoxResult.Yes Then
+            If Me.LivreBindingSource.Count > 0 Then
+                Me.LivreBindingSource.RemoveCurrent()
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Setting the balance and adjustment cells below raises this event again; those columns fall
+    ''' to Case Else, so the recursion stops after one pass.
+    ''' </summary>
+    Private Sub dataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
+        ' le calcul du solde ne change que si l'on change les champs debit et crédit
+        Dim solde, soldePrecendant As Double
+        Dim numRow As Integer
+        soldePrecendant = 0
+        numRow = e.RowIndex
+        ' The first row has no previous row, so its balance starts from zero.
+        If e.RowIndex <= 0 Then
+            solde = 0
+        Else ' surtout pas sur le nouvel enregistrement ou on ne doit pas changer la valeur du solde car la ligne est vierge
+            DataGridView1.Rows(e.RowIndex).Cells("DEBITDataGridViewTextBoxColumn").ReadOnly = False
+            DataGridView1.Rows(e.RowIndex).Cells("CREDITDataGridViewTextBoxColumn").ReadOnly = False
+            numRow = numRow - 1
+            soldePrecendant = DataGridView1.Rows(numRow).Cells("SOLDEDataGridViewTextBoxColumn").Value
+        End If
+        Select Case DataGridView1.Columns(e.ColumnIndex).Name
+            Case "DEBITDataGridViewTextBoxColumn"
+
+                If DataGridView1.Rows(e.RowIndex).Cells("DEBITDataGridViewTextBoxColumn").Value.Equals(DBNull.Value) = False Then
+
+                    ' Debit adds to the previous row's balance and credit subtracts: previous 100
+                    ' with debit 30 gives 130, credit 30 gives 70. Later rows keep their old
+                    ' balances.
+                    solde = soldePrecendant + DataGridView1.Rows(e.RowIndex).Cells("DEBITDataGridViewTextBoxColumn").Value
+                    DataGridView1.Rows(e.RowIndex).Cells("SOLDEDataGridViewTextBoxColumn").Value = solde
+                    DataGridView1.Rows(e.RowIndex).Cells("REGULDataGridViewTextBoxColumn").Value = True
+                End If
+            Case "CREDITDataGridViewTextBoxColumn"
+                If DataGridView1.Rows(e.RowIndex).Cells("CREDITDataGridViewTextBoxColumn").Value.Equals(DBNull.Value) = False Then
+
+                    solde = soldePrecendant - DataGridView1.Rows(e.RowIndex).Cells("CREDITDataGridViewTextBoxColumn").Value
+                    DataGridView1.Rows(e.RowIndex).Cells("SOLDEDataGridViewTextBoxColumn").Value = solde
+                    DataGridView1.Rows(e.RowIndex).Cells("REGULDataGridViewTextBoxColumn").Value = True
+                End If
+            Case "DATEDataGridViewTextBoxColumn"
+
+            Case Else
+
+        End Select
+
+
+    End Sub
+End Class

@@ -1,0 +1,40 @@
+Public Class SaisieAirport
+
+    Private Sub SaisieAirport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.PaysTableAdapter.Fill(Me.Carnet_de_volDataSet.Pays)
+        Me.AirportTableAdapter.FillByOaciLike(Me.Carnet_de_volDataSet.Airport, Me.ToolStripTBOACI.Text)
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        Me.ToolStripTBOACI.Focus()
+    End Sub
+
+    Private Sub ToolStripTBOACI_Textchanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTBOACI.TextChanged
+        ' ClearBeforeFill is set, so each keystroke reloads Airport and drops unsaved rows.
+        Me.AirportTableAdapter.FillByOaciLike(Me.Carnet_de_volDataSet.Airport, Me.ToolStripTBOACI.Text)
+    End Sub
+
+    Private Sub SaisieAirport_FormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.FormClosing
+        ' Commits the grid's pending cell edit before saving.
+        Me.Validate()
+        Me.AirportBindingSource.EndEdit()
+        ' Only the Airport and Pays adapters are set, so only those tables are saved.
+        TableAdapterManager1.UpdateAll(Me.Carnet_de_volDataSet)
+    End Sub
+
+    ''' <summary>
+    ''' The navigator's DeleteItem is unset, so this handler is the only delete path; No is the
+    ''' default answer.
+    ''' </summary>
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+        Dim result As MsgBoxResult
+        result = MessageBox.Show("Etes vous sûr de vouloir supprimer cet enregistrement ?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, MessageBoxOptions.DefaultDesktopOnly, False)
+        If result = MsgBoxResult.Yes Then
+            'supprimer 
+            If AirportBindingSource.Count > 0 Then
+                AirportBindingSource.RemoveCurrent()
+            End If
+        End If
+    End Sub
+
+End Class

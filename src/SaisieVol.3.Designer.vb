@@ -1,0 +1,57 @@
+Partial Class SaisieVol
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TINSDCDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TINSSOLODataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TSIMUDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TITTDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TIFRDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TATTDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TCOUTDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TVOLDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CLOTUREDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents ELEVEDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OBSERVATIONSDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CLUBDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TYPEATTDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NMRCARNETDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ADDCBDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ADACBDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TimeJourCB As System.Windows.Forms.TextBox
+    Friend WithEvents TimeINSDC As System.Windows.Forms.TextBox
+    Friend WithEvents TimeINSSOLO As System.Windows.Forms.TextBox
+    Friend WithEvents TimeNuitEQ As System.Windows.Forms.TextBox
+    Friend WithEvents TimeJourEQ As System.Windows.Forms.TextBox
+    Friend WithEvents TimeNuitDC As System.Windows.Forms.TextBox
+    Friend WithEvents TimeJourDC As System.Windows.Forms.TextBox
+    Friend WithEvents TimeNuitCP As System.Windows.Forms.TextBox
+    Friend WithEvents TimeJourCP As System.Windows.Forms.TextBox
+    Friend WithEvents TimeNuitCB As System.Windows.Forms.TextBox
+    Friend WithEvents cbinstructeur As System.Windows.Forms.ComboBox
+    Friend WithEvents InstructeursBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents InstructeursTableAdapter As Carnet_Bleu.Carnet_de_volDataSetTableAdapters.InstructeursTableAdapter
+    Friend WithEvents InstructeursBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents TimeNuitMCB As System.Windows.Forms.TextBox
+    Friend WithEvents TimeJourMCB As System.Windows.Forms.TextBox
+    Friend WithEvents TimeNuitMDC As System.Windows.Forms.TextBox
+    Friend WithEvents TimeJourMDC As System.Windows.Forms.TextBox
+    Friend WithEvents CBImmat As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents LbEleve As System.Windows.Forms.Label
+    Friend WithEvents LivreTableAdapter1 As Carnet_Bleu.Carnet_de_volDataSetTableAdapters.LivreTableAdapter
+    Friend WithEvents TimeSIMU As System.Windows.Forms.TextBox
+    Friend WithEvents MaskedTextBox2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents CBEleve As System.Windows.Forms.ComboBox
+    Friend WithEvents MATRICULEUTILES9BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MATRICULEUTILES9TableAdapter As Carnet_Bleu.Carnet_de_volDataSetTableAdapters.MATRICULEUTILES9TableAdapter
+    Friend WithEvents ELEVEBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ELEVETableAdapter As Carnet_Bleu.Carnet_de_volDataSetTableAdapters.ELEVETableAdapter
+    Friend WithEvents RBImmat9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBImmat3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBImmat8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBImmat2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBImmat7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBImmat1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBImmat6 As System.Windows.Forms.RadioButton
+End Class
