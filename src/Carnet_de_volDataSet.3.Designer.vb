@@ -580,6 +580,224 @@ Partial Public Class Carnet_de_volDataSet
             End Get
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property P_AGEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP_AGE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LIGNEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLIGNE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property D_ATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD_ATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NATUREColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNATURE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DEBITColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDEBIT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CREDITColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCREDIT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SOLDEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSOLDE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property REFColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnREF
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property REGULColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnREGUL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NMRCARNETColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNMRCARNET
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As LivreRow
+            Get
+                Return CType(Me.Rows(index),LivreRow)
+            End Get
+        End Property
+        
+        Public Event LivreRowChanging As LivreRowChangeEventHandler
+        
+        Public Event LivreRowChanged As LivreRowChangeEventHandler
+        
+        Public Event LivreRowDeleting As LivreRowChangeEventHandler
+        
+        Public Event LivreRowDeleted As LivreRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddLivreRow(ByVal row As LivreRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddLivreRow(ByVal P_AGE As Integer, ByVal LIGNE As Integer, ByVal D_ATE As String, ByVal NATURE As String, ByVal DEBIT As Double, ByVal CREDIT As String, ByVal SOLDE As Double, ByVal REF As String, ByVal REGUL As String, ByVal NMRCARNET As String) As LivreRow
+            Dim rowLivreRow As LivreRow = CType(Me.NewRow,LivreRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, P_AGE, LIGNE, D_ATE, NATURE, DEBIT, CREDIT, SOLDE, REF, REGUL, NMRCARNET}
+            rowLivreRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowLivreRow)
+            Return rowLivreRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As LivreDataTable = CType(MyBase.Clone,LivreDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New LivreDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnP_AGE = MyBase.Columns("P_AGE")
+            Me.columnLIGNE = MyBase.Columns("LIGNE")
+            Me.columnD_ATE = MyBase.Columns("D_ATE")
+            Me.columnNATURE = MyBase.Columns("NATURE")
+            Me.columnDEBIT = MyBase.Columns("DEBIT")
+            Me.columnCREDIT = MyBase.Columns("CREDIT")
+            Me.columnSOLDE = MyBase.Columns("SOLDE")
+            Me.columnREF = MyBase.Columns("REF")
+            Me.columnREGUL = MyBase.Columns("REGUL")
+            Me.columnNMRCARNET = MyBase.Columns("NMRCARNET")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.columnP_AGE = New Global.System.Data.DataColumn("P_AGE", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_AGE)
+            Me.columnLIGNE = New Global.System.Data.DataColumn("LIGNE", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLIGNE)
+            Me.columnD_ATE = New Global.System.Data.DataColumn("D_ATE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD_ATE)
+            Me.columnNATURE = New Global.System.Data.DataColumn("NATURE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNATURE)
+            Me.columnDEBIT = New Global.System.Data.DataColumn("DEBIT", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDEBIT)
+            Me.columnCREDIT = New Global.System.Data.DataColumn("CREDIT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCREDIT)
+            Me.columnSOLDE = New Global.System.Data.DataColumn("SOLDE", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSOLDE)
+            Me.columnREF = New Global.System.Data.DataColumn("REF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnREF)
+            Me.columnREGUL = New Global.System.Data.DataColumn("REGUL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnREGUL)
+            Me.columnNMRCARNET = New Global.System.Data.DataColumn("NMRCARNET", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNMRCARNET)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
+            Me.columnID.AutoIncrement = true
+            Me.columnID.AutoIncrementSeed = -1
+            Me.columnID.AutoIncrementStep = -1
+            Me.columnID.AllowDBNull = false
+            Me.columnID.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewLivreRow() As LivreRow
+            Return CType(Me.NewRow,LivreRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New LivreRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(LivreRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.LivreRowChangedEvent) Is Nothing) Then
+                RaiseEvent LivreRowChanged(Me, New LivreRowChangeEvent(CType(e.Row,LivreRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.LivreRowChangingEvent) Is Nothing) Then
+                RaiseEvent LivreRowChanging(Me, New LivreRowChangeEvent(CType(e.Row,LivreRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.LivreRowDeletedEvent) Is Nothing) Then
+                RaiseEvent LivreRowDeleted(Me, New LivreRowChangeEvent(CType(e.Row,LivreRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.LivreRowDeletingEvent) Is Nothing) Then
+                RaiseEvent LivreRowDeleting(Me, New LivreRowChangeEvent(CType(e.Row,LivreRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveLivreRow(ByVal row As LivreRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
     End Class
     
 End Class
