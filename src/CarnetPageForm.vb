@@ -1,7 +1,7 @@
-Partial Public Class CarnetPageForm
+Partial Public Class cdv
     Inherits System.Windows.Forms.Form
 
-    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
         Dim lapage As Short
         Dim jour As Short
         ' A page has 14 lines, indexes 0 to 13. A result of 13 means the last line is used and
@@ -123,7 +123,7 @@ Partial Public Class CarnetPageForm
             Next
         End If
     End Sub
-    Private Sub CBCarnet_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CBCarnet_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBCarnet.SelectedIndexChanged
         Dim lapage As Short
         If Len(CBCarnet.Text) = 0 Then
         Else
@@ -143,7 +143,7 @@ Partial Public Class CarnetPageForm
             CBPage.Text = pagenum
         End If
     End Sub
-    Private Sub DataGridView15_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs)
+    Private Sub DataGridView15_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles DataGridView15.CellPainting
         If e.ColumnIndex = DataGridView15.Columns(12).Index Then
             If Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString) > 2 Then
                 ' Shows the landing count followed by the last two characters of TYPEATT. For
@@ -219,7 +219,7 @@ Partial Public Class CarnetPageForm
             End If
         End If
     End Sub
-    Private Sub TabControl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.Click
         ' Tab 1 recomputes the landing totals; tab 2 reloads NbhVol every time it is clicked.
         Select Case TabControl1.SelectedIndex
             Case 1
@@ -230,7 +230,7 @@ Partial Public Class CarnetPageForm
     End Sub
 
 
-    Private Sub DataGridView2_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs)
+    Private Sub DataGridView2_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles DataGridView2.CellPainting
         If DataGridView2.Rows(e.RowIndex).Cells("DATEDataGridViewTextBoxColumn").Value IsNot DBNull.Value Then
             If e.ColumnIndex = DataGridView2.Columns(9).Index Then
                 ' A dated line counts as a night line when any night column holds a non-zero
@@ -264,7 +264,7 @@ Partial Public Class CarnetPageForm
         End If
     End Sub
 
-    Private Sub DataGridView2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub DataGridView2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles DataGridView2.Paint
         ' Totals are recalculated on every repaint of the grid, so they follow any change to
         ' ATT_JOUR or ATT_NUIT.
         Call maj_repatt()
