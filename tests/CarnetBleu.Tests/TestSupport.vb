@@ -13,6 +13,23 @@ Public Module Db
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
         Return dir
     End Function
+
+    ' Runs one SQL statement on the logbook database through the program's own connection,
+    ' values as ? parameters in order.
+    Public Function Exec(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+        Using cn As Common.DbConnection = New Global.Carnet_Bleu.Carnet_de_volDataSetTableAdapters.TotalcdvTableAdapter().Connection
+            cn.Open()
+            Using cmd = cn.CreateCommand()
+                cmd.CommandText = sql
+                For Each v In values
+                    Dim p = cmd.CreateParameter()
+                    p.Value = v
+                    cmd.Parameters.Add(p)
+                Next
+                Return If(sql.TrimStart().StartsWith("SELECT", StringComparison.OrdinalIgnoreCase), cmd.ExecuteScalar(), cmd.ExecuteNonQuery())
+            End Using
+        End Using
+    End Function
 End Module
 
 Public Class Prompts
