@@ -6,7 +6,8 @@ Namespace Global.System.Data.OleDb
     Public NotInheritable Class OleDbParameter
         Inherits Global.System.Data.Common.DbParameter
 
-        Private _oleDbType As OleDbType = OleDbType.VarWChar
+        ' Unset: the value keeps its own type (as OleDb infers the type from the value).
+        Private _oleDbType As OleDbType?
         Private _direction As ParameterDirection = ParameterDirection.Input
         Private _sourceVersion As DataRowVersion = DataRowVersion.Current
 
@@ -41,7 +42,7 @@ Namespace Global.System.Data.OleDb
 
         Public Property OleDbType As OleDbType
             Get
-                Return _oleDbType
+                Return If(_oleDbType, OleDbType.VarWChar)
             End Get
             Set(ByVal value As OleDbType)
                 _oleDbType = value
@@ -50,7 +51,7 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Property DbType As DbType
             Get
-                Select Case _oleDbType
+                Select Case Me.OleDbType
                     Case OleDbType.Integer : Return DbType.Int32
                     Case OleDbType.SmallInt : Return DbType.Int16
                     Case OleDbType.Double : Return DbType.Double
@@ -76,7 +77,7 @@ Namespace Global.System.Data.OleDb
         End Property
 
         Public Overrides Sub ResetDbType()
-            _oleDbType = OleDbType.VarWChar
+            _oleDbType = Nothing
         End Sub
 
         Public Overrides Property Direction As ParameterDirection
