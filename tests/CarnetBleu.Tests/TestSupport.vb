@@ -67,3 +67,21 @@ Public Class Prompts
         timer.Dispose()
     End Sub
 End Class
+
+' The program's forms as it uses them: their default instances (My.Forms), per thread.
+Friend Module App
+    Friend ReadOnly Property Forms As Global.Carnet_Bleu.My.MyProject.MyForms
+        Get
+            Return Global.Carnet_Bleu.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' Opens the main window on a fresh database, as the program starts it.
+    Friend Function OpenCdv() As Global.Carnet_Bleu.cdv
+        Db.Fresh()
+        Dim f = Forms.cdv
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+End Module
