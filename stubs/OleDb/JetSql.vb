@@ -2,8 +2,7 @@
 ' TableAdapters into SQLite SQL, and gives SQLite the Jet functions that SQL calls.
 ' Rewriting: Jet's '+' and '&' become jet_add / jet_cat calls (with Jet's precedence: & below
 ' + and -, below * and /), '/' is made a floating-point division, Jet functions are renamed to
-' their jet_* stand-ins, True/False become 1/0, "text" and #dates# become SQLite literals,
-' SELECT TOP n becomes LIMIT n.
+' their jet_* stand-ins, True/False become 1/0.
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
@@ -15,17 +14,13 @@ Namespace Global.System.Data.OleDb
         Private Const DateFormat As String = "yyyy-MM-dd HH:mm:ss"
         Private Shared ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
         Private Shared ReadOnly Cache As New Global.System.Collections.Concurrent.ConcurrentDictionary(Of String, String)
-        Private Shared ReadOnly Tokens As New Regex("\s+|'(?:[^']|'')*'|""(?:[^""]|"""")*""|#[^#]*#|@@\w+" &
-            "|(?:[\p{L}_]\w*|\[[^\]]*\])(?:\.(?:[\p{L}_]\w*|\[[^\]]*\]|\*))*|\d+(?:\.\d*)?(?:[eE][-+]?\d+)?|\.\d+|<=|>=|<>|!=|.", RegexOptions.Singleline)
+        Private Shared ReadOnly Tokens As New Regex("\s+|'(?:[^']|'')*'|[\p{L}_]\w*(?:\.[\p{L}_]\w*)*|\d+(?:\.\d+)?|<=|>=|<>|.", RegexOptions.Singleline)
         Private Shared ReadOnly Keywords As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
-            "SELECT", "FROM", "WHERE", "AND", "OR", "NOT", "AS", "IS", "IN", "LIKE", "BETWEEN", "ON", "JOIN", "INNER",
-            "LEFT", "RIGHT", "OUTER", "GROUP", "ORDER", "BY", "HAVING", "ASC", "DESC", "DISTINCT", "DISTINCTROW",
-            "TOP", "UNION", "ALL", "SET", "VALUES", "INTO", "INSERT", "UPDATE", "DELETE", "EXISTS", "LIMIT"}
+            "SELECT", "FROM", "WHERE", "AND", "OR", "NOT", "AS", "IS", "LIKE", "ON", "LEFT", "JOIN", "GROUP", "ORDER",
+            "BY", "DESC", "DISTINCT", "SET", "VALUES", "INTO", "INSERT", "UPDATE", "DELETE"}
         Private Shared ReadOnly Renames As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
-            {"cstr", "jet_cstr"}, {"cint", "jet_cint"}, {"clng", "jet_cint"}, {"cdbl", "jet_cdbl"}, {"fix", "jet_fix"},
-            {"int", "jet_int"}, {"iif", "jet_iif"}, {"isnull", "jet_isnull"}, {"format", "jet_format"}, {"mid", "jet_mid"},
-            {"instr", "jet_instr"}, {"left", "jet_left"}, {"right", "jet_right"}, {"len", "length"}, {"ucase", "upper"},
-            {"lcase", "lower"}}
+            {"cstr", "jet_cstr"}, {"cint", "jet_cint"}, {"fix", "jet_fix"}, {"iif", "jet_iif"}, {"isnull", "jet_isnull"},
+            {"format", "jet_format"}, {"mid", "jet_mid"}, {"instr", "jet_instr"}}
 
         Private Enum Kind
             Space
@@ -46,21 +41,8 @@ Namespace Global.System.Data.OleDb
                                            For Each m As Match In Tokens.Matches(s)
                                                list.Add(m.Value)
                                            Next
-                                           Dim limit As String = Top(list)
-                                           Return Level(list, 0) & limit
+                                           Return Level(list, 0)
                                        End Function)
-        End Function
-
-        ' SELECT [DISTINCT] TOP n ...: takes TOP n out and gives " LIMIT n".
-        Private Shared Function Top(ByVal list As List(Of String)) As String
-            Dim words = list.Select(Function(t, i) New With {t, i}).Where(Function(w) w.t.Trim() <> "").Take(4).ToList()
-            If words.Count < 3 OrElse Not words(0).t.Equals("SELECT", StringComparison.OrdinalIgnoreCase) Then Return ""
-            Dim k As Integer = If(words(1).t.Equals("DISTINCT", StringComparison.OrdinalIgnoreCase), 2, 1)
-            If k + 1 >= words.Count OrElse Not words(k).t.Equals("TOP", StringComparison.OrdinalIgnoreCase) Then Return ""
-            Dim n As String = words(k + 1).t
-            list(words(k).i) = ""
-            list(words(k + 1).i) = ""
-            Return " LIMIT " & n
         End Function
 
         ' Rewrites tokens from pos up to the ')' closing this level (or the end); pos ends past it.
@@ -70,11 +52,10 @@ Namespace Global.System.Data.OleDb
                 Dim t As String = list(pos)
                 pos += 1
                 If t = ")" Then Exit While
-                If t = "" Then Continue While
                 If t = "(" Then
                     Dim group As String = "(" & Level(list, pos) & ")"
                     Dim prev As Integer = items.FindLastIndex(Function(x) x.Kind <> Kind.Space)
-                    If prev >= 0 AndAlso items(prev).Name AndAlso (items(prev).Kind = Kind.Operand OrElse Renames.ContainsKey(items(prev).Text)) Then
+                    If prev >= 0 AndAlso items(prev).Name AndAlso items(prev).Kind = Kind.Operand Then
                         Dim name As String = items(prev).Text
                         Dim call_ As String = If(Renames.ContainsKey(name), Renames(name), name) & String.Concat(items.Skip(prev + 1).Select(Function(x) x.Text)) & group
                         items.RemoveRange(prev, items.Count - prev)
@@ -105,23 +86,15 @@ Namespace Global.System.Data.OleDb
             Dim c As Char = t(0)
             If Char.IsWhiteSpace(c) Then
                 it.Kind = Kind.Space
-            ElseIf c = """"c Then
-                it.Text = "'" & t.Substring(1, t.Length - 2).Replace("""""", """").Replace("'", "''") & "'"
-            ElseIf c = "#"c Then
-                it.Text = "'" & DateText(Date.Parse(t.Trim("#"c), Inv)) & "'"
-            ElseIf t = "," OrElse t = ";" OrElse t = "=" OrElse t = "<" OrElse t = ">" OrElse t = "<=" OrElse t = ">=" OrElse t = "<>" OrElse t = "!=" Then
+            ElseIf t = "," OrElse t = "=" OrElse t = "<" OrElse t = ">" OrElse t = "<=" OrElse t = ">=" OrElse t = "<>" Then
                 it.Kind = Kind.Delimiter
-            ElseIf "+-*/&%\".Contains(t) Then
+            ElseIf "+-*/&".Contains(t) Then
                 it.Kind = Kind.Op
                 If t = "/" Then it.Text = "* 1.0 /"
-            ElseIf Char.IsLetter(c) OrElse c = "_"c OrElse c = "["c OrElse c = "@"c Then
+            ElseIf Char.IsLetter(c) OrElse c = "_"c Then
                 Select Case t.ToUpperInvariant()
                     Case "TRUE" : it.Text = "1"
                     Case "FALSE" : it.Text = "0"
-                    Case "NULL"
-                    Case "@@IDENTITY" : it.Text = "last_insert_rowid()"
-                    Case "MOD" : it.Text = "%" : it.Kind = Kind.Op
-                    Case "DISTINCTROW" : it.Text = "DISTINCT" : it.Kind = Kind.Delimiter
                     Case Else
                         it.Name = True
                         If Keywords.Contains(t) Then it.Kind = Kind.Delimiter
@@ -186,9 +159,8 @@ Namespace Global.System.Data.OleDb
         ' --- The Jet functions ---
 
         Public Shared Sub RegisterFunctions()
-            For Each t As Type In {GetType(JetAdd), GetType(JetCat), GetType(JetCStr), GetType(JetCInt), GetType(JetCDbl), GetType(JetFix),
-                                   GetType(JetInt), GetType(JetIif), GetType(JetIsNull), GetType(JetFormat), GetType(JetMid),
-                                   GetType(JetInstr), GetType(JetLeft), GetType(JetRight)}
+            For Each t As Type In {GetType(JetAdd), GetType(JetCat), GetType(JetCStr), GetType(JetCInt), GetType(JetFix), GetType(JetIif),
+                                   GetType(JetIsNull), GetType(JetFormat), GetType(JetMid), GetType(JetInstr)}
                 SqliteFunction.RegisterFunction(t)
             Next
         End Sub
@@ -213,10 +185,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Private Shared Function Truth(ByVal v As Object) As Boolean
-            If IsNull(v) Then Return False
-            v = Num(v)
-            If TypeOf v Is String Then Return Boolean.Parse(CStr(v))
-            Return CDbl(v) <> 0
+            Return Not IsNull(v) AndAlso CDbl(v) <> 0
         End Function
 
         ' Jet's +: texts are joined, numbers (or texts that read as numbers) added.
@@ -239,24 +208,12 @@ Namespace Global.System.Data.OleDb
                 Case "JetAdd" : Return a.Skip(1).Aggregate(a(0), AddressOf Add)
                 Case "JetCStr" : Return Str(a(0))
                 Case "JetCInt" : Return CLng(Math.Round(CDbl(Num(a(0))), MidpointRounding.ToEven))
-                Case "JetCDbl" : Return CDbl(Num(a(0)))
                 Case "JetFix" : Return If(TypeOf a(0) Is Long, a(0), Math.Truncate(CDbl(Num(a(0)))))
-                Case "JetInt" : Return If(TypeOf a(0) Is Long, a(0), Math.Floor(CDbl(Num(a(0)))))
-                Case "JetFormat"
-                    If a.Length < 2 Then Return Str(a(0))
-                    Dim v As Object = Num(a(0))
-                    If TypeOf v Is String Then v = TextToDate(CStr(v))
-                    If TypeOf v Is Date Then Return Microsoft.VisualBasic.Strings.Format(v, CStr(a(1)))
-                    If TypeOf v Is String Then Return v
-                    Return CDbl(v).ToString(CStr(a(1)), Inv)
+                Case "JetFormat" : Return CDbl(Num(a(0))).ToString(CStr(a(1)), Inv)
                 Case "JetMid"
                     If a.Length < 3 Then Return Microsoft.VisualBasic.Strings.Mid(Str(a(0)), CInt(a(1)))
                     Return Microsoft.VisualBasic.Strings.Mid(Str(a(0)), CInt(a(1)), CInt(a(2)))
-                Case "JetInstr"
-                    If a.Length < 3 Then Return CLng(Microsoft.VisualBasic.Strings.InStr(Str(a(0)), Str(a(1)), CompareMethod.Text))
-                    Return CLng(Microsoft.VisualBasic.Strings.InStr(CInt(a(0)), Str(a(1)), Str(a(2)), CompareMethod.Text))
-                Case "JetLeft" : Return Microsoft.VisualBasic.Strings.Left(Str(a(0)), CInt(a(1)))
-                Case "JetRight" : Return Microsoft.VisualBasic.Strings.Right(Str(a(0)), CInt(a(1)))
+                Case "JetInstr" : Return CLng(Microsoft.VisualBasic.Strings.InStr(Str(a(0)), Str(a(1)), CompareMethod.Text))
             End Select
             Throw New NotSupportedException(name)
         End Function
@@ -275,15 +232,11 @@ Namespace Global.System.Data.OleDb
     <SqliteFunction(Name:="jet_cat", Arguments:=-1, FuncType:=FunctionType.Scalar)> Friend Class JetCat : Inherits JetFunction : End Class
     <SqliteFunction(Name:="jet_cstr", Arguments:=1, FuncType:=FunctionType.Scalar)> Friend Class JetCStr : Inherits JetFunction : End Class
     <SqliteFunction(Name:="jet_cint", Arguments:=1, FuncType:=FunctionType.Scalar)> Friend Class JetCInt : Inherits JetFunction : End Class
-    <SqliteFunction(Name:="jet_cdbl", Arguments:=1, FuncType:=FunctionType.Scalar)> Friend Class JetCDbl : Inherits JetFunction : End Class
     <SqliteFunction(Name:="jet_fix", Arguments:=1, FuncType:=FunctionType.Scalar)> Friend Class JetFix : Inherits JetFunction : End Class
-    <SqliteFunction(Name:="jet_int", Arguments:=1, FuncType:=FunctionType.Scalar)> Friend Class JetInt : Inherits JetFunction : End Class
     <SqliteFunction(Name:="jet_iif", Arguments:=3, FuncType:=FunctionType.Scalar)> Friend Class JetIif : Inherits JetFunction : End Class
     <SqliteFunction(Name:="jet_isnull", Arguments:=1, FuncType:=FunctionType.Scalar)> Friend Class JetIsNull : Inherits JetFunction : End Class
-    <SqliteFunction(Name:="jet_format", Arguments:=-1, FuncType:=FunctionType.Scalar)> Friend Class JetFormat : Inherits JetFunction : End Class
+    <SqliteFunction(Name:="jet_format", Arguments:=2, FuncType:=FunctionType.Scalar)> Friend Class JetFormat : Inherits JetFunction : End Class
     <SqliteFunction(Name:="jet_mid", Arguments:=-1, FuncType:=FunctionType.Scalar)> Friend Class JetMid : Inherits JetFunction : End Class
-    <SqliteFunction(Name:="jet_instr", Arguments:=-1, FuncType:=FunctionType.Scalar)> Friend Class JetInstr : Inherits JetFunction : End Class
-    <SqliteFunction(Name:="jet_left", Arguments:=2, FuncType:=FunctionType.Scalar)> Friend Class JetLeft : Inherits JetFunction : End Class
-    <SqliteFunction(Name:="jet_right", Arguments:=2, FuncType:=FunctionType.Scalar)> Friend Class JetRight : Inherits JetFunction : End Class
+    <SqliteFunction(Name:="jet_instr", Arguments:=2, FuncType:=FunctionType.Scalar)> Friend Class JetInstr : Inherits JetFunction : End Class
 
 End Namespace

@@ -12,14 +12,6 @@ Namespace Global.System.Data.OleDb
         Private _transaction As OleDbTransaction
         Private ReadOnly _parameters As New OleDbParameterCollection()
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
-            Me.CommandText = cmdText
-            _connection = connection
-        End Sub
-
         Public Overrides Property CommandText As String = ""
         Public Overrides Property CommandTimeout As Integer = 30
         Public Overrides Property CommandType As CommandType = CommandType.Text
@@ -100,22 +92,14 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function ExecuteScalar() As Object
-            Using reader As OleDbDataReader = ExecuteReader()
+            Using reader As Global.System.Data.Common.DbDataReader = ExecuteDbDataReader(CommandBehavior.Default)
                 Return If(reader.Read(), reader.GetValue(0), Nothing)
             End Using
         End Function
 
-        Public Shadows Function ExecuteReader() As OleDbDataReader
-            Return ExecuteReader(CommandBehavior.Default)
-        End Function
-
-        Public Shadows Function ExecuteReader(ByVal behavior As CommandBehavior) As OleDbDataReader
+        Protected Overrides Function ExecuteDbDataReader(ByVal behavior As CommandBehavior) As Global.System.Data.Common.DbDataReader
             Dim command As SqliteCommand = NewSqliteCommand()
             Return New OleDbDataReader(command, command.ExecuteReader(behavior))
-        End Function
-
-        Protected Overrides Function ExecuteDbDataReader(ByVal behavior As CommandBehavior) As Global.System.Data.Common.DbDataReader
-            Return ExecuteReader(behavior)
         End Function
 
     End Class

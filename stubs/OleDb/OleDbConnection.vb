@@ -17,13 +17,6 @@ Namespace Global.System.Data.OleDb
             JetSql.RegisterFunctions()
         End Sub
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal connectionString As String)
-            _connectionString = connectionString
-        End Sub
-
         Public Overrides Property ConnectionString As String
             Get
                 Return _connectionString

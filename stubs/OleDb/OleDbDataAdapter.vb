@@ -6,13 +6,6 @@ Namespace Global.System.Data.OleDb
     Public NotInheritable Class OleDbDataAdapter
         Inherits Global.System.Data.Common.DbDataAdapter
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal selectCommand As OleDbCommand)
-            Me.SelectCommand = selectCommand
-        End Sub
-
         Public Shadows Property SelectCommand As OleDbCommand
             Get
                 Return CType(MyBase.SelectCommand, OleDbCommand)

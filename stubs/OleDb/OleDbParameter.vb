@@ -14,19 +14,11 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
-            Me.ParameterName = name
-            Me.OleDbType = dataType
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal srcColumn As String)
-            Me.New(name, dataType)
-            Me.Size = size
-            Me.SourceColumn = srcColumn
-        End Sub
-
         Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
-            Me.New(parameterName, dbType, size, sourceColumn)
+            Me.ParameterName = parameterName
+            _oleDbType = dbType
+            Me.Size = size
+            Me.SourceColumn = sourceColumn
             Me.Direction = direction
             Me.Precision = precision
             Me.Scale = scale
@@ -35,40 +27,20 @@ Namespace Global.System.Data.OleDb
             Me.Value = value
         End Sub
 
-        Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal srcColumn As String, ByVal srcVersion As DataRowVersion, ByVal value As Object)
-            Me.New(parameterName, dbType, size, direction, precision, scale, srcColumn, srcVersion, False, value)
-            Me.IsNullable = isNullable
-        End Sub
-
-        Public Property OleDbType As OleDbType
-            Get
-                Return If(_oleDbType, OleDbType.VarWChar)
-            End Get
-            Set(ByVal value As OleDbType)
-                _oleDbType = value
-            End Set
-        End Property
-
         Public Overrides Property DbType As DbType
             Get
-                Select Case Me.OleDbType
+                Select Case _oleDbType
                     Case OleDbType.Integer : Return DbType.Int32
-                    Case OleDbType.SmallInt : Return DbType.Int16
                     Case OleDbType.Double : Return DbType.Double
-                    Case OleDbType.Currency : Return DbType.Currency
-                    Case OleDbType.Decimal, OleDbType.Numeric : Return DbType.Decimal
                     Case OleDbType.Boolean : Return DbType.Boolean
-                    Case OleDbType.Date, OleDbType.DBDate, OleDbType.DBTimeStamp : Return DbType.DateTime
+                    Case OleDbType.Date : Return DbType.DateTime
                     Case Else : Return DbType.String
                 End Select
             End Get
             Set(ByVal value As DbType)
                 Select Case value
                     Case DbType.Int32 : _oleDbType = OleDbType.Integer
-                    Case DbType.Int16 : _oleDbType = OleDbType.SmallInt
                     Case DbType.Double : _oleDbType = OleDbType.Double
-                    Case DbType.Currency : _oleDbType = OleDbType.Currency
-                    Case DbType.Decimal : _oleDbType = OleDbType.Decimal
                     Case DbType.Boolean : _oleDbType = OleDbType.Boolean
                     Case DbType.Date, DbType.DateTime : _oleDbType = OleDbType.Date
                     Case Else : _oleDbType = OleDbType.VarWChar
@@ -112,9 +84,9 @@ Namespace Global.System.Data.OleDb
             Dim v As Object = Me.Value
             If v Is Nothing OrElse TypeOf v Is DBNull Then Return DBNull.Value
             Select Case _oleDbType
-                Case OleDbType.Date, OleDbType.DBDate, OleDbType.DBTimeStamp : v = CDate(v)
+                Case OleDbType.Date : v = CDate(v)
                 Case OleDbType.Boolean : v = CBool(v)
-                Case OleDbType.Char, OleDbType.VarChar, OleDbType.LongVarChar, OleDbType.WChar, OleDbType.VarWChar, OleDbType.LongVarWChar, OleDbType.BSTR : v = CStr(v)
+                Case OleDbType.WChar, OleDbType.VarWChar, OleDbType.LongVarWChar : v = CStr(v)
             End Select
             If TypeOf v Is DateTime Then Return JetSql.DateText(CDate(v))
             If TypeOf v Is Boolean Then Return If(CBool(v), 1L, 0L)

@@ -12,22 +12,10 @@ Namespace Global.System.Data.OleDb
             Return value
         End Function
 
-        Default Public Shadows Property Item(ByVal index As Integer) As OleDbParameter
+        Default Public Shadows ReadOnly Property Item(ByVal index As Integer) As OleDbParameter
             Get
                 Return _items(index)
             End Get
-            Set(ByVal value As OleDbParameter)
-                _items(index) = value
-            End Set
-        End Property
-
-        Default Public Shadows Property Item(ByVal parameterName As String) As OleDbParameter
-            Get
-                Return _items(IndexOf(parameterName))
-            End Get
-            Set(ByVal value As OleDbParameter)
-                _items(IndexOf(parameterName)) = value
-            End Set
         End Property
 
         Public Overrides ReadOnly Property Count As Integer
@@ -102,7 +90,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Protected Overloads Overrides Function GetParameter(ByVal parameterName As String) As Global.System.Data.Common.DbParameter
-            Return Me.Item(parameterName)
+            Return _items(IndexOf(parameterName))
         End Function
 
         Protected Overloads Overrides Sub SetParameter(ByVal index As Integer, ByVal value As Global.System.Data.Common.DbParameter)
@@ -110,7 +98,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Protected Overloads Overrides Sub SetParameter(ByVal parameterName As String, ByVal value As Global.System.Data.Common.DbParameter)
-            Me.Item(parameterName) = CType(value, OleDbParameter)
+            _items(IndexOf(parameterName)) = CType(value, OleDbParameter)
         End Sub
 
     End Class

@@ -15,12 +15,6 @@ Namespace Global.System.Data.OleDb
             Sqlite = transaction
         End Sub
 
-        Public Shadows ReadOnly Property Connection As OleDbConnection
-            Get
-                Return _connection
-            End Get
-        End Property
-
         Protected Overrides ReadOnly Property DbConnection As Global.System.Data.Common.DbConnection
             Get
                 Return _connection
