@@ -75,8 +75,8 @@ Partial Class InfoPilote
         'DateNaissance
         '
         resources.ApplyResources(Me.DateNaissance, "DateNaissance")
-        Me.DateNaissance.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PiloteBindingSource, "DateNaissance", True))
         Me.DateNaissance.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PiloteBindingSource, "DateNaissance", True))
+        Me.DateNaissance.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PiloteBindingSource, "DateNaissance", True))
         Me.DateNaissance.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateNaissance.Name = "DateNaissance"
         Me.DateNaissance.Value = New Date(2009, 7, 11, 0, 0, 0, 0)
@@ -169,8 +169,8 @@ Partial Class InfoPilote
         'DateTimePicker1
         '
         resources.ApplyResources(Me.DateTimePicker1, "DateTimePicker1")
-        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PiloteBindingSource, "QualifNuit", True))
         Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PiloteBindingSource, "QualifNuit", True))
+        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PiloteBindingSource, "QualifNuit", True))
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Value = New Date(2009, 7, 11, 0, 0, 0, 0)

@@ -61,6 +61,7 @@ Partial Class Livre
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.PAGEDataGridViewTextBoxColumn, Me.LIGNEDataGridViewTextBoxColumn, Me.DATEDataGridViewTextBoxColumn, Me.NATUREDataGridViewTextBoxColumn, Me.DEBITDataGridViewTextBoxColumn, Me.CREDITDataGridViewTextBoxColumn, Me.SOLDEDataGridViewTextBoxColumn, Me.REFDataGridViewTextBoxColumn, Me.REGULDataGridViewTextBoxColumn, Me.NMRCARNETDataGridViewTextBoxColumn})
@@ -158,7 +159,7 @@ Partial Class Livre
         Me.BindingNavigator1.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.BindingNavigator1.BindingSource = Me.LivreBindingSource
         Me.BindingNavigator1.CountItem = Nothing
-        Me.BindingNavigator1.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.BindingNavigator1.DeleteItem = Nothing
         Me.BindingNavigator1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem})
         resources.ApplyResources(Me.BindingNavigator1, "BindingNavigator1")
         Me.BindingNavigator1.MoveFirstItem = Me.BindingNavigatorMoveFirstItem

@@ -61,6 +61,7 @@ Partial Class SaisieAirport
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CodePaysDataGridViewTextBoxColumn, Me.OACIDataGridViewTextBoxColumn, Me.LibelleDataGridViewTextBoxColumn})

@@ -1,0 +1,213 @@
+' The table forms behind cdv's toolbar, each opened as the program opens it and run through its
+' own grid, buttons and closing: aircraft, airports, flight types, ledger, pilot; and the
+' CompletionComboBox control.
+Imports System.Reflection
+Imports Carnet_Bleu
+
+Public Class TableFormsTests
+
+    ' Sends one window message to a control, as the system delivers a key to it.
+    Private Shared Sub Send(ByVal c As Control, ByVal msg As Integer, ByVal wParam As Integer)
+        Dim args() As Object = {Message.Create(c.Handle, msg, New IntPtr(wParam), IntPtr.Zero)}
+        GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, args)
+    End Sub
+
+    ' Types text into a grid cell through its editor, key by key as the user does, and leaves the cell.
+    Private Shared Sub Type(ByVal g As DataGridView, ByVal row As Integer, ByVal col As String, ByVal text As String)
+        g.CurrentCell = g.Rows(row).Cells(col)
+        g.BeginEdit(True)
+        For Each c In text
+            Send(g.EditingControl, &H102, AscW(c))
+        Next
+        g.EndEdit()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub Aircraft_list_add_edit_delete_save()
+        Dim main = App.OpenCdv()
+        Db.Exec("INSERT INTO avion (MATRICUL, T_YPE) VALUES ('F-AAAA', 'C150')")
+        Db.Exec("INSERT INTO avion (MATRICUL, T_YPE) VALUES ('F-BBBB', 'C172')")
+        main.ToolStripButton1.PerformClick()
+        Dim f = App.Forms.Saisie_avion
+        Dim g = f.DataGridView1
+        Assert.Equal(2, f.AvionBindingSource.Count)
+
+        ' A new aircraft, typed in lower case, saved by Enregistrer.
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Type(g, 2, "MATRICULDataGridViewTextBoxColumn", "f-gabc")
+        Type(g, 2, "TYPEDataGridViewTextBoxColumn", "dr400")
+        f.EnregistrerToolStripButton.PerformClick()
+        Assert.Equal("DR400", Db.Exec("SELECT T_YPE FROM avion WHERE MATRICUL = 'F-GABC'"))
+
+        ' An edit, and a delete refused then confirmed, saved on closing.
+        Type(g, 0, "CLUBDataGridViewTextBoxColumn", "aeroclub")
+        g.CurrentCell = g.Rows(1).Cells(0)
+        Using p As New Prompts(DialogResult.No, DialogResult.Yes)
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(3, f.AvionBindingSource.Count)
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(2, p.Shown.Count)
+        End Using
+        f.Close()
+        Assert.Equal("AEROCLUB", Db.Exec("SELECT CLUB FROM avion WHERE MATRICUL = 'F-AAAA'"))
+        Assert.Equal(2L, Db.Exec("SELECT COUNT(*) FROM avion"))
+        Assert.Equal(0L, Db.Exec("SELECT COUNT(*) FROM avion WHERE MATRICUL = 'F-BBBB'"))
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Airports_filter_add_edit_delete_save_on_closing()
+        Dim main = App.OpenCdv()
+        Db.Exec("INSERT INTO Pays (Code, lb_FR) VALUES ('FR', 'France')")
+        For Each a In {"LFPG", "LFPO", "EGLL"}
+            Db.Exec("INSERT INTO Airport (Code_Pays, OACI, Libelle) VALUES ('FR', ?, ?)", a, a & " ville")
+        Next
+        main.ToolStripButton6.PerformClick()
+        Dim f = App.Forms.SaisieAirport
+        Dim g = f.DataGridView1
+        Assert.Equal(1, f.PaysBindingSource.Count)
+        Assert.Equal(3, f.AirportBindingSource.Count)
+
+        ' The OACI filter, as it is typed.
+        f.ToolStripTBOACI.Text = "L"
+        f.ToolStripTBOACI.Text = "LFP"
+        Assert.Equal(2, g.Rows.Count)
+
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Type(g, 2, "CodePaysDataGridViewTextBoxColumn", "FR")
+        Type(g, 2, "OACIDataGridViewTextBoxColumn", "LFPB")
+        Type(g, 2, "LibelleDataGridViewTextBoxColumn", "Le Bourget")
+        Type(g, 0, "LibelleDataGridViewTextBoxColumn", "Roissy")
+        g.CurrentCell = g.Rows(1).Cells(0)
+        Using p As New Prompts(DialogResult.No, DialogResult.Yes)
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(3, f.AirportBindingSource.Count)
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(2, p.Shown.Count)
+        End Using
+        f.Close()
+        Assert.Equal("Le Bourget", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPB'"))
+        Assert.Equal("Roissy", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPG'"))
+        Assert.Equal("EGLL LFPB LFPG", Db.Exec("SELECT group_concat(OACI, ' ') FROM (SELECT OACI FROM Airport ORDER BY OACI)"))
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Flight_types_add_edit_delete_save_and_ask_before_leaving()
+        Db.Fresh()
+        Dim f = App.Forms.TypeVol
+        f.Show()
+        Application.DoEvents()
+        Dim g = f.DataGridView1
+        Assert.Equal(6, f.TypeVolBindingSource.Count)
+
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Type(g, 6, "Libelle", "Remorquage")
+        g.Rows(6).Cells("NbAtterroDataGridViewTextBoxColumn").Value = 1
+        Type(g, 0, "NbAtterroDataGridViewTextBoxColumn", "2")
+        ' Leaving with unsaved changes asks: Cancel stays.
+        Using p As New Prompts(DialogResult.Cancel)
+            f.Close()
+            Assert.Equal(1, p.Shown.Count)
+        End Using
+        Assert.False(f.IsDisposed)
+        f.EnregistrerToolStripButton.PerformClick()
+        Assert.Equal(7L, Db.Exec("SELECT COUNT(*) FROM TypeVol"))
+        Assert.Equal(2L, Db.Exec("SELECT Nb_Atterro FROM TypeVol WHERE Libelle = 'Vol Local'"))
+
+        ' The six built-in types cannot be deleted; the others can.
+        g.CurrentCell = g.Rows(3).Cells(0)
+        Assert.False(f.BindingNavigatorDeleteItem.Available)
+        g.CurrentCell = g.Rows(6).Cells(0)
+        Assert.True(f.BindingNavigatorDeleteItem.Available)
+        f.BindingNavigatorDeleteItem.PerformClick()
+        f.EnregistrerToolStripButton.PerformClick()
+        Assert.Equal(0L, Db.Exec("SELECT COUNT(*) FROM TypeVol WHERE Libelle = 'Remorquage'"))
+        Using p As New Prompts()
+            f.Close()
+            Assert.Empty(p.Shown)
+        End Using
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub Ledger_balance_delete_and_save_on_closing()
+        Dim main = App.OpenCdv()
+        ' A flight's line (its page and line) and an adjustment line.
+        Db.Exec("INSERT INTO Livre (P_AGE, LIGNE, NATURE, DEBIT, SOLDE) VALUES (6, 1, 'Vol Local', 100, 100)")
+        Db.Exec("INSERT INTO Livre (NATURE, CREDIT, SOLDE) VALUES ('Versement', '40', 60)")
+        main.ToolStripButton7.PerformClick()
+        Dim f = App.Forms.Livre
+        Dim g = f.DataGridView1
+        Assert.Equal(1, f.LivreBindingSource.Position)
+
+        ' A new line: its balance follows the line before.
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Type(g, 2, "DEBITDataGridViewTextBoxColumn", "30")
+        Assert.Equal(90.0, g.Rows(2).Cells("SOLDEDataGridViewTextBoxColumn").Value)
+        Type(g, 1, "CREDITDataGridViewTextBoxColumn", "50")
+        Assert.Equal(50.0, g.Rows(1).Cells("SOLDEDataGridViewTextBoxColumn").Value)
+
+        ' A flight's line is refused; the adjustment line goes after its confirmation only.
+        Using p As New Prompts(DialogResult.OK, DialogResult.No, DialogResult.Yes)
+            g.CurrentCell = g.Rows(0).Cells(3)
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(3, f.LivreBindingSource.Count)
+            g.CurrentCell = g.Rows(1).Cells(3)
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(3, f.LivreBindingSource.Count)
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(2, f.LivreBindingSource.Count)
+            Assert.Equal(3, p.Shown.Count)
+            Assert.StartsWith("Ce n'est pas un mouvement", p.Shown(0))
+        End Using
+        f.Close()
+        Assert.Equal("100.0 90.0", Db.Exec("SELECT group_concat(SOLDE, ' ') FROM (SELECT SOLDE FROM Livre ORDER BY ID)"))
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Pilot_first_use_edit_save_and_ask_on_closing()
+        Dim main = App.OpenCdv()
+        main.ToolStripButton10.PerformClick()
+        Dim f = App.Forms.InfoPilote
+        Assert.Equal(1L, Db.Exec("SELECT COUNT(*) FROM Pilote"))
+
+        ' Typed into the boxes, leaving each as the user does (the binding takes the text on leaving).
+        f.Nompilote.Focus()
+        f.Nompilote.Text = "DUPONT"
+        f.LBPrenom.Focus()
+        f.LBPrenom.Text = "Jean"
+        f.TextBox1.Focus()
+        f.EnregistrerToolStripButton.PerformClick()
+        Assert.Equal("DUPONT Jean", Db.Exec("SELECT Nom || ' ' || Prenom FROM Pilote"))
+
+        ' Closing asks first: No stays, Yes closes.
+        Using p As New Prompts(DialogResult.No, DialogResult.Yes)
+            f.ToolStripButton1.PerformClick()
+            Assert.False(f.IsDisposed)
+            f.ToolStripButton1.PerformClick()
+            Assert.True(f.IsDisposed)
+        End Using
+        Assert.Equal(1L, Db.Exec("SELECT COUNT(*) FROM Pilote"))
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CompletionComboBox_completes_typed_text()
+        Using form As New Form(), c As New CompletionComboBox()
+            c.Items.AddRange({"LFPG Roissy", "LFPO Orly"})
+            form.Controls.Add(c)
+            form.Show()
+            c.Text = "lfpo"
+            Assert.Equal("LFPO Orly", c.Text)
+            Assert.Equal(" Orly", c.SelectedText)
+            ' After Back, the text stays as typed.
+            Send(c, &H100, Keys.Back)
+            c.Text = "LFP"
+            Assert.Equal("LFP", c.Text)
+        End Using
+    End Sub
+
+End Class
