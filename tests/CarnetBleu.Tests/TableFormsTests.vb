@@ -104,7 +104,7 @@ Public Class TableFormsTests
 
         f.BindingNavigatorAddNewItem.PerformClick()
         Type(g, 6, "Libelle", "Remorquage")
-        g.Rows(6).Cells("NbAtterroDataGridViewTextBoxColumn").Value = 1
+        Type(g, 6, "NbAtterroDataGridViewTextBoxColumn", "1")
         Type(g, 0, "NbAtterroDataGridViewTextBoxColumn", "2")
         ' Leaving with unsaved changes asks: Cancel stays.
         Using p As New Prompts(DialogResult.Cancel)
