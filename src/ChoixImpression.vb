@@ -77,10 +77,12 @@ Partial Public Class ChoixImpression
             PageListeTableAdapter.Fill(Me.Carnet_de_volDataSet.PageListe, cdv.nocarnet)
             ' The end of the range is set before the start so that the order checks see both ends
             ' filled in.
-            Cb_C_a.SelectedValue = cdv.nocarnet.ToString
-            Cb_P_a.SelectedValue = cdv.pagemax.ToString
-            Cb_C_de.SelectedValue = cdv.nocarnet.ToString
-            Cb_P_de.SelectedValue = 6
+            ' Each value has its column's type (Integer logbook, Double page): Mono selects only
+            ' an equal value of that type.
+            Cb_C_a.SelectedValue = CInt(cdv.nocarnet)
+            Cb_P_a.SelectedValue = CDbl(cdv.pagemax)
+            Cb_C_de.SelectedValue = CInt(cdv.nocarnet)
+            Cb_P_de.SelectedValue = 6.0
         Else
             Cb_C_de.Visible = False
             Cb_P_de.Visible = False

@@ -196,9 +196,10 @@ Partial Public Class cdv
             Next
         Else
             If Not (DataGridView15.Rows(0).Cells("D_ATE").Value.Equals(DBNull.Value)) Then
-                ' On the first spread of logbook 1 there is nothing to carry forward.
+                ' On the first spread of logbook 1 there is nothing to carry forward: blank totals,
+                ' taken from the lines before page 8 as ExporterCarnet does (none lie before page 6).
                 If nocarnet = 1 Then
-                    TotalreportTableAdapter.FillByRien(Me.Carnet_de_volDataSet.Totalreport, pagenum, nocarnet, nocarnet)
+                    TotalreportTableAdapter.FillByRien(Me.Carnet_de_volDataSet.Totalreport, pagenum + 2, nocarnet, nocarnet)
                 Else
                     ' On the first spread of a later logbook, the carried-forward totals are those
                     ' of the previous logbook up to page 156.

@@ -1,0 +1,117 @@
+' cdv's toolbar jobs on the whole logbook: export (ToolStripButton8 and ChoixImpression), backup
+' and restore (ToolStripButton3/4), reset (ToolStripButton9) and help.
+Imports System.IO
+Imports Carnet_Bleu
+
+Public Class ExportTests
+
+    ' The program's folder (the tests' output folder) and its export file.
+    Private Shared ReadOnly Dossier As String = Global.Carnet_Bleu.My.MyProject.Application.Info.DirectoryPath
+    Private Shared ReadOnly Fichier As String = Path.Combine(Dossier, "Edition", "MaPage.txt")
+
+    ' A flight of logbook 1 as the flight entry leaves it: dual day time jdc (h.mm) and 1 landing,
+    ' every other time 0, the running totals T* up to this line.
+    Private Shared Sub Vol(ByVal page As Integer, ByVal ligne As Integer, ByVal jour As Date, ByVal jdc As Double, ByVal tjdc As Double, ByVal n As Integer)
+        Db.Exec("UPDATE Pagecdv SET D_ATE=?, T_YPE='DR400', MATRICULE='FGXYZ', JDC=?, ATTERRO=1, TJ_DC=?, T_ATT=?, T_VOL=?, " &
+                "EQJ=0, EQN=0, JSOLO=0, NDC=0, NSOLO=0, MJDC=0, MJCB=0, MJCP=0, MNDC=0, MNCB=0, MNCP=0, INSDC=0, INSSOLO=0, SIMU=0, ITT=0, IFR=0, COUT=0, " &
+                "TEQJ=0, TEQN=0, TJ_SOLO=0, TN_DC=0, TN_SOLO=0, TMJ_DC=0, TMJ_CB=0, TMJ_CP=0, TMN_DC=0, TMN_CB=0, TMN_CP=0, TINSDC=0, TINSSOLO=0, TSIMU=0, TITT=0, TIFR=0, T_COUT=0 " &
+                "WHERE NMRCARNET=1 AND P_AGE=? AND LIGNE=?", jour, jdc, tjdc, n, n, page, ligne)
+    End Sub
+
+    ' Shows cdv (its default instance) on the database as it stands.
+    Private Shared Function Ouvrir() As cdv
+        Dim f = Forms.cdv
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' Exports through the dialog: choisir sets it up and presses its button. Returns the file
+    ' written and what the Excel stand-in wrote to the standard output.
+    Private Shared Function Exporter(ByVal f As cdv, ByVal choisir As Action(Of ChoixImpression), ByRef sortie As String, ByRef p As Prompts) As String
+        Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("Excel.Application")
+        File.Delete(Fichier)
+        Dim out As New StringWriter, stdout = Console.Out
+        Console.SetOut(out)
+        Try
+            p = New Prompts(New Action(Of Form)(Sub(d) choisir(CType(d, ChoixImpression))))
+            f.ToolStripButton8.PerformClick()
+            p.Dispose()
+        Finally
+            Console.SetOut(stdout)
+        End Try
+        sortie = out.ToString()
+        Return If(File.Exists(Fichier), File.ReadAllText(Fichier), Nothing)
+    End Function
+
+    ' The spread on show (page 6 and its facing page), opened in Excel; OpenOffice, not
+    ' registered here, is not offered.
+    <Fact>
+    Public Sub Export_de_la_page()
+        Db.Fresh()
+        Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
+        Dim f = Ouvrir()
+        Dim sortie As String = Nothing, p As Prompts = Nothing, openoffice As Boolean = True
+        Dim texte = Exporter(f, Sub(d)
+                                    openoffice = d.B_OpenOffice.Enabled
+                                    d.B_Excel.PerformClick()
+                                End Sub, sortie, p)
+        f.Dispose()
+        Assert.Empty(p.Shown)
+        Assert.False(openoffice)
+        Assert.Contains("LIGNE;05/01/2024;6;1;05/01/2024;DR400;FGXYZ;", texte)
+        Assert.Contains(vbLf & "TOTAL;;;;;;;;;0h 00;0h 00;1h 30;", texte)
+        Assert.Equal(Path.Combine(Dossier, "Edition", "CarnetBleu.xls"), sortie.Trim().Replace("\", "/"))
+    End Sub
+
+    ' Logbook 1 from page 6 to page 6 while it goes on to page 8: page 8 stays out.
+    <Fact>
+    Public Sub Export_d_une_plage()
+        Db.Fresh()
+        Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
+        Vol(8, 1, #1/6/2024#, 0.45, 2.15, 2)
+        Dim f = Ouvrir()
+        Dim sortie As String = Nothing, p As Prompts = Nothing
+        Dim texte = Exporter(f, Sub(d)
+                                    d.RadioButton2.Checked = True
+                                    d.Cb_P_a.SelectedValue = 6.0
+                                    d.B_Excel.PerformClick()
+                                End Sub, sortie, p)
+        f.Dispose()
+        Assert.Empty(p.Shown)
+        Assert.Contains("LIGNE;05/01/2024;6;1;05/01/2024;DR400;FGXYZ;", texte)
+        Assert.DoesNotContain("06/01/2024", texte)
+        Assert.Contains(vbLf & "TOTAL;;;;;;;;;0h 00;0h 00;1h 30;", texte)
+        Assert.Contains("CarnetBleu.xls", sortie)
+    End Sub
+
+    ' No flight on the page: refused with its message. A reversed range: its message, and Excel
+    ' can no longer be chosen.
+    <Fact>
+    Public Sub Export_refuse()
+        Db.Fresh()
+        Dim f = Ouvrir()
+        Dim sortie As String = Nothing, p As Prompts = Nothing
+        Assert.Null(Exporter(f, Sub(d) d.B_Excel.PerformClick(), sortie, p))
+        Assert.Equal({"Fonctionnalité indisponible, aucun vol saisi sur la page"}, p.Shown)
+        f.Dispose()
+
+        Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
+        Vol(8, 1, #1/6/2024#, 0.45, 2.15, 2)
+        f = Ouvrir()
+        Dim excel As Boolean = True
+        ' The range is set from the dialog's own loop, where its message can be answered.
+        Exporter(f, Sub(d) d.BeginInvoke(Sub()
+                                             d.RadioButton2.Checked = True
+                                             d.Cb_P_a.SelectedValue = 6.0
+                                             d.Cb_P_de.SelectedValue = 8.0
+                                             excel = d.B_Excel.Enabled
+                                             d.Cancel_Button.PerformClick()
+                                         End Sub), sortie, p)
+        f.Dispose()
+        Assert.Equal({"Le 'champ Page De' ne peut pas être supérieur au champ 'Page à'"}, p.Shown)
+        Assert.False(excel)
+        Assert.Equal("", sortie)
+    End Sub
+
+End Class
