@@ -114,7 +114,7 @@ Partial Public Class cdv
         End If
 
         ' The database is taken from the current directory, not from the application folder.
-        source = System.IO.Directory.GetCurrentDirectory & "\Carnet_de_Vol.mdb"
+        source = System.IO.Directory.GetCurrentDirectory & "\Carnet_de_vol.mdb"
         SaveFileDialog1.FileName = nomfichier
         SaveFileDialog1.InitialDirectory = System.IO.Directory.GetCurrentDirectory & "\Backup"
         ' The copy runs only when the user confirms the dialog with a file name.
@@ -140,7 +140,7 @@ Partial Public Class cdv
             System.IO.Directory.CreateDirectory("Backup")
         End If
 
-        cible = System.IO.Directory.GetCurrentDirectory & "\Carnet_de_Vol.mdb"
+        cible = System.IO.Directory.GetCurrentDirectory & "\Carnet_de_vol.mdb"
 
         If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK And OpenFileDialog1.FileName.Length > 0 Then
 

@@ -114,4 +114,43 @@ Public Class ExportTests
         Assert.Equal("", sortie)
     End Sub
 
+    ' Accepts a file dialog (Mono shows it as a form), with its preset file name or with nom
+    ' typed in its name box.
+    Private Shared Function Accepter(ByVal dialogue As FileDialog, Optional ByVal nom As String = Nothing) As Action(Of Form)
+        Return Sub(d)
+                   If nom IsNot Nothing Then CType(GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialogue), ComboBox).Text = nom
+                   d.AcceptButton.PerformClick()
+               End Sub
+    End Function
+
+    ' A backup of the data file, then a restore of that backup after the flight was deleted.
+    <Fact>
+    Public Sub Sauvegarde_et_restauration()
+        Dim dossierDonnees = Db.Fresh(), courant = Environment.CurrentDirectory
+        Environment.CurrentDirectory = dossierDonnees
+        Try
+            Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
+            Dim f = Ouvrir()
+            Using p As New Prompts(Accepter(f.SaveFileDialog1))
+                f.ToolStripButton3.PerformClick()
+                Assert.Equal({"Sauvegarde Réussie !"}, p.Shown)
+            End Using
+            Dim copie = f.SaveFileDialog1.FileName
+            Assert.Equal(Path.Combine(dossierDonnees, "Backup"), Path.GetDirectoryName(copie))
+            Assert.True(File.Exists(copie))
+
+            Db.Exec("UPDATE Pagecdv SET D_ATE = NULL WHERE NMRCARNET = 1 AND P_AGE = 6 AND LIGNE = 1")
+            Using p As New Prompts(Accepter(f.OpenFileDialog1, copie), DialogResult.Yes)
+                f.ToolStripButton4.PerformClick()
+                Assert.Equal(2, p.Shown.Count)
+                Assert.Equal("Restauration Réussie !", p.Shown(1))
+            End Using
+            Assert.Equal(CObj(#1/5/2024#), Db.Exec("SELECT D_ATE FROM Pagecdv WHERE NMRCARNET = 1 AND P_AGE = 6 AND LIGNE = 1"))
+            Assert.Equal(CObj(#1/5/2024#), f.DataGridView15.Rows(0).Cells("D_ATE").Value)
+            f.Dispose()
+        Finally
+            Environment.CurrentDirectory = courant
+        End Try
+    End Sub
+
 End Class
