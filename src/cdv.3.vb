@@ -282,7 +282,9 @@ Partial Public Class cdv
                 For k = 0 To recordctr - 1
 
                     s = ""
-                    For iciterationRows = 0 To DataGridView15.GetCellCount(DataGridViewElementStates.Selected) - 1
+                    ' Every cell of the row: on Windows, the cells of the one selected row (full-row
+                    ' selection); Mono counts none of them as selected.
+                    For iciterationRows = 0 To DataGridView15.ColumnCount - 1
                         ' si colonne p_age null mettre "" avant de setter ...a null 
                         If DataGridView15.Rows(k).Cells(iciterationRows).OwningColumn.DataPropertyName <> "P_AGE" And _
                          DataGridView15.Rows(k).Cells(iciterationRows).OwningColumn.DataPropertyName <> "LIGNE" And _

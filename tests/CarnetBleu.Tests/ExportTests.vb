@@ -153,4 +153,46 @@ Public Class ExportTests
         End Try
     End Sub
 
+    ' After its two confirmations, the reset empties every line and the ledger, and shows page 6.
+    <Fact>
+    Public Sub Reinitialisation()
+        Db.Fresh()
+        Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
+        Vol(8, 1, #1/6/2024#, 0.45, 2.15, 2)
+        Db.Exec("INSERT INTO Livre (P_AGE, LIGNE, D_ATE, NATURE, DEBIT, SOLDE, NMRCARNET) VALUES (6, 1, '05/01/2024', 'Vol Local', 150, -150, '1')")
+        Dim f = Ouvrir()
+        f.CBPage.SelectedIndex = 1
+        Assert.Equal(8, f.pagenum)
+        ' The wait dialog runs on the worker; the worker ends when it closes.
+        Dim fin As System.ComponentModel.RunWorkerCompletedEventArgs = Nothing
+        AddHandler f.BackgroundWorker1.RunWorkerCompleted, Sub(o, e) fin = e
+        Using p As New Prompts(DialogResult.Yes, DialogResult.Yes)
+            f.ToolStripButton9.PerformClick()
+            Assert.Equal(2, p.Shown.Count)
+        End Using
+        Dim t0 = Now
+        While fin Is Nothing AndAlso (Now - t0).TotalSeconds < 20
+            Application.DoEvents()
+        End While
+        Assert.Null(fin.Error)
+        Assert.Equal(0, CInt(Db.Exec("SELECT COUNT(*) FROM Pagecdv WHERE D_ATE IS NOT NULL OR JDC IS NOT NULL OR T_ATT IS NOT NULL")))
+        Assert.Equal(1064, CInt(Db.Exec("SELECT COUNT(*) FROM Pagecdv")))
+        Assert.Equal(0, CInt(Db.Exec("SELECT COUNT(*) FROM Livre")))
+        Assert.Equal(6, f.pagenum)
+        Assert.Equal(CObj(6.0), f.DataGridView15.Rows(0).Cells("P_AGE").Value)
+        f.Dispose()
+    End Sub
+
+    ' With no Help folder beside the program, the help button says so.
+    <Fact>
+    Public Sub Aide_introuvable()
+        Db.Fresh()
+        Dim f = Ouvrir()
+        Using p As New Prompts()
+            f.ToolStripButtonHelp.PerformClick()
+            Assert.Equal({"Répertoire Help Introuvable", "Répertoire Help Introuvable"}, p.Shown.Take(2))
+        End Using
+        f.Dispose()
+    End Sub
+
 End Class
