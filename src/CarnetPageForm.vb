@@ -149,11 +149,16 @@ Partial Public Class cdv
                 ' Shows the landing count followed by the last two characters of TYPEATT. For
                 ' example, 3 and "ABCD" give "3 CD". A type of two characters or fewer shows the
                 ' count alone.
-                DataGridView15.Rows(e.RowIndex).Cells("ATTERROAFF").Value = DataGridView15.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn6").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1)
+                SetCellText(DataGridView15.Rows(e.RowIndex).Cells("ATTERROAFF"), DataGridView15.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn6").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1))
             Else
-                DataGridView15.Rows(e.RowIndex).Cells("ATTERROAFF").Value = DataGridView15.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn6").Value.ToString
+                SetCellText(DataGridView15.Rows(e.RowIndex).Cells("ATTERROAFF"), DataGridView15.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn6").Value.ToString)
             End If
         End If
+    End Sub
+    ' The painting handlers write cells of the grid they paint. Mono repaints a cell on every
+    ' write of a new string, even an equal one, so the text is written only when it changes.
+    Private Sub SetCellText(ByVal cell As DataGridViewCell, ByVal text As String)
+        If Not text.Equals(cell.Value) Then cell.Value = text
     End Sub
     Private Sub maj_repatt()
         Dim i, total, nuit As Integer
@@ -241,23 +246,23 @@ Partial Public Class cdv
                         ' The landing type is read from DataGridView15 at the same row index, so
                         ' both grids are expected to list the same page lines in the same order.
                         If Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString) > 2 Then
-                            DataGridView2.Rows(e.RowIndex).Cells("ATT_NUIT").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1)
+                            SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_NUIT"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1))
                         Else
-                            DataGridView2.Rows(e.RowIndex).Cells("ATT_NUIT").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString
+                            SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_NUIT"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString)
                         End If
                     Else
                         If Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString) > 2 Then
-                            DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1)
+                            SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1))
                         Else
-                            DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString
+                            SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString)
                         End If
                     End If
                 Else
                     If Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString) > 2 Then
-                        DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1)
+                        SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1))
                     Else
 
-                        DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString
+                        SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString)
                     End If
                 End If
             End If
