@@ -125,7 +125,7 @@ Partial Public Class cdv
     End Sub
     Private Sub CBCarnet_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBCarnet.SelectedIndexChanged
         Dim lapage As Short
-        If Len(CBCarnet.Text) = 0 Then
+        If Len(CBCarnet.Text) = 0 Or vpremierefois Then
         Else
             nocarnet = CInt(CBCarnet.Text)
             lapage = PagecdvTableAdapter.getmaxpage(nocarnet)
@@ -137,7 +137,9 @@ Partial Public Class cdv
                 pagenum = 6
             End If
             If vpremierefois = False Then Call Maj_Page()
+            vpremierefois = True
             Me.PageListeTableAdapter.Fill(Me.Carnet_de_volDataSet.PageListe, nocarnet)
+            vpremierefois = False
             ' The page list is refilled for the chosen logbook before CBPage shows the page
             ' number.
             CBPage.Text = pagenum

@@ -307,7 +307,9 @@ Partial Public Class cdv
                     nocarnet = vcarnet
                     pagenum = 6
                     Maj_Page()
+                    vpremierefois = True
                     Me.CarnetListeTableAdapter.Fill(Me.Carnet_de_volDataSet.CarnetListe)
+                    vpremierefois = False
                     CBCarnet.Text = nocarnet
                 End If
             Else
@@ -332,7 +334,9 @@ Partial Public Class cdv
             Maj_Page()
         End If
         ' The page list is refilled because nocarnet may have changed above.
+        vpremierefois = True
         Me.PageListeTableAdapter.Fill(Me.Carnet_de_volDataSet.PageListe, nocarnet)
+        vpremierefois = False
         CBCarnet.Text = nocarnet
         CBPage.Text = pagenum
     End Sub
@@ -346,7 +350,9 @@ Partial Public Class cdv
     End Sub
 
     Private Sub CBPage_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBPage.SelectedIndexChanged
-        If Len(CBPage.Text) <> 0 Then
+        ' Refilling the page list reselects its first page: while vpremierefois is True the
+        ' selection is not taken as the page to show.
+        If Len(CBPage.Text) <> 0 And vpremierefois = False Then
             pagenum = CBPage.Text
             ' Refresh is skipped while vpremierefois is True; cdv_Load clears it after its own
             ' Maj_Page.
