@@ -13,11 +13,10 @@ Partial Public Class cdv
                 'Verif Pas de ligne avant lapage vide au dessus
                 If DataGridView15.Rows(lapage).Cells("CLOTUREDataGridViewCheckBoxColumn").Value <> True Then
                     Dim i As Short
-                    ' Ascending order matters. Each row copies the running totals from the row
-                    ' above, which the previous pass has just filled, so the last used line's
-                    ' totals carry down to row 13. Row i - 1 must exist, so lapage has to be at
-                    ' least 1.
-                    For i = lapage To 13
+                    ' Ascending order matters. Each row after the last used line (row lapage)
+                    ' copies the running totals from the row above, which the previous pass has
+                    ' just filled, so the last used line's totals carry down to row 13.
+                    For i = lapage + 1 To 13
                         DataGridView15.Rows(i).Cells("CLOTUREDataGridViewCheckBoxColumn").Value = True
                         DataGridView15.Rows(i).Cells("EQJDataGridViewTextBoxColumn6").Value = 0
                         DataGridView15.Rows(i).Cells("EQNDataGridViewTextBoxColumn6").Value = 0
