@@ -13,11 +13,10 @@ Partial Public Class cdv
                 'Verif Pas de ligne avant lapage vide au dessus
                 If DataGridView15.Rows(lapage).Cells("CLOTUREDataGridViewCheckBoxColumn").Value <> True Then
                     Dim i As Short
-                    ' Ascending order matters. Each row copies the running totals from the row
-                    ' above, which the previous pass has just filled, so the last used line's
-                    ' totals carry down to row 13. Row i - 1 must exist, so lapage has to be at
-                    ' least 1.
-                    For i = lapage To 13
+                    ' Ascending order matters. Each row after the last used line (row lapage)
+                    ' copies the running totals from the row above, which the previous pass has
+                    ' just filled, so the last used line's totals carry down to row 13.
+                    For i = lapage + 1 To 13
                         DataGridView15.Rows(i).Cells("CLOTUREDataGridViewCheckBoxColumn").Value = True
                         DataGridView15.Rows(i).Cells("EQJDataGridViewTextBoxColumn6").Value = 0
                         DataGridView15.Rows(i).Cells("EQNDataGridViewTextBoxColumn6").Value = 0
@@ -125,7 +124,7 @@ Partial Public Class cdv
     End Sub
     Private Sub CBCarnet_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBCarnet.SelectedIndexChanged
         Dim lapage As Short
-        If Len(CBCarnet.Text) = 0 Then
+        If Len(CBCarnet.Text) = 0 Or vpremierefois Then
         Else
             nocarnet = CInt(CBCarnet.Text)
             lapage = PagecdvTableAdapter.getmaxpage(nocarnet)
@@ -137,7 +136,9 @@ Partial Public Class cdv
                 pagenum = 6
             End If
             If vpremierefois = False Then Call Maj_Page()
+            vpremierefois = True
             Me.PageListeTableAdapter.Fill(Me.Carnet_de_volDataSet.PageListe, nocarnet)
+            vpremierefois = False
             ' The page list is refilled for the chosen logbook before CBPage shows the page
             ' number.
             CBPage.Text = pagenum
@@ -149,11 +150,16 @@ Partial Public Class cdv
                 ' Shows the landing count followed by the last two characters of TYPEATT. For
                 ' example, 3 and "ABCD" give "3 CD". A type of two characters or fewer shows the
                 ' count alone.
-                DataGridView15.Rows(e.RowIndex).Cells("ATTERROAFF").Value = DataGridView15.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn6").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1)
+                SetCellText(DataGridView15.Rows(e.RowIndex).Cells("ATTERROAFF"), DataGridView15.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn6").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1))
             Else
-                DataGridView15.Rows(e.RowIndex).Cells("ATTERROAFF").Value = DataGridView15.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn6").Value.ToString
+                SetCellText(DataGridView15.Rows(e.RowIndex).Cells("ATTERROAFF"), DataGridView15.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn6").Value.ToString)
             End If
         End If
+    End Sub
+    ' The painting handlers write cells of the grid they paint. Mono repaints a cell on every
+    ' write of a new string, even an equal one, so the text is written only when it changes.
+    Private Sub SetCellText(ByVal cell As DataGridViewCell, ByVal text As String)
+        If Not text.Equals(cell.Value) Then cell.Value = text
     End Sub
     Private Sub maj_repatt()
         Dim i, total, nuit As Integer
@@ -241,23 +247,23 @@ Partial Public Class cdv
                         ' The landing type is read from DataGridView15 at the same row index, so
                         ' both grids are expected to list the same page lines in the same order.
                         If Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString) > 2 Then
-                            DataGridView2.Rows(e.RowIndex).Cells("ATT_NUIT").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1)
+                            SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_NUIT"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1))
                         Else
-                            DataGridView2.Rows(e.RowIndex).Cells("ATT_NUIT").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString
+                            SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_NUIT"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString)
                         End If
                     Else
                         If Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString) > 2 Then
-                            DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1)
+                            SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1))
                         Else
-                            DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString
+                            SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString)
                         End If
                     End If
                 Else
                     If Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString) > 2 Then
-                        DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1)
+                        SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString & " " & Mid(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString, CInt(Len(DataGridView15.Rows(e.RowIndex).Cells("TYPEATTDataGridViewTextBoxColumn6").Value.ToString)) - 1))
                     Else
 
-                        DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR").Value = DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString
+                        SetCellText(DataGridView2.Rows(e.RowIndex).Cells("ATT_JOUR"), DataGridView2.Rows(e.RowIndex).Cells("ATTERRODataGridViewTextBoxColumn").Value.ToString)
                     End If
                 End If
             End If
