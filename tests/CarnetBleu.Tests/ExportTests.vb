@@ -161,7 +161,6 @@ Public Class ExportTests
         Vol(8, 1, #1/6/2024#, 0.45, 2.15, 2)
         Db.Exec("INSERT INTO Livre (P_AGE, LIGNE, D_ATE, NATURE, DEBIT, SOLDE, NMRCARNET) VALUES (6, 1, '05/01/2024', 'Vol Local', 150, -150, '1')")
         Dim f = Ouvrir()
-        f.CBPage.SelectedIndex = 1
         Assert.Equal(8, f.pagenum)
         ' The wait dialog runs on the worker; the worker ends when it closes.
         Dim fin As System.ComponentModel.RunWorkerCompletedEventArgs = Nothing
