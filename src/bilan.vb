@@ -229,7 +229,7 @@ Public Class bilan
         Lance_query()
     End Sub
 
-    Private Sub DateTimePicker1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.TextChanged
+    Private Sub DateTimePicker1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.TextChanged, DateTimePicker1.ValueChanged
         ' The picker text uses the dd/MM/yyyy custom format, so CDate must read it day-first:
         ' 05/03/2024 is 5 March.
         Global_date_deb = Me.DateTimePicker1.Text
@@ -237,7 +237,7 @@ Public Class bilan
         Lance_query()
     End Sub
 
-    Private Sub DateTimePicker2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker2.TextChanged
+    Private Sub DateTimePicker2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker2.TextChanged, DateTimePicker2.ValueChanged
         Global_date_deb = Me.DateTimePicker1.Text
         Global_date_fin = Me.DateTimePicker2.Text
         Lance_query()
@@ -356,7 +356,7 @@ Public Class bilan
                     ' Hourly cost is total cost divided by total minutes, times 60. Example: cout
                     ' 450, TH 2, TM 90 gives 210 minutes and "128.57 €", with the decimal
                     ' separator taken from the culture.
-                    Me.TBcout.Text = ((.Rows(0).Item("cout") / (TH * 60 + TM) * 60).ToString("0.00")) & " €"
+                    Me.TBcout.Text = (CDbl(.Rows(0).Item("cout") / (TH * 60 + TM) * 60).ToString("0.00")) & " €"
                 End With
 
             End If
@@ -467,7 +467,7 @@ Public Class bilan
 
                     Me.TBHTOT.Text = Calc_temps(TH.ToString, TM.ToString)
                     Me.TBIFR.Text = IIf(IsDBNull(.Rows(0).Item("ifr")), 0, .Rows(0).Item("ifr").ToString)
-                    Me.TBcout.Text = ((.Rows(0).Item("cout") / (TH * 60 + TM) * 60).ToString("0.00")) & " €"
+                    Me.TBcout.Text = (CDbl(.Rows(0).Item("cout") / (TH * 60 + TM) * 60).ToString("0.00")) & " €"
 
                 End With
             End If
@@ -577,7 +577,7 @@ Public Class bilan
 
                     Me.TBHTOT.Text = Calc_temps(TH.ToString, TM.ToString)
                     Me.TBIFR.Text = IIf(IsDBNull(.Rows(0).Item("ifr")), 0, .Rows(0).Item("ifr").ToString)
-                    Me.TBcout.Text = ((.Rows(0).Item("cout") / (TH * 60 + TM) * 60).ToString("0.00")) & " €"
+                    Me.TBcout.Text = (CDbl(.Rows(0).Item("cout") / (TH * 60 + TM) * 60).ToString("0.00")) & " €"
                 End With
             End If
 
@@ -692,7 +692,7 @@ Public Class bilan
 
                     Me.TBHTOT.Text = Calc_temps(TH.ToString, TM.ToString)
                     Me.TBIFR.Text = IIf(IsDBNull(.Rows(0).Item("ifr")), 0, .Rows(0).Item("ifr").ToString)
-                    Me.TBcout.Text = ((.Rows(0).Item("cout") / (TH * 60 + TM) * 60).ToString("0.00")) & " €"
+                    Me.TBcout.Text = (CDbl(.Rows(0).Item("cout") / (TH * 60 + TM) * 60).ToString("0.00")) & " €"
                 End With
             End If
 
