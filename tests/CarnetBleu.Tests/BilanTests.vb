@@ -55,10 +55,10 @@ Public Class BilanTests
         ' Opens on the current year, over all aircraft; the years run from the first flight's.
         Assert.Equal(Enumerable.Range(old.Year, Today.Year - old.Year + 1).Select(Function(y) CStr(y)), b.ComboBox1.Items.Cast(Of String)())
         Assert.Equal("2h 55m 7", Shown(b))
-        For Each m In {1, 3, 6, 12, 24}
-            CType(If(m = 1, b.RadioButton2, If(m = 3, b.RadioButton6, If(m = 6, b.RadioButton3, If(m = 12, b.RadioButton4, b.RadioButton5)))), RadioButton).Checked = True
-            Assert.Equal({Today.AddMonths(-m).ToString("dd/MM/yyyy"), Today.ToString("dd/MM/yyyy")}, {b.DateTimePicker1.Text, b.DateTimePicker2.Text})
-            Assert.Equal(If(m = 24, "7h 10m 10", "2h 55m 7"), Shown(b))
+        For Each preset In {(b.RadioButton2, 1), (b.RadioButton6, 3), (b.RadioButton3, 6), (b.RadioButton4, 12), (b.RadioButton5, 24)}
+            preset.Item1.Checked = True
+            Assert.Equal({Today.AddMonths(-preset.Item2).ToString("dd/MM/yyyy"), Today.ToString("dd/MM/yyyy")}, {b.DateTimePicker1.Text, b.DateTimePicker2.Text})
+            Assert.Equal(If(preset.Item2 = 24, "7h 10m 10", "2h 55m 7"), Shown(b))
         Next
         ' Manual: the year of the old flights, then dates around them.
         b.RadioButton1.Checked = True
