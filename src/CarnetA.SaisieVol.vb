@@ -118,7 +118,7 @@ Partial Public Class SaisieVol
             Dim maxYear2 As Date
             ' Passing through a day-only string drops the time of day. A flight on the same day as
             ' the last entry is therefore not flagged, and only earlier days are.
-            maxYear2 = CDate(Format(Me.PagecdvTableAdapter.GetMaxDate, "dd/MM/yyyy"))
+            If Me.PagecdvTableAdapter.GetMaxDate IsNot Nothing Then maxYear2 = CDate(Format(Me.PagecdvTableAdapter.GetMaxDate, "dd/MM/yyyy"))
             If sender.value < maxYear2 Then
                 Dim ANSMsg As MsgBoxResult
                 ANSMsg = MsgBox("Date Inférieure à la Dernière Saisie du Carnet, Continuez ?", MsgBoxStyle.OkCancel)
