@@ -196,9 +196,10 @@ Partial Public Class cdv
             Next
         Else
             If Not (DataGridView15.Rows(0).Cells("D_ATE").Value.Equals(DBNull.Value)) Then
-                ' On the first spread of logbook 1 there is nothing to carry forward.
+                ' On the first spread of logbook 1 there is nothing to carry forward: blank totals,
+                ' taken from the lines before page 8 as ExporterCarnet does (none lie before page 6).
                 If nocarnet = 1 Then
-                    TotalreportTableAdapter.FillByRien(Me.Carnet_de_volDataSet.Totalreport, pagenum, nocarnet, nocarnet)
+                    TotalreportTableAdapter.FillByRien(Me.Carnet_de_volDataSet.Totalreport, pagenum + 2, nocarnet, nocarnet)
                 Else
                     ' On the first spread of a later logbook, the carried-forward totals are those
                     ' of the previous logbook up to page 156.
@@ -307,7 +308,9 @@ Partial Public Class cdv
                     nocarnet = vcarnet
                     pagenum = 6
                     Maj_Page()
+                    vpremierefois = True
                     Me.CarnetListeTableAdapter.Fill(Me.Carnet_de_volDataSet.CarnetListe)
+                    vpremierefois = False
                     CBCarnet.Text = nocarnet
                 End If
             Else
@@ -332,7 +335,9 @@ Partial Public Class cdv
             Maj_Page()
         End If
         ' The page list is refilled because nocarnet may have changed above.
+        vpremierefois = True
         Me.PageListeTableAdapter.Fill(Me.Carnet_de_volDataSet.PageListe, nocarnet)
+        vpremierefois = False
         CBCarnet.Text = nocarnet
         CBPage.Text = pagenum
     End Sub
@@ -346,7 +351,9 @@ Partial Public Class cdv
     End Sub
 
     Private Sub CBPage_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBPage.SelectedIndexChanged
-        If Len(CBPage.Text) <> 0 Then
+        ' Refilling the page list reselects its first page: while vpremierefois is True the
+        ' selection is not taken as the page to show.
+        If Len(CBPage.Text) <> 0 And vpremierefois = False Then
             pagenum = CBPage.Text
             ' Refresh is skipped while vpremierefois is True; cdv_Load clears it after its own
             ' Maj_Page.

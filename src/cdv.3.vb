@@ -114,7 +114,7 @@ Partial Public Class cdv
         End If
 
         ' The database is taken from the current directory, not from the application folder.
-        source = System.IO.Directory.GetCurrentDirectory & "\Carnet_de_Vol.mdb"
+        source = System.IO.Directory.GetCurrentDirectory & "\Carnet_de_vol.mdb"
         SaveFileDialog1.FileName = nomfichier
         SaveFileDialog1.InitialDirectory = System.IO.Directory.GetCurrentDirectory & "\Backup"
         ' The copy runs only when the user confirms the dialog with a file name.
@@ -140,7 +140,7 @@ Partial Public Class cdv
             System.IO.Directory.CreateDirectory("Backup")
         End If
 
-        cible = System.IO.Directory.GetCurrentDirectory & "\Carnet_de_Vol.mdb"
+        cible = System.IO.Directory.GetCurrentDirectory & "\Carnet_de_vol.mdb"
 
         If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK And OpenFileDialog1.FileName.Length > 0 Then
 
@@ -282,7 +282,9 @@ Partial Public Class cdv
                 For k = 0 To recordctr - 1
 
                     s = ""
-                    For iciterationRows = 0 To DataGridView15.GetCellCount(DataGridViewElementStates.Selected) - 1
+                    ' Every cell of the row: on Windows, the cells of the one selected row (full-row
+                    ' selection); Mono counts none of them as selected.
+                    For iciterationRows = 0 To DataGridView15.ColumnCount - 1
                         ' si colonne p_age null mettre "" avant de setter ...a null 
                         If DataGridView15.Rows(k).Cells(iciterationRows).OwningColumn.DataPropertyName <> "P_AGE" And _
                          DataGridView15.Rows(k).Cells(iciterationRows).OwningColumn.DataPropertyName <> "LIGNE" And _
