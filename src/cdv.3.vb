@@ -444,7 +444,8 @@ Partial Public Class cdv
                 With Me.DataGridView15.CurrentRow
 
 
-                    For iciterationRows = 0 To .DataGridView.GetCellCount(DataGridViewElementStates.Selected) - 1
+                    ' Every cell of the row: Mono counts none of the selected row's cells as selected.
+                    For iciterationRows = 0 To .DataGridView.ColumnCount - 1
                         If .Cells(iciterationRows).OwningColumn.DataPropertyName <> "P_AGE" And _
                          .Cells(iciterationRows).OwningColumn.DataPropertyName <> "LIGNE" And _
                          .Cells(iciterationRows).OwningColumn.DataPropertyName <> "CLOTURE" And _
@@ -591,7 +592,8 @@ Partial Public Class cdv
 
                 With Me.DataGridView15.CurrentRow
 
-                    For iciterationRows = 0 To .DataGridView.GetCellCount(DataGridViewElementStates.Selected) - 1
+                    ' Every cell of the row: Mono counts none of the selected row's cells as selected.
+                    For iciterationRows = 0 To .DataGridView.ColumnCount - 1
                         If .Cells(iciterationRows).OwningColumn.DataPropertyName <> "P_AGE" And _
                          .Cells(iciterationRows).OwningColumn.DataPropertyName <> "LIGNE" And _
                          .Cells(iciterationRows).OwningColumn.DataPropertyName <> "CLOTURE" And _

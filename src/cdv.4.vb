@@ -55,10 +55,11 @@ Partial Public Class cdv
                     pagenum += 2
                 End If
                 ' If the new logbook is declined, page and logbook keep their values and the
-                ' cursor still goes to row 0.
+                ' cursor still goes to row 0, the line the entry form opens on.
                 Me.CBPage.Text = CStr(pagenum)
                 Me.CBCarnet.Text = CStr(nocarnet)
                 Me.DataGridView15.CurrentCell = DataGridView15(3, 0)
+                monid = 0
             Else
                 ' Rows are scanned from 13 down to the last one holding a date; the cursor goes to
                 ' the row after it. With no dated row, monlig stays 0 and the cursor goes to row

@@ -3,18 +3,51 @@
 Imports Carnet_Bleu
 
 Public Class SaisieVolTests
+    Implements IDisposable
 
-    ' A fresh logbook with two aircraft and two aerodromes, its main window shown.
-    Private Shared Function OpenWithAircraft() As cdv
+    ' The forms a test leaves open (even a failed one) are disposed before the next.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Application.DoEvents()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    ' A fresh logbook with two aircraft and two aerodromes.
+    Private Shared Sub Logbook()
         Db.Fresh()
         Db.Exec("INSERT INTO avion (MATRICUL, T_YPE, CLASSE, CLUB, HEURE_DC, HEURE_SOLO, VISIBLE) VALUES ('FGABC', 'DR400', '1', 'ACB', 150, 120, 1)")
         Db.Exec("INSERT INTO avion (MATRICUL, T_YPE, CLASSE, CLUB, HEURE_DC, HEURE_SOLO, VISIBLE) VALUES ('FHXYZ', 'C172', '1', 'ACB', 180, 140, 1)")
         Db.Exec("INSERT INTO Airport (Code_Pays, OACI, Libelle) VALUES ('FR', 'LFPN', 'TOUSSUS'), ('FR', 'LFOB', 'BEAUVAIS')")
+    End Sub
+
+    ' The main window, shown.
+    Private Shared Function Open() As cdv
         Dim c = App.Forms.cdv
         c.Show()
         Application.DoEvents()
         Return c
     End Function
+
+    Private Shared Function OpenWithAircraft() As cdv
+        Logbook()
+        Return Open()
+    End Function
+
+    ' A new flight through the toolbar, filled and saved.
+    Private Shared Sub NewFlight(ByVal c As cdv, ByVal day As Date, ByVal time As String)
+        c.NouveauVol.PerformClick()
+        Dim s = Entry()
+        Fill(s, day, time)
+        Save(c, s)
+    End Sub
+
+    ' A double-click on a line of the left page.
+    Private Shared Sub DoubleClick(ByVal c As cdv, ByVal row As Integer)
+        c.DataGridView15.CurrentCell = c.DataGridView15(3, row)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.DataGridView15, {New DataGridViewCellEventArgs(3, row)})
+        Application.DoEvents()
+    End Sub
 
     ' The user moves to a control (the one left runs its Leave handlers), then types into it.
     Private Shared Sub Go(ByVal ctl As Control, Optional ByVal text As String = Nothing)
@@ -62,13 +95,6 @@ Public Class SaisieVolTests
         Return Db.Exec("SELECT " & cols & " FROM Pagecdv WHERE NMRCARNET = 1 AND P_AGE = ? AND LIGNE = ?", page, ligne)
     End Function
 
-    Private Shared Sub Done(ByVal c As cdv)
-        Application.DoEvents()
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            If TypeOf f Is SaisieVol Then f.Dispose()
-        Next
-        c.Dispose()
-    End Sub
 
     <Fact>
     Public Sub New_flight_refused_without_aircraft()
@@ -79,7 +105,6 @@ Public Class SaisieVolTests
             Assert.Equal({"Aucun avion n'a été paramétré, Saisie de vol impossible"}, p.Shown)
         End Using
         Assert.False(Application.OpenForms.OfType(Of SaisieVol)().Any())
-        Done(c)
     End Sub
 
     ' Two new flights: each goes on the next free line, with its running totals from the line
@@ -101,6 +126,97 @@ Public Class SaisieVolTests
         Save(c, s)
         Assert.Equal("0.45 2.15 2 270.0", Line("JSOLO || ' ' || TJ_SOLO || ' ' || T_ATT || ' ' || T_COUT", 6, 2))
         Assert.Equal("6 1 180.0 -180.0|6 2 90.0 -270.0", Db.Exec("SELECT group_concat(P_AGE || ' ' || LIGNE || ' ' || DEBIT || ' ' || SOLDE, '|') FROM Livre"))
-        Done(c)
+    End Sub
+
+    ' Line 1 edited by a double-click: its new time carries into the totals of line 2 and its
+    ' ledger line; line 2 opened by EditVol and left by Button1 stays as it was.
+    <Fact>
+    Public Sub Edit_flight_and_back()
+        Dim c = OpenWithAircraft()
+        NewFlight(c, #3/1/2024#, "1.30")
+        NewFlight(c, #3/2/2024#, "0.45")
+
+        DoubleClick(c, 0)
+        Dim s = Entry()
+        Assert.Equal({"FGABC", "1.30", "Vol Local"}, {s.lbimmat.Text, s.TimeJourCB.Text, s.lbnature.Text})
+        Go(s.TimeJourCB, "2.00") : s.TimeJourCB.Modified = True
+        Go(s.Mtatterro)
+        Save(c, s)
+        Assert.Equal("2.0 2.0 240.0", Line("JSOLO || ' ' || TJ_SOLO || ' ' || COUT", 6, 1))
+        Assert.Equal("0.45 2.45 2", Line("JSOLO || ' ' || TJ_SOLO || ' ' || T_ATT", 6, 2))
+        Assert.Equal("240.0 -240.0", Db.Exec("SELECT DEBIT || ' ' || SOLDE FROM Livre WHERE LIGNE = 1"))
+
+        c.DataGridView15.CurrentCell = c.DataGridView15(3, 1)
+        c.EditVol.PerformClick()
+        s = Entry()
+        Assert.Equal("0.45", s.TimeJourCB.Text)
+        Go(s.TimeJourCB, "3.00")
+        Go(s.Button1) : s.Button1.PerformClick()
+        Application.DoEvents()
+        Assert.True(s.IsDisposed)
+        Assert.Equal("0.45 2.45", Line("JSOLO || ' ' || TJ_SOLO", 6, 2))
+    End Sub
+
+    ' Lines from ligne to 14 of a page closed as ToolStripButton11 leaves them (nothing flown).
+    Private Shared Sub Closed(ByVal page As Integer, ByVal ligne As Integer)
+        Db.Exec("UPDATE Pagecdv SET CLOTURE=1, EQJ=0, EQN=0, JDC=0, JSOLO=0, NDC=0, NSOLO=0, MJDC=0, MJCB=0, MJCP=0, MNDC=0, MNCB=0, MNCP=0, INSDC=0, INSSOLO=0, SIMU=0, ITT=0, IFR=0, COUT=0, ATTERRO=0, " &
+                "TEQJ=0, TEQN=0, TJ_DC=0, TJ_SOLO=0, TN_DC=0, TN_SOLO=0, TMJ_DC=0, TMJ_CB=0, TMJ_CP=0, TMN_DC=0, TMN_CB=0, TMN_CP=0, TINSDC=0, TINSSOLO=0, TSIMU=0, TITT=0, TIFR=0, T_ATT=0, T_VOL=0, T_COUT=0 " &
+                "WHERE NMRCARNET=1 AND P_AGE=? AND LIGNE>=?", page, ligne)
+    End Sub
+
+    ' A closed line is refused; with the page full, the new flight goes on line 1 of the next
+    ' page; on the last page of the last logbook, a new logbook is offered and the flight goes there.
+    <Fact>
+    Public Sub Closed_line_and_full_page()
+        Logbook()
+        Closed(6, 1)
+        Dim c = Open()
+        Using p As New Prompts()
+            DoubleClick(c, 13)
+            Assert.Equal({"La ligne est clôturée, Saisie Interdite"}, p.Shown)
+        End Using
+        Assert.False(Application.OpenForms.OfType(Of SaisieVol)().Any())
+        NewFlight(c, #3/1/2024#, "1.30")
+        Assert.Equal("FGABC 1.3", Db.Exec("SELECT MATRICULE || ' ' || TJ_SOLO FROM Pagecdv WHERE NMRCARNET = 1 AND P_AGE = 8 AND LIGNE = 1"))
+        Dispose()
+
+        Logbook()
+        Closed(156, 1)
+        Db.Exec("UPDATE Pagecdv SET D_ATE = '2024-01-01 00:00:00' WHERE P_AGE = 156")
+        c = Open()
+        Using p As New Prompts(DialogResult.Yes)
+            c.NouveauVol.PerformClick()
+            Dim s = Entry()
+            Assert.Equal({"Fin de Carnet" & vbLf & "Voulez-vous Ouvrir un Nouveau Carnet ?", "Carnet 2 créé"}, p.Shown)
+            Fill(s, #3/1/2024#, "1.30")
+            Save(c, s)
+        End Using
+        Assert.Equal("FGABC 1.3", Db.Exec("SELECT MATRICULE || ' ' || TJ_SOLO FROM Pagecdv WHERE NMRCARNET = 2 AND P_AGE = 6 AND LIGNE = 1"))
+    End Sub
+
+    ' SuppVol asks first: No keeps the line, Yes clears it; the context menu's Supp clears too.
+    <Fact>
+    Public Sub Delete_flight()
+        Dim c = OpenWithAircraft()
+        NewFlight(c, #3/1/2024#, "1.30")
+        NewFlight(c, #3/2/2024#, "0.45")
+        c.DataGridView15.CurrentCell = c.DataGridView15(3, 0)
+        Using p As New Prompts(DialogResult.No)
+            c.SuppVol.PerformClick()
+            Application.DoEvents()
+            Assert.StartsWith("Etes Vous Sûr de Vouloir Supprimer la Ligne 1 du ", p.Shown.Single())
+        End Using
+        Assert.Equal("FGABC", Line("MATRICULE", 6, 1))
+        Using p As New Prompts(DialogResult.Yes)
+            c.SuppVol.PerformClick()
+            Application.DoEvents()
+        End Using
+        Assert.Equal(0L, Db.Exec("SELECT count(*) FROM Pagecdv WHERE P_AGE = 6 AND LIGNE = 1 AND (D_ATE IS NOT NULL OR MATRICULE IS NOT NULL OR JSOLO IS NOT NULL)"))
+        c.DataGridView15.CurrentCell = c.DataGridView15(3, 1)
+        Using p As New Prompts(DialogResult.Yes)
+            c.Supp.PerformClick()
+            Application.DoEvents()
+        End Using
+        Assert.Equal(0L, Db.Exec("SELECT count(*) FROM Pagecdv WHERE D_ATE IS NOT NULL OR MATRICULE IS NOT NULL"))
     End Sub
 End Class
