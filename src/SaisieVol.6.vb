@@ -52,8 +52,9 @@ Partial Public Class SaisieVol
                 kperror = 1
             End If
         End If
-        ' lignenature must be set before this runs. A Simulateur line needs no landing count.
-        If ((Mtatterro.Text = "") And ((lignenature("Nature").ToString) <> "Simulateur")) Then
+        ' lignenature is read only when the landing count is empty (it is unset until a nature is
+        ' chosen). A Simulateur line needs no landing count.
+        If ((Mtatterro.Text = "") AndAlso ((lignenature("Nature").ToString) <> "Simulateur")) Then
             txterror = txterror + "Aterrissage non saisi" + Microsoft.VisualBasic.vbLf
             If testkp = 0 Then
                 testkp = 6

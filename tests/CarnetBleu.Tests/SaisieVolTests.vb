@@ -219,4 +219,21 @@ Public Class SaisieVolTests
         End Using
         Assert.Equal(0L, Db.Exec("SELECT count(*) FROM Pagecdv WHERE D_ATE IS NOT NULL OR MATRICULE IS NOT NULL"))
     End Sub
+
+    ' Saving with the required fields left empty is refused with their message; nothing is written
+    ' and the form stays open.
+    <Fact>
+    Public Sub Empty_required_fields_refused()
+        Dim c = OpenWithAircraft()
+        c.NouveauVol.PerformClick()
+        Dim s = Entry()
+        Using p As New Prompts()
+            Go(s.Button2) : s.Button2.PerformClick()
+            Application.DoEvents()
+            Assert.Equal({"Immatriculation de l'appareil non renseignée" & vbLf & "Nature du Vol non renseignée" & vbLf & "Aérodrome Départ non renseignée" & vbLf & "Saisir un Temps de vol Jour ou Nuit" & vbLf}, p.Shown)
+        End Using
+        Assert.True(s.Visible)
+        Assert.Equal(0L, Db.Exec("SELECT count(*) FROM Pagecdv WHERE D_ATE IS NOT NULL OR MATRICULE IS NOT NULL"))
+        Assert.Equal(0L, Db.Exec("SELECT count(*) FROM Livre"))
+    End Sub
 End Class
