@@ -112,7 +112,6 @@ Public Class SaisieVolTests
     <Fact>
     Public Sub New_flights_lines_totals_and_ledger()
         Dim c = OpenWithAircraft()
-        Dim p As New Prompts()
         c.NouveauVol.PerformClick()
         Dim s = Entry()
         Fill(s, #3/1/2024#, "1.30")
@@ -235,5 +234,34 @@ Public Class SaisieVolTests
         Assert.True(s.Visible)
         Assert.Equal(0L, Db.Exec("SELECT count(*) FROM Pagecdv WHERE D_ATE IS NOT NULL OR MATRICULE IS NOT NULL"))
         Assert.Equal(0L, Db.Exec("SELECT count(*) FROM Livre"))
+    End Sub
+
+    ' A Navigation flown in dual (PE) on the second aircraft: both aerodromes, the instructor, the
+    ' dual time and its cost at the aircraft's dual rate; Button3 opens the flight types.
+    <Fact>
+    Public Sub Navigation_in_dual()
+        Dim c = OpenWithAircraft()
+        c.NouveauVol.PerformClick()
+        Dim s = Entry()
+        Go(s.Datevol) : s.Datevol.Value = #3/1/2024#
+        Go(s.RBImmat2) : s.RBImmat2.PerformClick()
+        s.Button3.PerformClick()
+        Application.DoEvents()
+        Assert.True(App.Forms.TypeVol.Visible)
+        Using New Prompts(DialogResult.Yes)
+            App.Forms.TypeVol.Close()
+        End Using
+        Go(s.CBNature) : s.CBNature.SelectedIndex = 3
+        Go(s.tbaddcb, "LFPN")
+        Go(s.tbadacb, "LFOB")
+        Go(s.RadioButton4) : s.RadioButton4.PerformClick()
+        Assert.True(s.cbinstructeur.Visible)
+        Go(s.cbinstructeur, "DUPONT")
+        Go(s.TimeJourDC, "1.15")
+        Go(s.Mtatterro, "2")
+        Go(s.Button2)
+        Assert.Equal({"C172", "225"}, {s.Typeavion.Text, s.MTCout.Text})
+        Save(c, s)
+        Assert.Equal("FHXYZ PE LFPN LFOB Instructeur : DUPONT 1.15 1h 15m 1.15 2.0 2 225.0", Line("MATRICULE || ' ' || FONCTION || ' ' || ADDCB || ' ' || ADACB || ' ' || OBSERVATIONS || ' ' || JDC || ' ' || JDCtxt || ' ' || TJ_DC || ' ' || ATTERRO || ' ' || T_ATT || ' ' || COUT", 6, 1))
     End Sub
 End Class
