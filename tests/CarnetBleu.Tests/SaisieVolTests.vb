@@ -61,8 +61,6 @@ Public Class SaisieVolTests
         Application.DoEvents()
         Dim s = App.Forms.SaisieVol
         Assert.True(s.Visible)
-        s.Activate()
-        Application.DoEvents()
         Return s
     End Function
 
@@ -95,7 +93,6 @@ Public Class SaisieVolTests
         Return Db.Exec("SELECT " & cols & " FROM Pagecdv WHERE NMRCARNET = 1 AND P_AGE = ? AND LIGNE = ?", page, ligne)
     End Function
 
-
     <Fact>
     Public Sub New_flight_refused_without_aircraft()
         Dim c = App.OpenCdv()
@@ -117,7 +114,7 @@ Public Class SaisieVolTests
         Fill(s, #3/1/2024#, "1.30")
         Assert.Equal({"DR400", "ACB", "180", "TOUSSUS Vol Local"}, {s.Typeavion.Text, s.Proprietaire.Text, s.MTCout.Text, s.lbnature.Text})
         Save(c, s)
-        Assert.Equal("FGABC 1.3 1h 30m 1.3 LFPN 1 180.0 180.0", Line("MATRICULE || ' ' || JSOLO || ' ' || JSOLOtxt || ' ' || TJ_SOLO || ' ' || ADDCB || ' ' || T_ATT || ' ' || COUT || ' ' || T_COUT", 6, 1))
+        Assert.Equal("FGABC CB TOUSSUS Vol Local 1.3 1h 30m 1.3 LFPN 1 180.0 180.0", Line("MATRICULE || ' ' || FONCTION || ' ' || NATURE || ' ' || JSOLO || ' ' || JSOLOtxt || ' ' || TJ_SOLO || ' ' || ADDCB || ' ' || T_ATT || ' ' || COUT || ' ' || T_COUT", 6, 1))
 
         c.NouveauVol.PerformClick()
         s = Entry()
