@@ -194,7 +194,9 @@ Partial Public Class SaisieVol
             Try
                 Me.Validate()
                 ' Mono's EndEdit does not pull the bound controls into the row, as .NET's does.
-                For Each c As Control In New Control() {Typeavion, Classe, Proprietaire, lbnature, TBFONCTION, Mtatterro, TBObservation, TextBox2} : c.DataBindings(0).WriteValue() : Next
+                For Each c As Control In New Control() {Typeavion, Classe, Proprietaire, lbnature, TBFONCTION, Mtatterro, TBObservation, TextBox2}
+                    c.DataBindings(0).WriteValue()
+                Next
                 Me.PagecdvBindingSource.EndEdit()
                 Me.PagecdvTableAdapter.Update(Me.Carnet_de_volDataSet.Pagecdv)
                 Try
