@@ -4,14 +4,9 @@ Imports Carnet_Bleu
 
 Public Class CdvTests
 
-    ' One flight as SaisieVol leaves it: every time column written (0 when unused) and the running
-    ' totals up to this line. Day dual time jdc (h.mm) and one landing; tjdc and tatt are the
-    ' running totals of that time and of the landings.
+    ' One flight on the day ligne of January 2024 (Db.Flight).
     Private Shared Sub Vol(ByVal carnet As Integer, ByVal page As Integer, ByVal ligne As Integer, ByVal jdc As Double, ByVal tjdc As Double, ByVal tatt As Integer)
-        Db.Exec("UPDATE Pagecdv SET D_ATE=?, MATRICULE='FGABC', T_YPE='DR400', CLASSE='A', FONCTION='CB', NATURE='Vol Local', TYPEATT='Normal', JDC=?, ATTERRO=1, TJ_DC=?, T_ATT=?, T_VOL=?, " &
-                "EQJ=0, EQN=0, JSOLO=0, NDC=0, NSOLO=0, MJDC=0, MJCB=0, MJCP=0, MNDC=0, MNCB=0, MNCP=0, INSDC=0, INSSOLO=0, SIMU=0, ITT=0, IFR=0, COUT=0, " &
-                "TEQJ=0, TEQN=0, TJ_SOLO=0, TN_DC=0, TN_SOLO=0, TMJ_DC=0, TMJ_CB=0, TMJ_CP=0, TMN_DC=0, TMN_CB=0, TMN_CP=0, TINSDC=0, TINSSOLO=0, TSIMU=0, TITT=0, TIFR=0, T_COUT=0 " &
-                "WHERE NMRCARNET=? AND P_AGE=? AND LIGNE=?", New Date(2024, 1, ligne), jdc, tjdc, tatt, tatt, carnet, page, ligne)
+        Db.Flight(carnet, page, ligne, New Date(2024, 1, ligne), jdc, tjdc, tatt)
     End Sub
 
     ' Lines from ligne on closed as ToolStripButton11 leaves them: times 0, running totals carried.
@@ -26,13 +21,6 @@ Public Class CdvTests
     Private Shared Sub Carnet2()
         Db.Exec("INSERT INTO Pagecdv (P_AGE, LIGNE, CLOTURE, NMRCARNET) SELECT P_AGE, LIGNE, 0, 2 FROM Pagecdv WHERE NMRCARNET = 1")
     End Sub
-
-    Private Shared Function Ouvrir() As cdv
-        Dim f = Forms.cdv
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
 
     Private Shared Sub Fermer(ByVal f As cdv)
         Using New Prompts(DialogResult.Yes)
@@ -58,7 +46,7 @@ Public Class CdvTests
         Vol(1, 6, 2, 0.45, 2.15, 2)
         Clos(1, 6, 3, 2.15, 2)
         Vol(1, 8, 1, 1.0, 3.15, 3)
-        f = Ouvrir()
+        f = App.ShowCdv()
         Assert.Equal({8, 1}, {f.pagenum, CInt(f.nocarnet)})
         Assert.Equal({"1", "8"}, {f.CBCarnet.Text, f.CBPage.Text})
         Assert.Equal("3h 15", f.DataGridView50.Rows(0).Cells(3).Value)
@@ -78,7 +66,7 @@ Public Class CdvTests
         Vol(1, 156, 14, 0.3, 7.0, 9)
         Vol(2, 6, 1, 1.0, 1.0, 1)
         Vol(2, 8, 1, 0.2, 1.2, 2)
-        Dim f = Ouvrir()
+        Dim f = App.ShowCdv()
         Assert.Equal({2, 8}, {CInt(f.nocarnet), f.pagenum})
         f.Button1.PerformClick()
         Assert.Equal({2, 6}, {CInt(f.nocarnet), f.pagenum})
@@ -113,7 +101,7 @@ Public Class CdvTests
     Public Sub Nouveau_carnet()
         Db.Fresh()
         Vol(1, 156, 14, 0.3, 7.0, 9)
-        Dim f = Ouvrir()
+        Dim f = App.ShowCdv()
         Assert.Equal(156, f.pagenum)
         Using New Prompts(DialogResult.No)
             f.Button2.PerformClick()
@@ -140,7 +128,7 @@ Public Class CdvTests
         Clos(1, 6, 3, 2.15, 2)
         Vol(1, 8, 1, 1.0, 3.15, 3)
         Vol(1, 8, 2, 0.3, 3.45, 4)
-        Dim f = Ouvrir()
+        Dim f = App.ShowCdv()
         Dim clic = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         f.TabControl1.SelectedIndex = 1
         Application.DoEvents()
@@ -161,7 +149,7 @@ Public Class CdvTests
         Db.Fresh()
         Vol(1, 6, 1, 1.3, 1.3, 1)
         Vol(1, 6, 2, 0.45, 2.15, 2)
-        Dim f = Ouvrir()
+        Dim f = App.ShowCdv()
         Using New Prompts(DialogResult.OK)
             f.ToolStripButton11.PerformClick()
         End Using
@@ -177,7 +165,7 @@ Public Class CdvTests
     Public Sub Cloture_refusee()
         Db.Fresh()
         Vol(1, 6, 1, 1.3, 1.3, 1)
-        Dim f = Ouvrir()
+        Dim f = App.ShowCdv()
         Using p As New Prompts(DialogResult.Cancel)
             f.ToolStripButton11.PerformClick()
             Assert.Equal("abandon...", p.Shown(1))

@@ -9,22 +9,10 @@ Public Class ExportTests
     Private Shared ReadOnly Dossier As String = Global.Carnet_Bleu.My.MyProject.Application.Info.DirectoryPath
     Private Shared ReadOnly Fichier As String = Path.Combine(Dossier, "Edition", "MaPage.txt")
 
-    ' A flight of logbook 1 as the flight entry leaves it: dual day time jdc (h.mm) and 1 landing,
-    ' every other time 0, the running totals T* up to this line.
+    ' A flight of logbook 1 (Db.Flight).
     Private Shared Sub Vol(ByVal page As Integer, ByVal ligne As Integer, ByVal jour As Date, ByVal jdc As Double, ByVal tjdc As Double, ByVal n As Integer)
-        Db.Exec("UPDATE Pagecdv SET D_ATE=?, T_YPE='DR400', MATRICULE='FGXYZ', JDC=?, ATTERRO=1, TJ_DC=?, T_ATT=?, T_VOL=?, " &
-                "EQJ=0, EQN=0, JSOLO=0, NDC=0, NSOLO=0, MJDC=0, MJCB=0, MJCP=0, MNDC=0, MNCB=0, MNCP=0, INSDC=0, INSSOLO=0, SIMU=0, ITT=0, IFR=0, COUT=0, " &
-                "TEQJ=0, TEQN=0, TJ_SOLO=0, TN_DC=0, TN_SOLO=0, TMJ_DC=0, TMJ_CB=0, TMJ_CP=0, TMN_DC=0, TMN_CB=0, TMN_CP=0, TINSDC=0, TINSSOLO=0, TSIMU=0, TITT=0, TIFR=0, T_COUT=0 " &
-                "WHERE NMRCARNET=1 AND P_AGE=? AND LIGNE=?", jour, jdc, tjdc, n, n, page, ligne)
+        Db.Flight(1, page, ligne, jour, jdc, tjdc, n)
     End Sub
-
-    ' Shows cdv (its default instance) on the database as it stands.
-    Private Shared Function Ouvrir() As cdv
-        Dim f = Forms.cdv
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
 
     ' Exports through the dialog: choisir sets it up and presses its button. Returns the file
     ' written and what the Excel stand-in wrote to the standard output.
@@ -50,7 +38,7 @@ Public Class ExportTests
     Public Sub Export_de_la_page()
         Db.Fresh()
         Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
-        Dim f = Ouvrir()
+        Dim f = App.ShowCdv()
         Dim sortie As String = Nothing, p As Prompts = Nothing, openoffice As Boolean = True
         Dim texte = Exporter(f, Sub(d)
                                     openoffice = d.B_OpenOffice.Enabled
@@ -59,7 +47,7 @@ Public Class ExportTests
         f.Dispose()
         Assert.Empty(p.Shown)
         Assert.False(openoffice)
-        Assert.Contains("LIGNE;05/01/2024;6;1;05/01/2024;DR400;FGXYZ;", texte)
+        Assert.Contains("LIGNE;05/01/2024;6;1;05/01/2024;DR400;FGABC;", texte)
         Assert.Contains(vbLf & "TOTAL;;;;;;;;;0h 00;0h 00;1h 30;", texte)
         Assert.Equal(Path.Combine(Dossier, "Edition", "CarnetBleu.xls"), sortie.Trim().Replace("\", "/"))
     End Sub
@@ -70,7 +58,7 @@ Public Class ExportTests
         Db.Fresh()
         Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
         Vol(8, 1, #1/6/2024#, 0.45, 2.15, 2)
-        Dim f = Ouvrir()
+        Dim f = App.ShowCdv()
         Dim sortie As String = Nothing, p As Prompts = Nothing
         Dim texte = Exporter(f, Sub(d)
                                     d.RadioButton2.Checked = True
@@ -79,7 +67,7 @@ Public Class ExportTests
                                 End Sub, sortie, p)
         f.Dispose()
         Assert.Empty(p.Shown)
-        Assert.Contains("LIGNE;05/01/2024;6;1;05/01/2024;DR400;FGXYZ;", texte)
+        Assert.Contains("LIGNE;05/01/2024;6;1;05/01/2024;DR400;FGABC;", texte)
         Assert.DoesNotContain("06/01/2024", texte)
         Assert.Contains(vbLf & "TOTAL;;;;;;;;;0h 00;0h 00;1h 30;", texte)
         Assert.Contains("CarnetBleu.xls", sortie)
@@ -90,7 +78,7 @@ Public Class ExportTests
     <Fact>
     Public Sub Export_refuse()
         Db.Fresh()
-        Dim f = Ouvrir()
+        Dim f = App.ShowCdv()
         Dim sortie As String = Nothing, p As Prompts = Nothing
         Assert.Null(Exporter(f, Sub(d) d.B_Excel.PerformClick(), sortie, p))
         Assert.Equal({"Fonctionnalité indisponible, aucun vol saisi sur la page"}, p.Shown)
@@ -98,7 +86,7 @@ Public Class ExportTests
 
         Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
         Vol(8, 1, #1/6/2024#, 0.45, 2.15, 2)
-        f = Ouvrir()
+        f = App.ShowCdv()
         Dim excel As Boolean = True
         ' The range is set from the dialog's own loop, where its message can be answered.
         Exporter(f, Sub(d) d.BeginInvoke(Sub()
@@ -130,7 +118,7 @@ Public Class ExportTests
         Environment.CurrentDirectory = dossierDonnees
         Try
             Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
-            Dim f = Ouvrir()
+            Dim f = App.ShowCdv()
             Using p As New Prompts(Accepter(f.SaveFileDialog1))
                 f.ToolStripButton3.PerformClick()
                 Assert.Equal({"Sauvegarde Réussie !"}, p.Shown)
@@ -160,7 +148,7 @@ Public Class ExportTests
         Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
         Vol(8, 1, #1/6/2024#, 0.45, 2.15, 2)
         Db.Exec("INSERT INTO Livre (P_AGE, LIGNE, D_ATE, NATURE, DEBIT, SOLDE, NMRCARNET) VALUES (6, 1, '05/01/2024', 'Vol Local', 150, -150, '1')")
-        Dim f = Ouvrir()
+        Dim f = App.ShowCdv()
         Assert.Equal(8, f.pagenum)
         ' The wait dialog runs on the worker; the worker ends when it closes.
         Dim fin As System.ComponentModel.RunWorkerCompletedEventArgs = Nothing
@@ -186,7 +174,7 @@ Public Class ExportTests
     <Fact>
     Public Sub Aide_introuvable()
         Db.Fresh()
-        Dim f = Ouvrir()
+        Dim f = App.ShowCdv()
         Using p As New Prompts()
             f.ToolStripButtonHelp.PerformClick()
             Assert.Equal({"Répertoire Help Introuvable", "Répertoire Help Introuvable"}, p.Shown.Take(2))

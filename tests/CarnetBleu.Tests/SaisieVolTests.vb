@@ -21,17 +21,9 @@ Public Class SaisieVolTests
         Db.Exec("INSERT INTO Airport (Code_Pays, OACI, Libelle) VALUES ('FR', 'LFPN', 'TOUSSUS'), ('FR', 'LFOB', 'BEAUVAIS')")
     End Sub
 
-    ' The main window, shown.
-    Private Shared Function Open() As cdv
-        Dim c = App.Forms.cdv
-        c.Show()
-        Application.DoEvents()
-        Return c
-    End Function
-
     Private Shared Function OpenWithAircraft() As cdv
         Logbook()
-        Return Open()
+        Return App.ShowCdv()
     End Function
 
     ' A new flight through the toolbar, filled and saved.
@@ -166,7 +158,7 @@ Public Class SaisieVolTests
     Public Sub Closed_line_and_full_page()
         Logbook()
         Closed(6, 1)
-        Dim c = Open()
+        Dim c = App.ShowCdv()
         Using p As New Prompts()
             DoubleClick(c, 13)
             Assert.Equal({"La ligne est clôturée, Saisie Interdite"}, p.Shown)
@@ -179,7 +171,7 @@ Public Class SaisieVolTests
         Logbook()
         Closed(156, 1)
         Db.Exec("UPDATE Pagecdv SET D_ATE = '2024-01-01 00:00:00' WHERE P_AGE = 156")
-        c = Open()
+        c = App.ShowCdv()
         Using p As New Prompts(DialogResult.Yes)
             c.NouveauVol.PerformClick()
             Dim s = Entry()

@@ -14,6 +14,16 @@ Public Module Db
         Return dir
     End Function
 
+    ' One flight as SaisieVol leaves it: every time column written (0 when unused) and the running
+    ' totals up to this line. Day dual time jdc (h.mm) and one landing; tjdc and tatt are the
+    ' running totals of that time and of the landings.
+    Public Sub Flight(ByVal carnet As Integer, ByVal page As Integer, ByVal ligne As Integer, ByVal day As Date, ByVal jdc As Double, ByVal tjdc As Double, ByVal tatt As Integer)
+        Exec("UPDATE Pagecdv SET D_ATE=?, MATRICULE='FGABC', T_YPE='DR400', CLASSE='A', FONCTION='CB', NATURE='Vol Local', TYPEATT='Normal', JDC=?, ATTERRO=1, TJ_DC=?, T_ATT=?, T_VOL=?, " &
+             "EQJ=0, EQN=0, JSOLO=0, NDC=0, NSOLO=0, MJDC=0, MJCB=0, MJCP=0, MNDC=0, MNCB=0, MNCP=0, INSDC=0, INSSOLO=0, SIMU=0, ITT=0, IFR=0, COUT=0, " &
+             "TEQJ=0, TEQN=0, TJ_SOLO=0, TN_DC=0, TN_SOLO=0, TMJ_DC=0, TMJ_CB=0, TMJ_CP=0, TMN_DC=0, TMN_CB=0, TMN_CP=0, TINSDC=0, TINSSOLO=0, TSIMU=0, TITT=0, TIFR=0, T_COUT=0 " &
+             "WHERE NMRCARNET=? AND P_AGE=? AND LIGNE=?", day, jdc, tjdc, tatt, tatt, carnet, page, ligne)
+    End Sub
+
     ' Runs one SQL statement on the logbook database through the program's own connection,
     ' values as ? parameters in order.
     Public Function Exec(ByVal sql As String, ByVal ParamArray values() As Object) As Object
@@ -76,12 +86,17 @@ Friend Module App
         End Get
     End Property
 
-    ' Opens the main window on a fresh database, as the program starts it.
-    Friend Function OpenCdv() As Global.Carnet_Bleu.cdv
-        Db.Fresh()
+    ' Shows the main window (its default instance) on the database as it stands.
+    Friend Function ShowCdv() As Global.Carnet_Bleu.cdv
         Dim f = Forms.cdv
         f.Show()
         Application.DoEvents()
         Return f
+    End Function
+
+    ' Opens the main window on a fresh database, as the program starts it.
+    Friend Function OpenCdv() As Global.Carnet_Bleu.cdv
+        Db.Fresh()
+        Return ShowCdv()
     End Function
 End Module
