@@ -741,7 +741,6 @@ Partial Class cdv
         '
         'LivreBindingSource
         '
-        Me.LivreBindingSource.DataMember = "Livre"
         Me.LivreBindingSource.DataSource = Me.CarnetdevolDataSetBindingSource
         '
         'CarnetdevolDataSetBindingSource
@@ -935,6 +934,9 @@ Partial Class cdv
         Me.ToolStrip1.PerformLayout()
         CType(Me.LivreBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CarnetdevolDataSetBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Named once its source holds the DataSet's tables: Mono drops a DataMember that the source
+        ' lacks when it is given (.NET waits for EndInit).
+        Me.LivreBindingSource.DataMember = "Livre"
         CType(Me.CarnetListeBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.InformationsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AvionBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

@@ -141,13 +141,16 @@ Public Class ExportTests
         End Try
     End Sub
 
-    ' After its two confirmations, the reset empties every line and the ledger, and shows page 6.
+    ' After its two confirmations, the reset empties every line and every ledger line, closes its
+    ' wait window by itself, and shows page 6.
     <Fact>
     Public Sub Reinitialisation()
         Db.Fresh()
         Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
         Vol(8, 1, #1/6/2024#, 0.45, 2.15, 2)
         Db.Exec("INSERT INTO Livre (P_AGE, LIGNE, D_ATE, NATURE, DEBIT, SOLDE, NMRCARNET) VALUES (6, 1, '05/01/2024', 'Vol Local', 150, -150, '1')")
+        Db.Exec("INSERT INTO Livre (P_AGE, LIGNE, D_ATE, NATURE, DEBIT, SOLDE, NMRCARNET) VALUES (8, 1, '06/01/2024', 'Vol Local', 60, -210, '1')")
+        Db.Exec("INSERT INTO Livre (D_ATE, NATURE, CREDIT, SOLDE) VALUES ('07/01/2024', 'Versement', 300, 90)")
         Dim f = App.ShowCdv()
         Assert.Equal(8, f.pagenum)
         ' The wait dialog runs on the worker; the worker ends when it closes.
