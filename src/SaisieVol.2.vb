@@ -73,6 +73,8 @@ Partial Public Class SaisieVol
         If cdv.monid = 0 Then
             lprec = 14 'on se positionne sur la dernière ligne de la page arrière
             pprec = cdv.pagenum - 2 ' on se positionne sur la page d'avant
+            ' Page 6 of a later logbook follows page 156 of the one before (complete_total).
+            If pprec = 4 And cdv.nocarnet > 1 Then pprec = 156
         End If
         charge_tooltips()
         If DataGridView1.CurrentRow.Cells("OBSERVATIONSDataGridViewTextBoxColumn").Value IsNot DBNull.Value Then
@@ -115,10 +117,11 @@ Partial Public Class SaisieVol
     End Sub
 
     ''' <summary>
-    ''' Writes the flight's debit into the Livre ledger at line monid + 1, using the balance at line
-    ''' monid. Example: a previous balance of 1500.00 and a cost of 120.50 give a new SOLDE of
-    ''' 1379.50. Format rounds the result to two decimals before it is converted back to Double. An
-    ''' empty or non-numeric MTCout.Text throws when it is converted.
+    ''' Writes the flight's debit into the Livre ledger at line monid + 1, using the balance of the
+    ''' ledger line before the flight's (GetSolde). Example: a previous balance of 1500.00 and a
+    ''' cost of 120.50 give a new SOLDE of 1379.50. Format rounds the result to two decimals before
+    ''' it is converted back to Double. An empty or non-numeric MTCout.Text throws when it is
+    ''' converted.
     ''' </summary>
     Private Sub MajLivre()
         Dim ligliv As Carnet_de_volDataSet.LivreRow
@@ -127,7 +130,7 @@ Partial Public Class SaisieVol
         Dim ch_rslt As String
         If recnew = 1 Then
             ' c'est un vol nouveau on l'insert
-            ch_rslt = LivreTableAdapter1.GetSolde(cdv.pagenum, cdv.monid)
+            ch_rslt = LivreTableAdapter1.GetSolde(cdv.pagenum, cdv.monid, cdv.nocarnet)
             solden = ch_rslt
             nwsolde = Format(solden - MTCout.Text, "0000000.00")
             rslt = Me.LivreTableAdapter1.Insert(CInt(cdv.pagenum), CInt(cdv.monid + 1), Datevol.Text, TextBox2.Text, MTCout.Text, "", nwsolde, "", False, DataGridView1.CurrentRow.Cells("NMRCARNETDataGridViewTextBoxColumn").Value)
@@ -136,7 +139,7 @@ Partial Public Class SaisieVol
             ' solden donne le solde encore avant le vol
             ' montant est le débit du vol
             ' nwsolde donne la somme à faire en solde pour le vol CREDIT - DEBIT
-            ch_rslt = LivreTableAdapter1.GetSolde(cdv.pagenum, cdv.monid)
+            ch_rslt = LivreTableAdapter1.GetSolde(cdv.pagenum, cdv.monid, cdv.nocarnet)
             solden = ch_rslt
             nwsolde = Format(solden - MTCout.Text, "0000000.00") 'on soustrait le montant du vol 
             ' on met lma table livre à jour à partir du monid de la ligne actuelle du cdv

@@ -101,6 +101,12 @@ Partial Public Class SaisieVol
             MaskedTextBox2.Text = temps_total
         Else : TimeSIMU.Text = "0.00"
         End If
+        ' The cost box starts from the line's stored cost, or 0 for a new line: a role with no
+        ' rate (I) or an edit that leaves the times alone then saves that cost.
+        If DataGridView1.CurrentRow.Cells("COUTDataGridViewTextBoxColumn").Value IsNot DBNull.Value Then
+            MTCout.Text = DataGridView1.CurrentRow.Cells("COUTDataGridViewTextBoxColumn").Value
+        Else : MTCout.Text = "0"
+        End If
     End Sub
     Private Sub selectadxcb()
         ' The text of recnew is converted back to a number for the comparison, so this branch runs

@@ -83,8 +83,7 @@ Partial Public Class SaisieVol
             ctrl_temps(TimeSIMU.Text, somme)
             DataGridView1.CurrentRow.Cells("SIMUtxtDataGridViewTextBoxColumn").Value = somme
         End If
-        ' CDbl throws on an empty or non-numeric cost, so the field must hold a number before this
-        ' runs.
+        ' CDbl throws on a non-numeric cost; load_temps starts the field at the line's cost or 0.
         DataGridView1.CurrentRow.Cells("COUTDataGridViewTextBoxColumn").Value = CDbl(MTCout.Text)
         ' An empty instrument landing count is stored as DBNull, not as 0.
         If MTBIFR.Text = "" Then

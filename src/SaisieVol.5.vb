@@ -22,9 +22,10 @@ Partial Public Class SaisieVol
         Dim MTotal_SOLO As String = "0.00"
         Dim ippntmp As Integer
 
-        ' When the previous line is on page 156, it is looked up in the logbook numbered one below
-        ' CBCarnet. For example, CBCarnet "3" gives 2.
-        If pprec = 156 Then
+        ' When the flight is on page 6 and the previous line on page 156, that line is looked up in
+        ' the logbook numbered one below CBCarnet. For example, CBCarnet "3" gives 2. Lines 2 to 14
+        ' of page 156 follow their own logbook.
+        If pprec = 156 And cdv.pagenum = 6 Then
             ippntmp = cdv.CBCarnet.Text - 1
         Else
             ippntmp = cdv.CBCarnet.Text
@@ -240,9 +241,9 @@ Partial Public Class SaisieVol
                 MTotal_SOLO = "0.00"
             End If
         End If
-        ' There is no per-flight field for this total, so "0.00" is passed as this flight's share.
-        ' TINSSOLO, TSIMU and TITT below follow the same rule.
-        calcul_tps_carsep(MTotalizer_SUPP, MTotal_SOLO, "0.00", ".", "+"c)
+        ' This flight's share is its TimeINSDC box, as for TINSSOLO and TSIMU below. TITT has no
+        ' box on the form, so "0.00" is its share.
+        calcul_tps_carsep(MTotalizer_SUPP, MTotal_SOLO, TimeINSDC.Text, ".", "+"c)
 
 
         DataGridView1.CurrentRow.Cells("TINSDCDataGridViewTextBoxColumn").Value = CDbl(MTotalizer_SUPP)
@@ -256,7 +257,7 @@ Partial Public Class SaisieVol
                 MTotal_SOLO = "0.00"
             End If
         End If
-        calcul_tps_carsep(MTotalizer_SUPP, MTotal_SOLO, "0.00", ".", "+"c)
+        calcul_tps_carsep(MTotalizer_SUPP, MTotal_SOLO, TimeINSSOLO.Text, ".", "+"c)
         DataGridView1.CurrentRow.Cells("TINSSOLODataGridViewTextBoxColumn").Value = CDbl(MTotalizer_SUPP)
 
         'TSIMU
@@ -267,7 +268,7 @@ Partial Public Class SaisieVol
                 MTotal_SOLO = "0.00"
             End If
         End If
-        calcul_tps_carsep(MTotalizer_SUPP, MTotal_SOLO, "0.00", ".", "+"c)
+        calcul_tps_carsep(MTotalizer_SUPP, MTotal_SOLO, TimeSIMU.Text, ".", "+"c)
 
 
         DataGridView1.CurrentRow.Cells("TSIMUDataGridViewTextBoxColumn").Value = CDbl(MTotalizer_SUPP)

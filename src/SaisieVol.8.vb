@@ -329,13 +329,15 @@ Partial Public Class SaisieVol
     ''' Copies the typed or picked name into the current grid row when the field is left, so
     ''' CurrentRow must be set.
     ''' </summary>
-    Private Sub cbinstructeur_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbinstructeur.Leave
+    ' Validated too: Mono's SelectedValue binding writes Nothing over the cell on validation, after
+    ' Leave, for a name not yet in the list (.NET writes it only when the selection changed).
+    Private Sub cbinstructeur_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbinstructeur.Leave, cbinstructeur.Validated
         Dim row As DataGridViewRow
         row = DataGridView1.CurrentRow
         row.Cells("INSTRUCTEURDataGridViewTextBoxColumn").Value = cbinstructeur.Text
     End Sub
 
-    Private Sub cbeleve_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBEleve.Leave
+    Private Sub cbeleve_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBEleve.Leave, CBEleve.Validated
         Dim row As DataGridViewRow
         row = DataGridView1.CurrentRow
         row.Cells("ELEVEDataGridViewTextBoxColumn").Value = CBEleve.Text

@@ -184,10 +184,11 @@ Namespace Carnet_de_volDataSetTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT SOLDE FROM Livre WHERE (P_AGE = ?) AND (LIGNE = ?) ORDER BY ID DESC"
+            Me._commandCollection(1).CommandText = "SELECT SOLDE FROM Livre WHERE ID = (SELECT MAX(ID) FROM Livre WHERE ID < (SELECT iif(isnull(MAX(ID)), 2147483647, MAX(ID)) FROM Livre WHERE (P_AGE = ?) AND (LIGNE = ? + 1) AND (NMRCARNET = ?)))"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("P_AGE", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "P_AGE", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("LIGNE", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "LIGNE", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT ID, P_AGE, LIGNE, D_ATE, NATURE, DEBIT, CREDIT, SOLDE, REF, REGUL, NMRCARNET FROM Livre WHERE (P_AGE = ?) AND (LIGNE = ?) ORDER BY ID DESC"
@@ -210,7 +211,7 @@ Namespace Carnet_de_volDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetSolde(ByVal P_AGE As Global.System.Nullable(Of Integer), ByVal LIGNE As Global.System.Nullable(Of Integer)) As Object
+        Public Overloads Overridable Function GetSolde(ByVal P_AGE As Global.System.Nullable(Of Integer), ByVal LIGNE As Global.System.Nullable(Of Integer), ByVal NMRCARNET As String) As Object
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(1)
             If (P_AGE.HasValue = true) Then
                 command.Parameters(0).Value = CType(P_AGE.Value,Integer)
@@ -221,6 +222,11 @@ Namespace Carnet_de_volDataSetTableAdapters
                 command.Parameters(1).Value = CType(LIGNE.Value,Integer)
             Else
                 command.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET Is Nothing) Then
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(2).Value = CType(NMRCARNET,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _

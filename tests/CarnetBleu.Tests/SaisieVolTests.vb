@@ -97,7 +97,8 @@ Public Class SaisieVolTests
     End Sub
 
     ' Two new flights: each goes on the next free line, with its running totals from the line
-    ' before and its ledger line.
+    ' before and its ledger line. A third, on line 1 of the next page after a movement typed in
+    ' Comptes, follows that movement's balance.
     <Fact>
     Public Sub New_flights_lines_totals_and_ledger()
         Dim c = OpenWithAircraft()
@@ -114,10 +115,16 @@ Public Class SaisieVolTests
         Save(c, s)
         Assert.Equal("0.45 2.15 2 270.0", Line("JSOLO || ' ' || TJ_SOLO || ' ' || T_ATT || ' ' || T_COUT", 6, 2))
         Assert.Equal("6 1 180.0 -180.0|6 2 90.0 -270.0", Db.Exec("SELECT group_concat(P_AGE || ' ' || LIGNE || ' ' || DEBIT || ' ' || SOLDE, '|') FROM Livre"))
+
+        Db.Exec("INSERT INTO Livre (D_ATE, NATURE, CREDIT, SOLDE, REGUL) VALUES ('03/03/2024', 'Versement', '500', 230, 'True')")
+        Closed(6, 3)
+        NewFlight(c, #3/4/2024#, "0.30")
+        Assert.Equal("8 1 60.0 170.0", Db.Exec("SELECT P_AGE || ' ' || LIGNE || ' ' || DEBIT || ' ' || SOLDE FROM Livre WHERE P_AGE = 8"))
     End Sub
 
     ' Line 1 edited by a double-click: its new time carries into the totals of line 2 and its
-    ' ledger line; line 2 opened by EditVol and left by Button1 stays as it was.
+    ' ledger line; line 2 opened by EditVol and left by Button1 stays as it was; saved with only
+    ' its remark changed, it keeps its cost and its ledger debit.
     <Fact>
     Public Sub Edit_flight_and_back()
         Dim c = OpenWithAircraft()
@@ -143,6 +150,13 @@ Public Class SaisieVolTests
         Application.DoEvents()
         Assert.True(s.IsDisposed)
         Assert.Equal("0.45 2.45", Line("JSOLO || ' ' || TJ_SOLO", 6, 2))
+
+        c.EditVol.PerformClick()
+        s = Entry()
+        Go(s.TextBox2, "Retour")
+        Save(c, s)
+        Assert.Equal("Retour 90.0", Line("OBS || ' ' || COUT", 6, 2))
+        Assert.Equal("90.0 -330.0", Db.Exec("SELECT DEBIT || ' ' || SOLDE FROM Livre WHERE LIGNE = 2"))
     End Sub
 
     ' Lines from ligne to 14 of a page closed as ToolStripButton11 leaves them (nothing flown).
@@ -153,7 +167,8 @@ Public Class SaisieVolTests
     End Sub
 
     ' A closed line is refused; with the page full, the new flight goes on line 1 of the next
-    ' page; on the last page of the last logbook, a new logbook is offered and the flight goes there.
+    ' page; on the last page of the last logbook, a new logbook is offered and the flight goes
+    ' there, its totals and its ledger balance carried from the logbook before.
     <Fact>
     Public Sub Closed_line_and_full_page()
         Logbook()
@@ -171,6 +186,8 @@ Public Class SaisieVolTests
         Logbook()
         Closed(156, 1)
         Db.Exec("UPDATE Pagecdv SET D_ATE = '2024-01-01 00:00:00' WHERE P_AGE = 156")
+        Db.Exec("UPDATE Pagecdv SET TJ_SOLO = 8.1 WHERE P_AGE = 156 AND LIGNE = 14")
+        Db.Exec("INSERT INTO Livre (P_AGE, LIGNE, DEBIT, SOLDE, NMRCARNET) VALUES (6, 1, 100, -100, '1'), (8, 1, 50, -150, '1')")
         c = App.ShowCdv()
         Using p As New Prompts(DialogResult.Yes)
             c.NouveauVol.PerformClick()
@@ -179,7 +196,17 @@ Public Class SaisieVolTests
             Fill(s, #3/1/2024#, "1.30")
             Save(c, s)
         End Using
-        Assert.Equal("FGABC 1.3", Db.Exec("SELECT MATRICULE || ' ' || TJ_SOLO FROM Pagecdv WHERE NMRCARNET = 2 AND P_AGE = 6 AND LIGNE = 1"))
+        Assert.Equal("FGABC 9.4", Db.Exec("SELECT MATRICULE || ' ' || TJ_SOLO FROM Pagecdv WHERE NMRCARNET = 2 AND P_AGE = 6 AND LIGNE = 1"))
+        Assert.Equal(-330.0, Db.Exec("SELECT SOLDE FROM Livre WHERE NMRCARNET = '2'"))
+    End Sub
+
+    ' A flight on line 2 of page 156 follows line 1 of its own logbook.
+    <Fact>
+    Public Sub Flight_on_page_156()
+        Logbook()
+        Db.Flight(1, 156, 1, #3/1/2024#, 1.3, 5.3, 3)
+        NewFlight(App.ShowCdv(), #3/2/2024#, "1.00")
+        Assert.Equal("5.3 1.0 4", Line("TJ_DC || ' ' || TJ_SOLO || ' ' || T_ATT", 156, 2))
     End Sub
 
     ' SuppVol asks first: No keeps the line, Yes clears it; the context menu's Supp clears too.
@@ -251,6 +278,26 @@ Public Class SaisieVolTests
         Go(s.Button2)
         Assert.Equal({"C172", "225"}, {s.Typeavion.Text, s.MTCout.Text})
         Save(c, s)
-        Assert.Equal("FHXYZ PE LFPN LFOB Instructeur : DUPONT 1.15 1h 15m 1.15 2.0 2 225.0", Line("MATRICULE || ' ' || FONCTION || ' ' || ADDCB || ' ' || ADACB || ' ' || OBSERVATIONS || ' ' || JDC || ' ' || JDCtxt || ' ' || TJ_DC || ' ' || ATTERRO || ' ' || T_ATT || ' ' || COUT", 6, 1))
+        Assert.Equal("FHXYZ PE DUPONT LFPN LFOB Instructeur : DUPONT 1.15 1h 15m 1.15 2.0 2 225.0", Line("MATRICULE || ' ' || FONCTION || ' ' || INSTRUCTEUR || ' ' || ADDCB || ' ' || ADACB || ' ' || OBSERVATIONS || ' ' || JDC || ' ' || JDCtxt || ' ' || TJ_DC || ' ' || ATTERRO || ' ' || T_ATT || ' ' || COUT", 6, 1))
+    End Sub
+
+    ' A flight given as instructor (I), which has no rate: saved at cost 0 with the student's name,
+    ' its instruction and simulator times in their running totals.
+    <Fact>
+    Public Sub Flight_as_instructor()
+        Dim c = OpenWithAircraft()
+        c.NouveauVol.PerformClick()
+        Dim s = Entry()
+        Go(s.Datevol) : s.Datevol.Value = #3/1/2024#
+        Go(s.RBImmat1) : s.RBImmat1.PerformClick()
+        Go(s.CBNature) : s.CBNature.SelectedIndex = 0
+        Go(s.tbaddcb, "LFPN")
+        Go(s.RadioButton6) : s.RadioButton6.PerformClick()
+        Go(s.CBEleve, "MARTIN")
+        Go(s.TimeINSDC, "1.00")
+        Go(s.TimeSIMU, "0.30")
+        Go(s.Mtatterro)
+        Save(c, s)
+        Assert.Equal("I MARTIN 0.0 1.0 1.0 0.3 0.3", Line("FONCTION || ' ' || ELEVE || ' ' || COUT || ' ' || INSDC || ' ' || TINSDC || ' ' || SIMU || ' ' || TSIMU", 6, 1))
     End Sub
 End Class
