@@ -29,12 +29,15 @@ Public Class Saisie_avion
     Private Sub Saisie_avion_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
         ' Validate pushes the cell being typed into its row and EndEdit commits that row; without
         ' them the last edit is left out of UpdateAll.
+        ' Mono's Validate does nothing: the grid's EndEdit pushes the cell, as .NET's Validate does.
+        Me.DataGridView1.EndEdit()
         Me.Validate()
         Me.AvionBindingSource.EndEdit()
         Me.TableAdapterManager1.UpdateAll(Me.Carnet_de_volDataSet)
     End Sub
 
     Private Sub EnregistrerToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnregistrerToolStripButton.Click
+        Me.DataGridView1.EndEdit()
         Me.Validate()
         Me.AvionBindingSource.EndEdit()
         Me.TableAdapterManager1.UpdateAll(Me.Carnet_de_volDataSet)

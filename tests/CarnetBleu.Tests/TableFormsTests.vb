@@ -12,14 +12,15 @@ Public Class TableFormsTests
         GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, args)
     End Sub
 
-    ' Types text into a grid cell through its editor, key by key as the user does, and leaves the cell.
-    Private Shared Sub Type(ByVal g As DataGridView, ByVal row As Integer, ByVal col As String, ByVal text As String)
+    ' Types text into a grid cell through its editor, key by key as the user does, and leaves the cell
+    ' (or, with leave False, stays in it, the edit still open).
+    Private Shared Sub Type(ByVal g As DataGridView, ByVal row As Integer, ByVal col As String, ByVal text As String, Optional ByVal leave As Boolean = True)
         g.CurrentCell = g.Rows(row).Cells(col)
         g.BeginEdit(True)
         For Each c In text
             Send(g.EditingControl, &H102, AscW(c))
         Next
-        g.EndEdit()
+        If leave Then g.EndEdit()
         Application.DoEvents()
     End Sub
 
@@ -37,11 +38,13 @@ Public Class TableFormsTests
         f.BindingNavigatorAddNewItem.PerformClick()
         Type(g, 2, "MATRICULDataGridViewTextBoxColumn", "f-gabc")
         Type(g, 2, "TYPEDataGridViewTextBoxColumn", "dr400")
+        ' The last value still being typed is saved too.
+        Type(g, 2, "HEURE_DC", "90", False)
         f.EnregistrerToolStripButton.PerformClick()
         Assert.Equal("DR400", Db.Exec("SELECT T_YPE FROM avion WHERE MATRICUL = 'F-GABC'"))
+        Assert.Equal(90.0, Db.Exec("SELECT HEURE_DC FROM avion WHERE MATRICUL = 'F-GABC'"))
 
-        ' An edit, and a delete refused then confirmed, saved on closing.
-        Type(g, 0, "CLUBDataGridViewTextBoxColumn", "aeroclub")
+        ' A delete refused then confirmed, and an edit still being typed, saved on closing.
         g.CurrentCell = g.Rows(1).Cells(0)
         Using p As New Prompts(DialogResult.No, DialogResult.Yes)
             f.BindingNavigatorDeleteItem.PerformClick()
@@ -49,6 +52,7 @@ Public Class TableFormsTests
             f.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(2, p.Shown.Count)
         End Using
+        Type(g, 0, "CLUBDataGridViewTextBoxColumn", "aeroclub", False)
         f.Close()
         Assert.Equal("AEROCLUB", Db.Exec("SELECT CLUB FROM avion WHERE MATRICUL = 'F-AAAA'"))
         Assert.Equal(2L, Db.Exec("SELECT COUNT(*) FROM avion"))
