@@ -16,6 +16,8 @@ Public Class SaisieAirport
 
     Private Sub SaisieAirport_FormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.FormClosing
         ' Commits the grid's pending cell edit before saving.
+        ' Mono's Validate does nothing: the grid's EndEdit pushes the cell, as .NET's Validate does.
+        Me.DataGridView1.EndEdit()
         Me.Validate()
         Me.AirportBindingSource.EndEdit()
         ' Only the Airport and Pays adapters are set, so only those tables are saved.

@@ -82,7 +82,6 @@ Public Class TableFormsTests
         Type(g, 2, "CodePaysDataGridViewTextBoxColumn", "FR")
         Type(g, 2, "OACIDataGridViewTextBoxColumn", "LFPB")
         Type(g, 2, "LibelleDataGridViewTextBoxColumn", "Le Bourget")
-        Type(g, 0, "LibelleDataGridViewTextBoxColumn", "Roissy")
         g.CurrentCell = g.Rows(1).Cells(0)
         Using p As New Prompts(DialogResult.No, DialogResult.Yes)
             f.BindingNavigatorDeleteItem.PerformClick()
@@ -90,6 +89,8 @@ Public Class TableFormsTests
             f.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(2, p.Shown.Count)
         End Using
+        ' A name still being typed is saved on closing.
+        Type(g, 0, "LibelleDataGridViewTextBoxColumn", "Roissy", False)
         f.Close()
         Assert.Equal("Le Bourget", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPB'"))
         Assert.Equal("Roissy", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPG'"))
