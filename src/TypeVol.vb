@@ -7,6 +7,9 @@ Public Class TypeVol
 
     Private Sub TypeVol_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
+        ' .NET validates the focused grid before FormClosing, which ends the cell being typed and so
+        ' sets modifvalid; Mono does not.
+        Me.DataGridView1.EndEdit()
         If modifvalid Then
             Dim MsgRep As MsgBoxResult
             MsgRep = MsgBox("Vous n'avez pas enregistré les modifications, voulez vous quitter ?", MsgBoxStyle.OkCancel)
@@ -51,6 +54,8 @@ Public Class TypeVol
 
         ' Validate and EndEdit push the pending cell edit into the data row first; without them
         ' UpdateAll would miss the last edit.
+        ' Mono's Validate does nothing: the grid's EndEdit pushes the cell, as .NET's Validate does.
+        Me.DataGridView1.EndEdit()
         Me.Validate()
         Me.TypeVolBindingSource.EndEdit()
         Me.TableAdapterManager1.UpdateAll(Me.Carnet_de_volDataSet)

@@ -129,6 +129,17 @@ Public Class TableFormsTests
         f.BindingNavigatorDeleteItem.PerformClick()
         f.EnregistrerToolStripButton.PerformClick()
         Assert.Equal(0L, Db.Exec("SELECT COUNT(*) FROM TypeVol WHERE Libelle = 'Remorquage'"))
+
+        ' A value still being typed: Enregistrer saves it, and leaving with one asks first.
+        Type(g, 0, "NbAtterroDataGridViewTextBoxColumn", "3", False)
+        f.EnregistrerToolStripButton.PerformClick()
+        Assert.Equal(3L, Db.Exec("SELECT Nb_Atterro FROM TypeVol WHERE Libelle = 'Vol Local'"))
+        Type(g, 0, "NbAtterroDataGridViewTextBoxColumn", "1", False)
+        Using p As New Prompts(DialogResult.Cancel)
+            f.Close()
+            Assert.Equal(1, p.Shown.Count)
+        End Using
+        f.EnregistrerToolStripButton.PerformClick()
         Using p As New Prompts()
             f.Close()
             Assert.Empty(p.Shown)
