@@ -12,6 +12,8 @@ Public Class Livre
 
     Private Sub Livre_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
         ' Validate and EndEdit commit the pending cell edit to the table before it is saved.
+        ' Mono's Validate does nothing: the grid's EndEdit pushes the cell, as .NET's Validate does.
+        Me.DataGridView1.EndEdit()
         Me.Validate()
         Me.LivreBindingSource.EndEdit()
         Me.TableAdapterManager1.UpdateAll(Me.Carnet_de_volDataSet)

@@ -178,8 +178,11 @@ Public Class TableFormsTests
             Assert.Equal(3, p.Shown.Count)
             Assert.StartsWith("Ce n'est pas un mouvement", p.Shown(0))
         End Using
+        ' A line's nature still being typed is saved on closing.
+        Type(g, 1, "NATUREDataGridViewTextBoxColumn", "Cotisation", False)
         f.Close()
         Assert.Equal("100.0 90.0", Db.Exec("SELECT group_concat(SOLDE, ' ') FROM (SELECT SOLDE FROM Livre ORDER BY ID)"))
+        Assert.Equal("Cotisation", Db.Exec("SELECT NATURE FROM Livre WHERE SOLDE = 90"))
         main.Dispose()
     End Sub
 
