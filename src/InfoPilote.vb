@@ -5,6 +5,15 @@ Public Class InfoPilote
 
         Dim intResult As Integer = 0
 
+        ' Mono's Binding drops the formattingEnabled argument the designer gives (.NET keeps it), so a
+        ' value a control refuses (a date as Text, an empty date) throws out of the push and leaves the
+        ' row's other bindings unset, instead of failing alone; it is set again here.
+        For Each c As Control In Me.Controls
+            For Each b As Binding In c.DataBindings
+                b.FormattingEnabled = True
+            Next
+        Next
+
         'Table Pilote
         intResult = Me.PiloteTableAdapter1.Fill(Me.Carnet_de_volDataSet.Pilote)
 

@@ -198,9 +198,13 @@ Public Class TableFormsTests
         f.Nompilote.Text = "DUPONT"
         f.LBPrenom.Focus()
         f.LBPrenom.Text = "Jean"
+        f.DateNaissance.Focus()
+        f.DateNaissance.Value = New Date(1980, 3, 15)
+        f.CBTypeLicence.Focus()
+        f.CBTypeLicence.SelectedItem = "CPL"
         f.TextBox1.Focus()
         f.EnregistrerToolStripButton.PerformClick()
-        Assert.Equal("DUPONT Jean", Db.Exec("SELECT Nom || ' ' || Prenom FROM Pilote"))
+        Assert.Equal("DUPONT Jean 1980-03-15 CPL", Db.Exec("SELECT Nom || ' ' || Prenom || ' ' || date(DateNaissance) || ' ' || TypeLicence FROM Pilote"))
 
         ' Closing asks first: No stays, Yes closes.
         Using p As New Prompts(DialogResult.No, DialogResult.Yes)
@@ -210,6 +214,15 @@ Public Class TableFormsTests
             Assert.True(f.IsDisposed)
         End Using
         Assert.Equal(1L, Db.Exec("SELECT COUNT(*) FROM Pilote"))
+
+        ' Opened again, it shows the saved details.
+        main.ToolStripButton10.PerformClick()
+        f = App.Forms.InfoPilote
+        Assert.Equal(New Date(1980, 3, 15), f.DateNaissance.Value)
+        Assert.Equal("CPL", f.CBTypeLicence.Text)
+        Using p As New Prompts(DialogResult.Yes)
+            f.Close()
+        End Using
         main.Dispose()
     End Sub
 
