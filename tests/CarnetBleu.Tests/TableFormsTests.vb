@@ -12,14 +12,15 @@ Public Class TableFormsTests
         GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, args)
     End Sub
 
-    ' Types text into a grid cell through its editor, key by key as the user does, and leaves the cell.
-    Private Shared Sub Type(ByVal g As DataGridView, ByVal row As Integer, ByVal col As String, ByVal text As String)
+    ' Types text into a grid cell through its editor, key by key as the user does, and leaves the cell
+    ' (or, with leave False, stays in it, the edit still open).
+    Private Shared Sub Type(ByVal g As DataGridView, ByVal row As Integer, ByVal col As String, ByVal text As String, Optional ByVal leave As Boolean = True)
         g.CurrentCell = g.Rows(row).Cells(col)
         g.BeginEdit(True)
         For Each c In text
             Send(g.EditingControl, &H102, AscW(c))
         Next
-        g.EndEdit()
+        If leave Then g.EndEdit()
         Application.DoEvents()
     End Sub
 
@@ -37,11 +38,13 @@ Public Class TableFormsTests
         f.BindingNavigatorAddNewItem.PerformClick()
         Type(g, 2, "MATRICULDataGridViewTextBoxColumn", "f-gabc")
         Type(g, 2, "TYPEDataGridViewTextBoxColumn", "dr400")
+        ' The last value still being typed is saved too.
+        Type(g, 2, "HEURE_DC", "90", False)
         f.EnregistrerToolStripButton.PerformClick()
         Assert.Equal("DR400", Db.Exec("SELECT T_YPE FROM avion WHERE MATRICUL = 'F-GABC'"))
+        Assert.Equal(90.0, Db.Exec("SELECT HEURE_DC FROM avion WHERE MATRICUL = 'F-GABC'"))
 
-        ' An edit, and a delete refused then confirmed, saved on closing.
-        Type(g, 0, "CLUBDataGridViewTextBoxColumn", "aeroclub")
+        ' A delete refused then confirmed, and an edit still being typed, saved on closing.
         g.CurrentCell = g.Rows(1).Cells(0)
         Using p As New Prompts(DialogResult.No, DialogResult.Yes)
             f.BindingNavigatorDeleteItem.PerformClick()
@@ -49,6 +52,7 @@ Public Class TableFormsTests
             f.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(2, p.Shown.Count)
         End Using
+        Type(g, 0, "CLUBDataGridViewTextBoxColumn", "aeroclub", False)
         f.Close()
         Assert.Equal("AEROCLUB", Db.Exec("SELECT CLUB FROM avion WHERE MATRICUL = 'F-AAAA'"))
         Assert.Equal(2L, Db.Exec("SELECT COUNT(*) FROM avion"))
@@ -78,7 +82,6 @@ Public Class TableFormsTests
         Type(g, 2, "CodePaysDataGridViewTextBoxColumn", "FR")
         Type(g, 2, "OACIDataGridViewTextBoxColumn", "LFPB")
         Type(g, 2, "LibelleDataGridViewTextBoxColumn", "Le Bourget")
-        Type(g, 0, "LibelleDataGridViewTextBoxColumn", "Roissy")
         g.CurrentCell = g.Rows(1).Cells(0)
         Using p As New Prompts(DialogResult.No, DialogResult.Yes)
             f.BindingNavigatorDeleteItem.PerformClick()
@@ -86,6 +89,8 @@ Public Class TableFormsTests
             f.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(2, p.Shown.Count)
         End Using
+        ' A name still being typed is saved on closing.
+        Type(g, 0, "LibelleDataGridViewTextBoxColumn", "Roissy", False)
         f.Close()
         Assert.Equal("Le Bourget", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPB'"))
         Assert.Equal("Roissy", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPG'"))
@@ -124,6 +129,17 @@ Public Class TableFormsTests
         f.BindingNavigatorDeleteItem.PerformClick()
         f.EnregistrerToolStripButton.PerformClick()
         Assert.Equal(0L, Db.Exec("SELECT COUNT(*) FROM TypeVol WHERE Libelle = 'Remorquage'"))
+
+        ' A value still being typed: Enregistrer saves it, and leaving with one asks first.
+        Type(g, 0, "NbAtterroDataGridViewTextBoxColumn", "3", False)
+        f.EnregistrerToolStripButton.PerformClick()
+        Assert.Equal(3L, Db.Exec("SELECT Nb_Atterro FROM TypeVol WHERE Libelle = 'Vol Local'"))
+        Type(g, 0, "NbAtterroDataGridViewTextBoxColumn", "1", False)
+        Using p As New Prompts(DialogResult.Cancel)
+            f.Close()
+            Assert.Equal(1, p.Shown.Count)
+        End Using
+        f.EnregistrerToolStripButton.PerformClick()
         Using p As New Prompts()
             f.Close()
             Assert.Empty(p.Shown)
@@ -162,8 +178,11 @@ Public Class TableFormsTests
             Assert.Equal(3, p.Shown.Count)
             Assert.StartsWith("Ce n'est pas un mouvement", p.Shown(0))
         End Using
+        ' A line's nature still being typed is saved on closing.
+        Type(g, 1, "NATUREDataGridViewTextBoxColumn", "Cotisation", False)
         f.Close()
         Assert.Equal("100.0 90.0", Db.Exec("SELECT group_concat(SOLDE, ' ') FROM (SELECT SOLDE FROM Livre ORDER BY ID)"))
+        Assert.Equal("Cotisation", Db.Exec("SELECT NATURE FROM Livre WHERE SOLDE = 90"))
         main.Dispose()
     End Sub
 
@@ -179,9 +198,13 @@ Public Class TableFormsTests
         f.Nompilote.Text = "DUPONT"
         f.LBPrenom.Focus()
         f.LBPrenom.Text = "Jean"
+        f.DateNaissance.Focus()
+        f.DateNaissance.Value = New Date(1980, 3, 15)
+        f.CBTypeLicence.Focus()
+        f.CBTypeLicence.SelectedItem = "CPL"
         f.TextBox1.Focus()
         f.EnregistrerToolStripButton.PerformClick()
-        Assert.Equal("DUPONT Jean", Db.Exec("SELECT Nom || ' ' || Prenom FROM Pilote"))
+        Assert.Equal("DUPONT Jean 1980-03-15 CPL", Db.Exec("SELECT Nom || ' ' || Prenom || ' ' || date(DateNaissance) || ' ' || TypeLicence FROM Pilote"))
 
         ' Closing asks first: No stays, Yes closes.
         Using p As New Prompts(DialogResult.No, DialogResult.Yes)
@@ -191,6 +214,15 @@ Public Class TableFormsTests
             Assert.True(f.IsDisposed)
         End Using
         Assert.Equal(1L, Db.Exec("SELECT COUNT(*) FROM Pilote"))
+
+        ' Opened again, it shows the saved details.
+        main.ToolStripButton10.PerformClick()
+        f = App.Forms.InfoPilote
+        Assert.Equal(New Date(1980, 3, 15), f.DateNaissance.Value)
+        Assert.Equal("CPL", f.CBTypeLicence.Text)
+        Using p As New Prompts(DialogResult.Yes)
+            f.Close()
+        End Using
         main.Dispose()
     End Sub
 
