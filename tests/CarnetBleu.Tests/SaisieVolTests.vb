@@ -253,7 +253,8 @@ Public Class SaisieVolTests
     End Sub
 
     ' A Navigation flown in dual (PE) on the second aircraft: both aerodromes, the instructor, the
-    ' dual time and its cost at the aircraft's dual rate; Button3 opens the flight types.
+    ' dual time and its cost at the aircraft's dual rate; Button3 opens the flight types. Opened
+    ' again, the line shows its instructor.
     <Fact>
     Public Sub Navigation_in_dual()
         Dim c = OpenWithAircraft()
@@ -279,6 +280,8 @@ Public Class SaisieVolTests
         Assert.Equal({"C172", "225"}, {s.Typeavion.Text, s.MTCout.Text})
         Save(c, s)
         Assert.Equal("FHXYZ PE DUPONT LFPN LFOB Instructeur : DUPONT 1.15 1h 15m 1.15 2.0 2 225.0", Line("MATRICULE || ' ' || FONCTION || ' ' || INSTRUCTEUR || ' ' || ADDCB || ' ' || ADACB || ' ' || OBSERVATIONS || ' ' || JDC || ' ' || JDCtxt || ' ' || TJ_DC || ' ' || ATTERRO || ' ' || T_ATT || ' ' || COUT", 6, 1))
+        DoubleClick(c, 0)
+        Assert.Equal("DUPONT", Entry().cbinstructeur.Text)
     End Sub
 
     ' A flight given as instructor (I), which has no rate: saved at cost 0 with the student's name,
