@@ -144,7 +144,7 @@ Partial Public Class SaisieVol
             nwsolde = Format(solden - MTCout.Text, "0000000.00") 'on soustrait le montant du vol 
             ' on met lma table livre à jour à partir du monid de la ligne actuelle du cdv
             ' il faut modifier le solde de la ligne du débit du vol
-            ligliv = LivreTableAdapter1.GetDataByPagLigne(cdv.pagenum, cdv.monid + 1).Rows(0)
+            ligliv = LivreTableAdapter1.GetDataByPagLigne(cdv.pagenum, cdv.monid + 1, cdv.nocarnet).Rows(0)
             ligliv.DEBIT = MTCout.Text
             ligliv.D_ATE = Datevol.Text
             ligliv.SOLDE = nwsolde

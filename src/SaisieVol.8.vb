@@ -223,7 +223,7 @@ Partial Public Class SaisieVol
     ''' <summary>
     ''' Works on times written as hours, separator, minutes, where the part after the separator
     ''' counts minutes, not hundredths. With "+" the result is valtps2 plus valtps1; with "-" it is
-    ''' valtps2 minus valtps1. When valtps1 is empty, valtps2 alone is returned.
+    ''' valtps1 minus valtps2 (the total less a time). When valtps1 is empty, valtps2 alone is returned.
     ''' </summary>
     Private Sub calcul_tps_carsep(ByRef total As String, ByVal valtps1 As String, ByVal valtps2 As String, ByVal carsep As String, Optional ByVal Signe As Char = "+"c)
         ' Calcul d'un temps par addition ou soustraction
@@ -287,13 +287,13 @@ Partial Public Class SaisieVol
             End If
         ElseIf valtps1 <> "0.00" And valtps1 <> "0h00" Then
             tabval1 = Split(valtps22, carsep, , vbBinaryCompare)
-            heure1 = heure1 + Val(tabval1(0))
-            If tabval1(1).Length = 1 Then min1 = min1 + (Val(tabval1(1)) * 10) Else min1 = min1 + Val(tabval1(1))
+            heure1 = heure1 - Val(tabval1(0))
+            If tabval1(1).Length = 1 Then min1 = min1 - (Val(tabval1(1)) * 10) Else min1 = min1 - Val(tabval1(1))
 
             If valtps11 <> "" Then
                 tabval2 = Split(valtps11, carsep, , vbBinaryCompare)
-                heure1 = heure1 - Val(tabval2(0))
-                If tabval2(1).Length = 1 Then min1 = min1 - (tabval2(1) * 10) Else min1 = min1 - tabval2(1)
+                heure1 = heure1 + Val(tabval2(0))
+                If tabval2(1).Length = 1 Then min1 = min1 + (tabval2(1) * 10) Else min1 = min1 + tabval2(1)
             End If
 
             ' Only one hour is borrowed, e.g. "1.10" - "0.45" gives 1 hour and -35 minutes,

@@ -99,7 +99,7 @@ Partial Class TypeVol
         Me.TypeAtterroDataGridViewTextBoxColumn.DataPropertyName = "Type_Atterro"
         Me.TypeAtterroDataGridViewTextBoxColumn.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.ComboBox
         Me.TypeAtterroDataGridViewTextBoxColumn.HeaderText = "Type Atterrissage"
-        Me.TypeAtterroDataGridViewTextBoxColumn.Items.AddRange(New Object() {"Normal", "Amerrissage", "Montagne Neige", "Montagne Roue"})
+        Me.TypeAtterroDataGridViewTextBoxColumn.Items.AddRange(New Object() {"Normal", "Amerrissage", "Montagne neige", "Montagne roues"})
         Me.TypeAtterroDataGridViewTextBoxColumn.Name = "TypeAtterroDataGridViewTextBoxColumn"
         Me.TypeAtterroDataGridViewTextBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.TypeAtterroDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic

@@ -191,10 +191,11 @@ Namespace Carnet_de_volDataSetTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT ID, P_AGE, LIGNE, D_ATE, NATURE, DEBIT, CREDIT, SOLDE, REF, REGUL, NMRCARNET FROM Livre WHERE (P_AGE = ?) AND (LIGNE = ?) ORDER BY ID DESC"
+            Me._commandCollection(2).CommandText = "SELECT ID, P_AGE, LIGNE, D_ATE, NATURE, DEBIT, CREDIT, SOLDE, REF, REGUL, NMRCARNET FROM Livre WHERE (P_AGE = ?) AND (LIGNE = ?) AND (NMRCARNET = ?) ORDER BY ID DESC"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("P_AGE", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "P_AGE", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("LIGNE", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "LIGNE", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NMRCARNET", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NMRCARNET", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -252,7 +253,7 @@ Namespace Carnet_de_volDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDataByPagLigne(ByVal P_AGE As Global.System.Nullable(Of Integer), ByVal LIGNE As Global.System.Nullable(Of Integer)) As Carnet_de_volDataSet.LivreDataTable
+        Public Overloads Overridable Function GetDataByPagLigne(ByVal P_AGE As Global.System.Nullable(Of Integer), ByVal LIGNE As Global.System.Nullable(Of Integer), ByVal NMRCARNET As String) As Carnet_de_volDataSet.LivreDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(2)
             If (P_AGE.HasValue = true) Then
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(P_AGE.Value,Integer)
@@ -263,6 +264,11 @@ Namespace Carnet_de_volDataSetTableAdapters
                 Me.Adapter.SelectCommand.Parameters(1).Value = CType(LIGNE.Value,Integer)
             Else
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (NMRCARNET Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(NMRCARNET,String)
             End If
             Dim dataTable As Carnet_de_volDataSet.LivreDataTable = New Carnet_de_volDataSet.LivreDataTable()
             Me.Adapter.Fill(dataTable)

@@ -200,6 +200,33 @@ Public Class SaisieVolTests
         Assert.Equal(-330.0, Db.Exec("SELECT SOLDE FROM Livre WHERE NMRCARNET = '2'"))
     End Sub
 
+    ' "Clore la page" on page 156 of the last logbook opens logbook 2, shown in both combos; its
+    ' first flight carries the totals of page 156. A flight of logbook 1 edited afterwards updates
+    ' its own ledger line, not logbook 2's line of the same page and line.
+    <Fact>
+    Public Sub Flight_after_closing_the_last_page()
+        Logbook()
+        NewFlight(App.ShowCdv(), #1/2/2024#, "1.30")
+        Dispose()
+        Db.Flight(1, 156, 1, #3/1/2024#, 1.3, 5.3, 3)
+        Dim c = App.ShowCdv()
+        Using New Prompts(DialogResult.OK, DialogResult.Yes)
+            c.ToolStripButton11.PerformClick()
+        End Using
+        Assert.Equal({"2", "6", "2"}, {c.CBCarnet.Text, c.CBPage.Text, CStr(c.CBCarnet.Items.Count)})
+        NewFlight(c, #3/2/2024#, "1.00")
+        Assert.Equal("5.3 1.0 4", Db.Exec("SELECT TJ_DC || ' ' || TJ_SOLO || ' ' || T_ATT FROM Pagecdv WHERE NMRCARNET = 2 AND P_AGE = 6 AND LIGNE = 1"))
+
+        c.CBCarnet.Text = "1"
+        Application.DoEvents()
+        DoubleClick(c, 0)
+        Dim s = Entry()
+        Go(s.TimeJourCB, "2.00") : s.TimeJourCB.Modified = True
+        Go(s.Mtatterro)
+        Save(c, s)
+        Assert.Equal("1 240.0 -240.0|2 120.0 -300.0", Db.Exec("SELECT group_concat(NMRCARNET || ' ' || DEBIT || ' ' || SOLDE, '|') FROM Livre"))
+    End Sub
+
     ' A flight on line 2 of page 156 follows line 1 of its own logbook.
     <Fact>
     Public Sub Flight_on_page_156()
@@ -284,8 +311,28 @@ Public Class SaisieVolTests
         Assert.Equal("DUPONT", Entry().cbinstructeur.Text)
     End Sub
 
+    ' A flight type with a mountain landing on wheels, as Types lists it: the flight keeps that
+    ' landing type (its code ends in " Mr") and opens again with it.
+    <Fact>
+    Public Sub Mountain_landing()
+        Logbook()
+        Dim roues = App.Forms.TypeVol.TypeAtterroDataGridViewTextBoxColumn.Items(3)
+        Db.Exec("INSERT INTO TypeVol (Libelle, Nature, Nb_Atterro, Type_Atterro) VALUES ('Vol Montagne', 'Vol Local', 2, ?)", roues)
+        Dim c = App.ShowCdv()
+        c.NouveauVol.PerformClick()
+        Dim s = Entry()
+        Fill(s, #3/1/2024#, "1.00")
+        Go(s.CBNature) : s.CBNature.Text = "Vol Montagne"
+        Go(s.Mtatterro)
+        Save(c, s)
+        Assert.Equal("7 Mr 2.0", Line("TYPEATT || ' ' || ATTERRO", 6, 1))
+        DoubleClick(c, 0)
+        Assert.Equal("Montagne roues", Entry().ComboBox1.Text)
+    End Sub
+
     ' A flight given as instructor (I), which has no rate: saved at cost 0 with the student's name,
-    ' its instruction and simulator times in their running totals.
+    ' its instruction and simulator times in their running totals, and as ITT the total of its
+    ' time boxes, which the form shows as they are typed and changed.
     <Fact>
     Public Sub Flight_as_instructor()
         Dim c = OpenWithAircraft()
@@ -299,8 +346,10 @@ Public Class SaisieVolTests
         Go(s.CBEleve, "MARTIN")
         Go(s.TimeINSDC, "1.00")
         Go(s.TimeSIMU, "0.30")
+        Go(s.TimeINSDC, "1.10")
         Go(s.Mtatterro)
+        Assert.Equal("1.40", s.MaskedTextBox2.Text)
         Save(c, s)
-        Assert.Equal("I MARTIN 0.0 1.0 1.0 0.3 0.3", Line("FONCTION || ' ' || ELEVE || ' ' || COUT || ' ' || INSDC || ' ' || TINSDC || ' ' || SIMU || ' ' || TSIMU", 6, 1))
+        Assert.Equal("I MARTIN 0.0 1.1 1.1 0.3 0.3 1.4", Line("FONCTION || ' ' || ELEVE || ' ' || COUT || ' ' || INSDC || ' ' || TINSDC || ' ' || SIMU || ' ' || TSIMU || ' ' || ITT", 6, 1))
     End Sub
 End Class
