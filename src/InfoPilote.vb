@@ -32,6 +32,10 @@ Public Class InfoPilote
         Dim intResult As Integer = 0
         ' Validate and EndEdit commit the focused control's pending edit to the row; without them
         ' Update can miss the last change.
+        ' Mono's Validate does nothing: the focused control's bindings are written, as .NET's does.
+        For Each b As Binding In Me.ActiveControl.DataBindings
+            b.WriteValue()
+        Next
         Me.Validate()
         Me.PiloteBindingSource.EndEdit()
         intResult = Me.PiloteTableAdapter1.Update(Me.Carnet_de_volDataSet.Pilote)

@@ -34,6 +34,9 @@ Public Class SaisieAirport
         If result = MsgBoxResult.Yes Then
             'supprimer 
             If AirportBindingSource.Count > 0 Then
+                ' Mono keeps the grid editing the removed row and writes that edit into the next
+                ' row; the edit is dropped with its row, as on Windows.
+                Me.DataGridView1.CancelEdit()
                 AirportBindingSource.RemoveCurrent()
             End If
         End If

@@ -20,6 +20,9 @@ Public Class Saisie_avion
         If rep = MsgBoxResult.Yes Then
             ' RemoveAt would throw on an empty list.
             If AvionBindingSource.Count > 0 Then
+                ' Mono keeps the grid editing the removed row and writes that edit into the next
+                ' row; the edit is dropped with its row, as on Windows.
+                Me.DataGridView1.CancelEdit()
                 i = AvionBindingSource.Position.ToString
                 AvionBindingSource.RemoveAt(i)
             End If

@@ -24,6 +24,8 @@ Public Class TypeVol
 
     Private Sub TypeVol_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TypeVolTableAdapter.Fill(Me.Carnet_de_volDataSet.TypeVol)
+        ' Mono's grid raises RowsRemoved while the table fills; nothing has been changed yet.
+        modifvalid = False
 
     End Sub
 

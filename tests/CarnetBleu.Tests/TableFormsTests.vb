@@ -44,8 +44,9 @@ Public Class TableFormsTests
         Assert.Equal("DR400", Db.Exec("SELECT T_YPE FROM avion WHERE MATRICUL = 'F-GABC'"))
         Assert.Equal(90.0, Db.Exec("SELECT HEURE_DC FROM avion WHERE MATRICUL = 'F-GABC'"))
 
-        ' A delete refused then confirmed, and an edit still being typed, saved on closing.
-        g.CurrentCell = g.Rows(1).Cells(0)
+        ' A delete refused then confirmed, the row's name still being typed (it goes with the row),
+        ' and an edit still being typed, saved on closing.
+        Type(g, 1, "CLAIRDataGridViewTextBoxColumn", "XXX", False)
         Using p As New Prompts(DialogResult.No, DialogResult.Yes)
             f.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(3, f.AvionBindingSource.Count)
@@ -56,7 +57,7 @@ Public Class TableFormsTests
         f.Close()
         Assert.Equal("AEROCLUB", Db.Exec("SELECT CLUB FROM avion WHERE MATRICUL = 'F-AAAA'"))
         Assert.Equal(2L, Db.Exec("SELECT COUNT(*) FROM avion"))
-        Assert.Equal(0L, Db.Exec("SELECT COUNT(*) FROM avion WHERE MATRICUL = 'F-BBBB'"))
+        Assert.Equal(0L, Db.Exec("SELECT COUNT(*) FROM avion WHERE MATRICUL = 'F-BBBB' OR CLAIR = 'XXX'"))
         main.Dispose()
     End Sub
 
@@ -82,7 +83,7 @@ Public Class TableFormsTests
         Type(g, 2, "CodePaysDataGridViewTextBoxColumn", "FR")
         Type(g, 2, "OACIDataGridViewTextBoxColumn", "LFPB")
         Type(g, 2, "LibelleDataGridViewTextBoxColumn", "Le Bourget")
-        g.CurrentCell = g.Rows(1).Cells(0)
+        Type(g, 1, "LibelleDataGridViewTextBoxColumn", "Orly", False)
         Using p As New Prompts(DialogResult.No, DialogResult.Yes)
             f.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(3, f.AirportBindingSource.Count)
@@ -94,6 +95,7 @@ Public Class TableFormsTests
         f.Close()
         Assert.Equal("Le Bourget", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPB'"))
         Assert.Equal("Roissy", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPG'"))
+        Assert.Equal(0L, Db.Exec("SELECT COUNT(*) FROM Airport WHERE Libelle = 'Orly'"))
         Assert.Equal("EGLL LFPB LFPG", Db.Exec("SELECT group_concat(OACI, ' ') FROM (SELECT OACI FROM Airport ORDER BY OACI)"))
         main.Dispose()
     End Sub
@@ -101,6 +103,13 @@ Public Class TableFormsTests
     <Fact>
     Public Sub Flight_types_add_edit_delete_save_and_ask_before_leaving()
         Db.Fresh()
+        ' Opened and closed with nothing changed, it does not ask.
+        Using p As New Prompts()
+            App.Forms.TypeVol.Show()
+            Application.DoEvents()
+            App.Forms.TypeVol.Close()
+            Assert.Empty(p.Shown)
+        End Using
         Dim f = App.Forms.TypeVol
         f.Show()
         Application.DoEvents()
@@ -203,8 +212,14 @@ Public Class TableFormsTests
         f.CBTypeLicence.Focus()
         f.CBTypeLicence.SelectedItem = "CPL"
         f.TextBox1.Focus()
+        ' The field that still has the focus is saved too.
+        f.TextBox1.Text = "FI ULM"
         f.EnregistrerToolStripButton.PerformClick()
-        Assert.Equal("DUPONT Jean 1980-03-15 CPL", Db.Exec("SELECT Nom || ' ' || Prenom || ' ' || date(DateNaissance) || ' ' || TypeLicence FROM Pilote"))
+        Assert.Equal("DUPONT Jean 1980-03-15 CPL FI ULM", Db.Exec("SELECT Nom || ' ' || Prenom || ' ' || date(DateNaissance) || ' ' || TypeLicence || ' ' || AutresQualifs FROM Pilote"))
+        f.DateTimePicker5.Focus()
+        f.DateTimePicker5.Value = New Date(2025, 6, 30)
+        f.EnregistrerToolStripButton.PerformClick()
+        Assert.Equal("2025-06-30", Db.Exec("SELECT date(QualifIFR) FROM Pilote"))
 
         ' Closing asks first: No stays, Yes closes.
         Using p As New Prompts(DialogResult.No, DialogResult.Yes)
