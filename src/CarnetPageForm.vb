@@ -85,8 +85,8 @@ Partial Public Class cdv
                                 ' has no pages.
                                 pagenum = 6
                                 Call Maj_Page()
-                                ' The Carnet list is refilled to hold the new logbook, and both combos show it,
-                                ' as Button2_Click does.
+                                ' The Carnet list is refilled to hold the new logbook, and both
+                                ' combos show it, as Button2_Click does.
                                 vpremierefois = True
                                 Me.CarnetListeTableAdapter.Fill(Me.Carnet_de_volDataSet.CarnetListe)
                                 vpremierefois = False

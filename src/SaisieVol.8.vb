@@ -223,7 +223,8 @@ Partial Public Class SaisieVol
     ''' <summary>
     ''' Works on times written as hours, separator, minutes, where the part after the separator
     ''' counts minutes, not hundredths. With "+" the result is valtps2 plus valtps1; with "-" it is
-    ''' valtps1 minus valtps2 (the total less a time). When valtps1 is empty, valtps2 alone is returned.
+    ''' valtps1 minus valtps2 (the total less a time). When valtps1 is empty, "+" returns valtps2
+    ''' alone and "-" returns it negated.
     ''' </summary>
     Private Sub calcul_tps_carsep(ByRef total As String, ByVal valtps1 As String, ByVal valtps2 As String, ByVal carsep As String, Optional ByVal Signe As Char = "+"c)
         ' Calcul d'un temps par addition ou soustraction
