@@ -29,7 +29,13 @@ Public Class Livre
         intResultat = MessageBox.Show("Etes vous sûr de vouloir supprimer cet enregistrement ?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2, MessageBoxOptions.DefaultDesktopOnly, False)
         If intResultat = MsgBoxResult.Yes Then
             If Me.LivreBindingSource.Count > 0 Then
+                ' Mono keeps the grid editing the removed line and writes that edit into the next
+                ' line; the edit is dropped with its line, as on Windows.
+                Me.DataGridView1.CancelEdit()
                 Me.LivreBindingSource.RemoveCurrent()
+                ' Mono's grid marks the row after the removed one while the binding source
+                ' moves one further; the position follows the grid, as on Windows.
+                If Me.DataGridView1.CurrentRow IsNot Nothing Then Me.LivreBindingSource.Position = Me.DataGridView1.CurrentRow.Index
             End If
         End If
     End Sub

@@ -38,6 +38,9 @@ Public Class SaisieAirport
                 ' row; the edit is dropped with its row, as on Windows.
                 Me.DataGridView1.CancelEdit()
                 AirportBindingSource.RemoveCurrent()
+                ' Mono's grid marks the row after the removed one while the binding source
+                ' moves one further; the position follows the grid, as on Windows.
+                If Me.DataGridView1.CurrentRow IsNot Nothing Then AirportBindingSource.Position = Me.DataGridView1.CurrentRow.Index
             End If
         End If
     End Sub

@@ -25,6 +25,9 @@ Public Class Saisie_avion
                 Me.DataGridView1.CancelEdit()
                 i = AvionBindingSource.Position.ToString
                 AvionBindingSource.RemoveAt(i)
+                ' Mono's grid marks the row after the removed one while the binding source
+                ' moves one further; the position follows the grid, as on Windows.
+                If Me.DataGridView1.CurrentRow IsNot Nothing Then AvionBindingSource.Position = Me.DataGridView1.CurrentRow.Index
             End If
         End If
     End Sub

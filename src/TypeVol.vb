@@ -72,5 +72,8 @@ Public Class TypeVol
 
     Private Sub DataGridView1_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved
         modifvalid = True
+        ' Mono's grid marks the row after the removed one while the binding source moves one
+        ' further; the position follows the grid, as on Windows.
+        If DataGridView1.CurrentRow IsNot Nothing Then TypeVolBindingSource.Position = DataGridView1.CurrentRow.Index
     End Sub
 End Class

@@ -45,19 +45,20 @@ Public Class TableFormsTests
         Assert.Equal(90.0, Db.Exec("SELECT HEURE_DC FROM avion WHERE MATRICUL = 'F-GABC'"))
 
         ' A delete refused then confirmed, the row's name still being typed (it goes with the row),
-        ' and an edit still being typed, saved on closing.
-        Type(g, 1, "CLAIRDataGridViewTextBoxColumn", "XXX", False)
-        Using p As New Prompts(DialogResult.No, DialogResult.Yes)
+        ' then the row marked after it deleted, and an edit still being typed, saved on closing.
+        Type(g, 0, "CLAIRDataGridViewTextBoxColumn", "XXX", False)
+        Using p As New Prompts(DialogResult.No, DialogResult.Yes, DialogResult.Yes)
             f.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(3, f.AvionBindingSource.Count)
             f.BindingNavigatorDeleteItem.PerformClick()
-            Assert.Equal(2, p.Shown.Count)
+            Assert.Equal(DBNull.Value, g.Rows(0).Cells("CLAIRDataGridViewTextBoxColumn").Value)
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(3, p.Shown.Count)
         End Using
         Type(g, 0, "CLUBDataGridViewTextBoxColumn", "aeroclub", False)
         f.Close()
-        Assert.Equal("AEROCLUB", Db.Exec("SELECT CLUB FROM avion WHERE MATRICUL = 'F-AAAA'"))
-        Assert.Equal(2L, Db.Exec("SELECT COUNT(*) FROM avion"))
-        Assert.Equal(0L, Db.Exec("SELECT COUNT(*) FROM avion WHERE MATRICUL = 'F-BBBB' OR CLAIR = 'XXX'"))
+        Assert.Equal("AEROCLUB", Db.Exec("SELECT CLUB FROM avion WHERE MATRICUL = 'F-GABC'"))
+        Assert.Equal(1L, Db.Exec("SELECT COUNT(*) FROM avion"))
         main.Dispose()
     End Sub
 
@@ -65,38 +66,40 @@ Public Class TableFormsTests
     Public Sub Airports_filter_add_edit_delete_save_on_closing()
         Dim main = App.OpenCdv()
         Db.Exec("INSERT INTO Pays (Code, lb_FR) VALUES ('FR', 'France')")
-        For Each a In {"LFPG", "LFPO", "EGLL"}
+        For Each a In {"LFPA", "LFPG", "LFPO", "EGLL"}
             Db.Exec("INSERT INTO Airport (Code_Pays, OACI, Libelle) VALUES ('FR', ?, ?)", a, a & " ville")
         Next
         main.ToolStripButton6.PerformClick()
         Dim f = App.Forms.SaisieAirport
         Dim g = f.DataGridView1
         Assert.Equal(1, f.PaysBindingSource.Count)
-        Assert.Equal(3, f.AirportBindingSource.Count)
+        Assert.Equal(4, f.AirportBindingSource.Count)
 
         ' The OACI filter, as it is typed.
         f.ToolStripTBOACI.Text = "L"
         f.ToolStripTBOACI.Text = "LFP"
-        Assert.Equal(2, g.Rows.Count)
+        Assert.Equal(3, g.Rows.Count)
 
         f.BindingNavigatorAddNewItem.PerformClick()
-        Type(g, 2, "CodePaysDataGridViewTextBoxColumn", "FR")
-        Type(g, 2, "OACIDataGridViewTextBoxColumn", "LFPB")
-        Type(g, 2, "LibelleDataGridViewTextBoxColumn", "Le Bourget")
-        Type(g, 1, "LibelleDataGridViewTextBoxColumn", "Orly", False)
-        Using p As New Prompts(DialogResult.No, DialogResult.Yes)
+        Type(g, 3, "CodePaysDataGridViewTextBoxColumn", "FR")
+        Type(g, 3, "OACIDataGridViewTextBoxColumn", "LFPB")
+        Type(g, 3, "LibelleDataGridViewTextBoxColumn", "Le Bourget")
+        ' The first row deleted with its name still being typed, then the row marked after it.
+        Type(g, 0, "LibelleDataGridViewTextBoxColumn", "XXX", False)
+        Using p As New Prompts(DialogResult.No, DialogResult.Yes, DialogResult.Yes)
             f.BindingNavigatorDeleteItem.PerformClick()
-            Assert.Equal(3, f.AirportBindingSource.Count)
+            Assert.Equal(4, f.AirportBindingSource.Count)
             f.BindingNavigatorDeleteItem.PerformClick()
-            Assert.Equal(2, p.Shown.Count)
+            Assert.Equal("LFPG ville", g.Rows(0).Cells("LibelleDataGridViewTextBoxColumn").Value)
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(3, p.Shown.Count)
         End Using
         ' A name still being typed is saved on closing.
-        Type(g, 0, "LibelleDataGridViewTextBoxColumn", "Roissy", False)
+        Type(g, 0, "LibelleDataGridViewTextBoxColumn", "Orly", False)
         f.Close()
         Assert.Equal("Le Bourget", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPB'"))
-        Assert.Equal("Roissy", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPG'"))
-        Assert.Equal(0L, Db.Exec("SELECT COUNT(*) FROM Airport WHERE Libelle = 'Orly'"))
-        Assert.Equal("EGLL LFPB LFPG", Db.Exec("SELECT group_concat(OACI, ' ') FROM (SELECT OACI FROM Airport ORDER BY OACI)"))
+        Assert.Equal("Orly", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPO'"))
+        Assert.Equal("EGLL LFPB LFPO", Db.Exec("SELECT group_concat(OACI, ' ') FROM (SELECT OACI FROM Airport ORDER BY OACI)"))
         main.Dispose()
     End Sub
 
@@ -119,6 +122,10 @@ Public Class TableFormsTests
         f.BindingNavigatorAddNewItem.PerformClick()
         Type(g, 6, "Libelle", "Remorquage")
         Type(g, 6, "NbAtterroDataGridViewTextBoxColumn", "1")
+        For Each t In {"Voltige", "Largage"}
+            f.BindingNavigatorAddNewItem.PerformClick()
+            Type(g, g.Rows.Count - 1, "Libelle", t)
+        Next
         Type(g, 0, "NbAtterroDataGridViewTextBoxColumn", "2")
         ' Leaving with unsaved changes asks: Cancel stays.
         Using p As New Prompts(DialogResult.Cancel)
@@ -127,17 +134,19 @@ Public Class TableFormsTests
         End Using
         Assert.False(f.IsDisposed)
         f.EnregistrerToolStripButton.PerformClick()
-        Assert.Equal(7L, Db.Exec("SELECT COUNT(*) FROM TypeVol"))
+        Assert.Equal(9L, Db.Exec("SELECT COUNT(*) FROM TypeVol"))
         Assert.Equal(2L, Db.Exec("SELECT Nb_Atterro FROM TypeVol WHERE Libelle = 'Vol Local'"))
 
-        ' The six built-in types cannot be deleted; the others can.
+        ' The six built-in types cannot be deleted; the others can, each the one marked, also after
+        ' a delete.
         g.CurrentCell = g.Rows(3).Cells(0)
         Assert.False(f.BindingNavigatorDeleteItem.Available)
         g.CurrentCell = g.Rows(6).Cells(0)
         Assert.True(f.BindingNavigatorDeleteItem.Available)
         f.BindingNavigatorDeleteItem.PerformClick()
+        f.BindingNavigatorDeleteItem.PerformClick()
         f.EnregistrerToolStripButton.PerformClick()
-        Assert.Equal(0L, Db.Exec("SELECT COUNT(*) FROM TypeVol WHERE Libelle = 'Remorquage'"))
+        Assert.Equal("Largage", Db.Exec("SELECT group_concat(Libelle) FROM TypeVol WHERE Code > 6"))
 
         ' A value still being typed: Enregistrer saves it, and leaving with one asks first.
         Type(g, 0, "NbAtterroDataGridViewTextBoxColumn", "3", False)
@@ -159,39 +168,43 @@ Public Class TableFormsTests
     <Fact>
     Public Sub Ledger_balance_delete_and_save_on_closing()
         Dim main = App.OpenCdv()
-        ' A flight's line (its page and line) and an adjustment line.
-        Db.Exec("INSERT INTO Livre (P_AGE, LIGNE, NATURE, DEBIT, SOLDE) VALUES (6, 1, 'Vol Local', 100, 100)")
-        Db.Exec("INSERT INTO Livre (NATURE, CREDIT, SOLDE) VALUES ('Versement', '40', 60)")
+        ' Two adjustment lines and a flight's line (its page and line).
+        Db.Exec("INSERT INTO Livre (NATURE, DEBIT, SOLDE) VALUES ('Frais', 10, 10)")
+        Db.Exec("INSERT INTO Livre (NATURE, CREDIT, SOLDE) VALUES ('Versement', '40', -30)")
+        Db.Exec("INSERT INTO Livre (P_AGE, LIGNE, NATURE, DEBIT, SOLDE) VALUES (6, 1, 'Vol Local', 100, 70)")
         main.ToolStripButton7.PerformClick()
         Dim f = App.Forms.Livre
         Dim g = f.DataGridView1
-        Assert.Equal(1, f.LivreBindingSource.Position)
+        Assert.Equal(2, f.LivreBindingSource.Position)
 
         ' A new line: its balance follows the line before.
         f.BindingNavigatorAddNewItem.PerformClick()
-        Type(g, 2, "DEBITDataGridViewTextBoxColumn", "30")
-        Assert.Equal(90.0, g.Rows(2).Cells("SOLDEDataGridViewTextBoxColumn").Value)
+        Type(g, 3, "DEBITDataGridViewTextBoxColumn", "30")
+        Assert.Equal(100.0, g.Rows(3).Cells("SOLDEDataGridViewTextBoxColumn").Value)
         Type(g, 1, "CREDITDataGridViewTextBoxColumn", "50")
-        Assert.Equal(50.0, g.Rows(1).Cells("SOLDEDataGridViewTextBoxColumn").Value)
+        Assert.Equal(-40.0, g.Rows(1).Cells("SOLDEDataGridViewTextBoxColumn").Value)
 
-        ' A flight's line is refused; the adjustment line goes after its confirmation only.
-        Using p As New Prompts(DialogResult.OK, DialogResult.No, DialogResult.Yes)
-            g.CurrentCell = g.Rows(0).Cells(3)
+        ' A flight's line is refused; an adjustment line goes after its confirmation only, with
+        ' its nature still being typed; then the line marked after it goes, not the flight's.
+        Using p As New Prompts(DialogResult.OK, DialogResult.No, DialogResult.Yes, DialogResult.Yes)
+            g.CurrentCell = g.Rows(2).Cells(3)
             f.BindingNavigatorDeleteItem.PerformClick()
-            Assert.Equal(3, f.LivreBindingSource.Count)
-            g.CurrentCell = g.Rows(1).Cells(3)
+            Assert.Equal(4, f.LivreBindingSource.Count)
+            Type(g, 0, "NATUREDataGridViewTextBoxColumn", "XXX", False)
             f.BindingNavigatorDeleteItem.PerformClick()
-            Assert.Equal(3, f.LivreBindingSource.Count)
+            Assert.Equal(4, f.LivreBindingSource.Count)
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal("Versement", g.Rows(0).Cells("NATUREDataGridViewTextBoxColumn").Value)
             f.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(2, f.LivreBindingSource.Count)
-            Assert.Equal(3, p.Shown.Count)
+            Assert.Equal(4, p.Shown.Count)
             Assert.StartsWith("Ce n'est pas un mouvement", p.Shown(0))
         End Using
         ' A line's nature still being typed is saved on closing.
         Type(g, 1, "NATUREDataGridViewTextBoxColumn", "Cotisation", False)
         f.Close()
-        Assert.Equal("100.0 90.0", Db.Exec("SELECT group_concat(SOLDE, ' ') FROM (SELECT SOLDE FROM Livre ORDER BY ID)"))
-        Assert.Equal("Cotisation", Db.Exec("SELECT NATURE FROM Livre WHERE SOLDE = 90"))
+        Assert.Equal("70.0 100.0", Db.Exec("SELECT group_concat(SOLDE, ' ') FROM (SELECT SOLDE FROM Livre ORDER BY ID)"))
+        Assert.Equal("Cotisation", Db.Exec("SELECT NATURE FROM Livre WHERE SOLDE = 100"))
         main.Dispose()
     End Sub
 
