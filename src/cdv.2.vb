@@ -324,7 +324,8 @@ Partial Public Class cdv
                 Maj_Page()
             End If
         Else
-            If pagenum = 156 Then
+            ' Page 156 continues on page 6 of the next logbook, where there is one.
+            If pagenum = 156 And nocarnet < maxcarnet Then
                 nocarnet = nocarnet + 1
                 pagenum = 6
             Else

@@ -92,6 +92,12 @@ Public Class CdvTests
         Assert.Equal({1, 6}, {CInt(f.nocarnet), f.pagenum})
         Assert.Equal({"1", "6"}, {f.CBCarnet.Text, f.CBPage.Text})
         Assert.Equal(1.3, f.DataGridView15.Rows(0).Cells("JDCDataGridViewTextBoxColumn6").Value)
+        ' Page 156 of the last logbook, not full: the next spread leaves the page as it is.
+        f.CBCarnet.SelectedIndex = 1
+        f.CBPage.SelectedIndex = f.CBPage.Items.Count - 1
+        f.Button2.PerformClick()
+        Assert.Equal({2, 156}, {CInt(f.nocarnet), f.pagenum})
+        Assert.Equal({"2", "156"}, {f.CBCarnet.Text, f.CBPage.Text})
         Fermer(f)
     End Sub
 
