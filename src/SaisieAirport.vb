@@ -24,6 +24,14 @@ Public Class SaisieAirport
         TableAdapterManager1.UpdateAll(Me.Carnet_de_volDataSet)
     End Sub
 
+    Private Sub AirportBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles AirportBindingSource.ListChanged
+        ' Mono's grid adds a row for each ItemAdded, also for the second one that a new row raises
+        ' when it is committed, and its BindingSource.AddNew stays on the marked row; the grid keeps
+        ' the list's rows and the new row is marked, as on Windows.
+        If Me.DataGridView1.Rows.Count > Me.AirportBindingSource.Count Then Me.DataGridView1.Rows.RemoveAt(Me.DataGridView1.Rows.Count - 1)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.AirportBindingSource.Position = e.NewIndex
+    End Sub
+
     ''' <summary>
     ''' The navigator's DeleteItem is unset, so this handler is the only delete path; No is the
     ''' default answer.

@@ -49,6 +49,14 @@ Public Class Saisie_avion
         Me.TableAdapterManager1.UpdateAll(Me.Carnet_de_volDataSet)
     End Sub
 
+    Private Sub AvionBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles AvionBindingSource.ListChanged
+        ' Mono's grid adds a row for each ItemAdded, also for the second one that a new row raises
+        ' when it is committed, and its BindingSource.AddNew stays on the marked row; the grid keeps
+        ' the list's rows and the new row is marked, as on Windows.
+        If Me.DataGridView1.Rows.Count > AvionBindingSource.Count Then Me.DataGridView1.Rows.RemoveAt(Me.DataGridView1.Rows.Count - 1)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then AvionBindingSource.Position = e.NewIndex
+    End Sub
+
     Private Sub DataGridView1_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
         ' Only text columns get a TextBox editor; the simulator checkbox column does not.
         If TypeOf e.Control Is TextBox Then

@@ -70,6 +70,20 @@ Public Class TypeVol
         modifvalid = True
     End Sub
 
+    Private Sub TypeVolBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TypeVolBindingSource.ListChanged
+        ' Mono's grid adds a row for each ItemAdded, also for the second one that a new row raises
+        ' when it is committed, and its BindingSource.AddNew stays on the marked row; the grid keeps
+        ' the list's rows and the new row is marked, as on Windows.
+        If DataGridView1.Rows.Count > TypeVolBindingSource.Count Then DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 1)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then TypeVolBindingSource.Position = e.NewIndex
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' Runs before the navigator's own delete. Mono keeps the grid editing the removed row and
+        ' writes that edit into the next row; the edit is dropped with its row, as on Windows.
+        DataGridView1.CancelEdit()
+    End Sub
+
     Private Sub DataGridView1_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved
         modifvalid = True
         ' Mono's grid marks the row after the removed one while the binding source moves one

@@ -29,35 +29,44 @@ Public Class TableFormsTests
         Dim main = App.OpenCdv()
         Db.Exec("INSERT INTO avion (MATRICUL, T_YPE) VALUES ('F-AAAA', 'C150')")
         Db.Exec("INSERT INTO avion (MATRICUL, T_YPE) VALUES ('F-BBBB', 'C172')")
+        Db.Exec("INSERT INTO avion (MATRICUL, T_YPE) VALUES ('F-CCCC', 'C152')")
         main.ToolStripButton1.PerformClick()
         Dim f = App.Forms.Saisie_avion
         Dim g = f.DataGridView1
-        Assert.Equal(2, f.AvionBindingSource.Count)
+        Assert.Equal(3, f.AvionBindingSource.Count)
 
-        ' A new aircraft, typed in lower case, saved by Enregistrer.
+        ' A new aircraft, typed in lower case, saved by Enregistrer: Ajouter marks the new row.
         f.BindingNavigatorAddNewItem.PerformClick()
-        Type(g, 2, "MATRICULDataGridViewTextBoxColumn", "f-gabc")
-        Type(g, 2, "TYPEDataGridViewTextBoxColumn", "dr400")
+        Assert.Equal(3, g.CurrentRow.Index)
+        Assert.Equal("4", f.BindingNavigatorPositionItem.Text)
+        Type(g, 3, "MATRICULDataGridViewTextBoxColumn", "f-gabc")
+        Type(g, 3, "TYPEDataGridViewTextBoxColumn", "dr400")
         ' The last value still being typed is saved too.
-        Type(g, 2, "HEURE_DC", "90", False)
+        Type(g, 3, "HEURE_DC", "90", False)
         f.EnregistrerToolStripButton.PerformClick()
         Assert.Equal("DR400", Db.Exec("SELECT T_YPE FROM avion WHERE MATRICUL = 'F-GABC'"))
         Assert.Equal(90.0, Db.Exec("SELECT HEURE_DC FROM avion WHERE MATRICUL = 'F-GABC'"))
+        ' The grid shows the list's rows, no more.
+        Assert.Equal(4, g.Rows.Count)
 
         ' A delete refused then confirmed, the row's name still being typed (it goes with the row),
-        ' then the row marked after it deleted, and an edit still being typed, saved on closing.
+        ' then the row marked after it deleted, then the last row (the row before it is marked), and
+        ' an edit still being typed, saved on closing.
         Type(g, 0, "CLAIRDataGridViewTextBoxColumn", "XXX", False)
-        Using p As New Prompts(DialogResult.No, DialogResult.Yes, DialogResult.Yes)
+        Using p As New Prompts(DialogResult.No, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes)
             f.BindingNavigatorDeleteItem.PerformClick()
-            Assert.Equal(3, f.AvionBindingSource.Count)
+            Assert.Equal(4, f.AvionBindingSource.Count)
             f.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(DBNull.Value, g.Rows(0).Cells("CLAIRDataGridViewTextBoxColumn").Value)
             f.BindingNavigatorDeleteItem.PerformClick()
-            Assert.Equal(3, p.Shown.Count)
+            g.CurrentCell = g.Rows(1).Cells(0)
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(0, g.CurrentRow.Index)
+            Assert.Equal(4, p.Shown.Count)
         End Using
         Type(g, 0, "CLUBDataGridViewTextBoxColumn", "aeroclub", False)
         f.Close()
-        Assert.Equal("AEROCLUB", Db.Exec("SELECT CLUB FROM avion WHERE MATRICUL = 'F-GABC'"))
+        Assert.Equal("AEROCLUB", Db.Exec("SELECT CLUB FROM avion WHERE MATRICUL = 'F-CCCC'"))
         Assert.Equal(1L, Db.Exec("SELECT COUNT(*) FROM avion"))
         main.Dispose()
     End Sub
@@ -80,12 +89,15 @@ Public Class TableFormsTests
         f.ToolStripTBOACI.Text = "LFP"
         Assert.Equal(3, g.Rows.Count)
 
+        ' Ajouter marks the new row; once it is committed the grid shows the list's rows, no more.
         f.BindingNavigatorAddNewItem.PerformClick()
+        Assert.Equal(3, g.CurrentRow.Index)
         Type(g, 3, "CodePaysDataGridViewTextBoxColumn", "FR")
         Type(g, 3, "OACIDataGridViewTextBoxColumn", "LFPB")
         Type(g, 3, "LibelleDataGridViewTextBoxColumn", "Le Bourget")
         ' The first row deleted with its name still being typed, then the row marked after it.
         Type(g, 0, "LibelleDataGridViewTextBoxColumn", "XXX", False)
+        Assert.Equal(4, g.Rows.Count)
         Using p As New Prompts(DialogResult.No, DialogResult.Yes, DialogResult.Yes)
             f.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(4, f.AirportBindingSource.Count)
@@ -120,6 +132,7 @@ Public Class TableFormsTests
         Assert.Equal(6, f.TypeVolBindingSource.Count)
 
         f.BindingNavigatorAddNewItem.PerformClick()
+        Assert.Equal(6, g.CurrentRow.Index)
         Type(g, 6, "Libelle", "Remorquage")
         Type(g, 6, "NbAtterroDataGridViewTextBoxColumn", "1")
         For Each t In {"Voltige", "Largage"}
@@ -138,15 +151,21 @@ Public Class TableFormsTests
         Assert.Equal(2L, Db.Exec("SELECT Nb_Atterro FROM TypeVol WHERE Libelle = 'Vol Local'"))
 
         ' The six built-in types cannot be deleted; the others can, each the one marked, also after
-        ' a delete.
+        ' a delete, the first with its label still being typed (the edit goes with it).
+        Assert.Equal(9, g.Rows.Count)
         g.CurrentCell = g.Rows(3).Cells(0)
         Assert.False(f.BindingNavigatorDeleteItem.Available)
-        g.CurrentCell = g.Rows(6).Cells(0)
+        Type(g, 6, "Libelle", "XXX", False)
         Assert.True(f.BindingNavigatorDeleteItem.Available)
         f.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Equal("Voltige", g.Rows(6).Cells("Libelle").Value)
         f.BindingNavigatorDeleteItem.PerformClick()
         f.EnregistrerToolStripButton.PerformClick()
         Assert.Equal("Largage", Db.Exec("SELECT group_concat(Libelle) FROM TypeVol WHERE Code > 6"))
+        ' Once the last row is deleted, the built-in type marked before it stays protected.
+        g.CurrentCell = g.Rows(6).Cells(0)
+        f.BindingNavigatorDeleteItem.PerformClick()
+        Assert.False(f.BindingNavigatorDeleteItem.Available)
 
         ' A value still being typed: Enregistrer saves it, and leaving with one asks first.
         Type(g, 0, "NbAtterroDataGridViewTextBoxColumn", "3", False)
@@ -179,10 +198,12 @@ Public Class TableFormsTests
 
         ' A new line: its balance follows the line before.
         f.BindingNavigatorAddNewItem.PerformClick()
+        Assert.Equal(3, g.CurrentRow.Index)
         Type(g, 3, "DEBITDataGridViewTextBoxColumn", "30")
         Assert.Equal(100.0, g.Rows(3).Cells("SOLDEDataGridViewTextBoxColumn").Value)
         Type(g, 1, "CREDITDataGridViewTextBoxColumn", "50")
         Assert.Equal(-40.0, g.Rows(1).Cells("SOLDEDataGridViewTextBoxColumn").Value)
+        Assert.Equal(4, g.Rows.Count)
 
         ' A flight's line is refused; an adjustment line goes after its confirmation only, with
         ' its nature still being typed; then the line marked after it goes, not the flight's.
