@@ -81,6 +81,7 @@ Partial Public Class cdv
                                 Me.PagecdvTableAdapter.Update(Me.Carnet_de_volDataSet.Pagecdv)
                                 MsgBox("Carnet " & newcar.ToString & " créé", MsgBoxStyle.Information)
                                 nocarnet = newcar
+                                carnetmax = newcar
                                 ' New logbooks start at page 6, the same page used when a logbook
                                 ' has no pages.
                                 pagenum = 6

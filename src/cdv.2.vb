@@ -306,6 +306,7 @@ Partial Public Class cdv
                     PagecdvTableAdapter.Update(Carnet_de_volDataSet.Pagecdv)
                     MsgBox("Carnet " & vcarnet.ToString & " créé", vbInformation)
                     nocarnet = vcarnet
+                    carnetmax = vcarnet
                     pagenum = 6
                     Maj_Page()
                     vpremierefois = True

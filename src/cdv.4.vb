@@ -46,6 +46,7 @@ Partial Public Class cdv
                         Me.PagecdvTableAdapter.Update(Me.Carnet_de_volDataSet.Pagecdv)
                         MsgBox("Carnet " & nouveaucarnet.ToString & " créé", MsgBoxStyle.Information)
                         nocarnet = nouveaucarnet
+                        carnetmax = nouveaucarnet
                         ' A new logbook restarts at page 6. Pages advance by 2, so 6 through 156
                         ' gives 76 pages.
                         pagenum = 6

@@ -250,9 +250,10 @@ Partial Public Class cdv
 
             Dim Tabletotal As New DataTable
             ' The final total is read at the highest line of the end page, whatever the last
-            ' exported row was.
+            ' exported row was. Line 14 of a full or closed page holds the page's totals; a
+            ' closed line has no date, so it is read as the carried-forward totals are.
             Dim max As Double = PagecdvTableAdapter.GetMaxLigne(carnetF, pageF, carnetF, pageF)
-            Tabletotal = TotalcdvTableAdapter.GetDataByPerf(carnetF, pageF, max)
+            If max = 14 Then Tabletotal = TotalreportTableAdapter.GetDataByPerf(pageF, carnetF) Else Tabletotal = TotalcdvTableAdapter.GetDataByPerf(carnetF, pageF, max)
 
             Dim totalcarnet As String
 

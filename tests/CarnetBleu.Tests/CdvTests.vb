@@ -102,7 +102,7 @@ Public Class CdvTests
     End Sub
 
     ' At page 156 of the last logbook, the next spread offers a new logbook: No leaves things as
-    ' they are, Yes creates logbook 2 and opens it on page 6.
+    ' they are, Yes creates logbook 2 and opens it on page 6, now the last page in use.
     <Fact>
     Public Sub Nouveau_carnet()
         Db.Fresh()
@@ -121,6 +121,8 @@ Public Class CdvTests
         Assert.Equal(76L * 14, CLng(Db.Exec("SELECT COUNT(*) FROM Pagecdv WHERE NMRCARNET = 2 AND D_ATE IS NULL AND CLOTURE = 0")))
         Assert.Equal({2, 6}, {CInt(f.nocarnet), f.pagenum})
         Assert.Equal({"2", "6"}, {f.CBCarnet.Text, f.CBPage.Text})
+        f.Button2.PerformClick()
+        Assert.Equal(6, f.pagenum)
         Fermer(f)
     End Sub
 

@@ -52,13 +52,18 @@ Public Class ExportTests
         Assert.Equal(Path.Combine(Dossier, "Edition", "CarnetBleu.xls"), sortie.Trim().Replace("\", "/"))
     End Sub
 
-    ' Logbook 1 from page 6 to page 6 while it goes on to page 8: page 8 stays out.
+    ' Logbook 1 from page 6, closed by "Clore la page", to page 6 while it goes on to page 8: page 8
+    ' stays out, and the final total is page 6's.
     <Fact>
     Public Sub Export_d_une_plage()
         Db.Fresh()
         Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
         Vol(8, 1, #1/6/2024#, 0.45, 2.15, 2)
         Dim f = App.ShowCdv()
+        f.Button1.PerformClick()
+        Using New Prompts(DialogResult.OK)
+            f.ToolStripButton11.PerformClick()
+        End Using
         Dim sortie As String = Nothing, p As Prompts = Nothing
         Dim texte = Exporter(f, Sub(d)
                                     d.RadioButton2.Checked = True

@@ -198,6 +198,9 @@ Public Class SaisieVolTests
         End Using
         Assert.Equal("FGABC 9.4", Db.Exec("SELECT MATRICULE || ' ' || TJ_SOLO FROM Pagecdv WHERE NMRCARNET = 2 AND P_AGE = 6 AND LIGNE = 1"))
         Assert.Equal(-330.0, Db.Exec("SELECT SOLDE FROM Livre WHERE NMRCARNET = '2'"))
+        ' Page 6 of logbook 2 is the last page in use: the next spread stays there.
+        c.Button2.PerformClick()
+        Assert.Equal({2, 6}, {CInt(c.nocarnet), c.pagenum})
     End Sub
 
     ' "Clore la page" on page 156 of the last logbook opens logbook 2, shown in both combos; its
@@ -216,6 +219,8 @@ Public Class SaisieVolTests
         Assert.Equal({"2", "6", "2"}, {c.CBCarnet.Text, c.CBPage.Text, CStr(c.CBCarnet.Items.Count)})
         NewFlight(c, #3/2/2024#, "1.00")
         Assert.Equal("5.3 1.0 4", Db.Exec("SELECT TJ_DC || ' ' || TJ_SOLO || ' ' || T_ATT FROM Pagecdv WHERE NMRCARNET = 2 AND P_AGE = 6 AND LIGNE = 1"))
+        c.Button2.PerformClick()
+        Assert.Equal(6, c.pagenum)
 
         c.CBCarnet.Text = "1"
         Application.DoEvents()
