@@ -29,7 +29,11 @@ Public Class SaisieAirport
         ' when it is committed, and its BindingSource.AddNew stays on the marked row; the grid keeps
         ' the list's rows and the new row is marked, as on Windows.
         If Me.DataGridView1.Rows.Count > Me.AirportBindingSource.Count Then Me.DataGridView1.Rows.RemoveAt(Me.DataGridView1.Rows.Count - 1)
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.AirportBindingSource.Position = e.NewIndex
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            Me.AirportBindingSource.Position = e.NewIndex
+            ' On an empty list the position is already on the new row, and the grid marks no row.
+            If Me.DataGridView1.CurrentRow Is Nothing Then Me.DataGridView1.CurrentCell = Me.DataGridView1(0, e.NewIndex)
+        End If
     End Sub
 
     ''' <summary>

@@ -27,23 +27,21 @@ Public Class TableFormsTests
     <Fact>
     Public Sub Aircraft_list_add_edit_delete_save()
         Dim main = App.OpenCdv()
-        Db.Exec("INSERT INTO avion (MATRICUL, T_YPE) VALUES ('F-AAAA', 'C150')")
-        Db.Exec("INSERT INTO avion (MATRICUL, T_YPE) VALUES ('F-BBBB', 'C172')")
-        Db.Exec("INSERT INTO avion (MATRICUL, T_YPE) VALUES ('F-CCCC', 'C152')")
         main.ToolStripButton1.PerformClick()
         Dim f = App.Forms.Saisie_avion
         Dim g = f.DataGridView1
-        Assert.Equal(3, f.AvionBindingSource.Count)
 
-        ' A new aircraft, typed in lower case, saved by Enregistrer: Ajouter marks the new row.
-        f.BindingNavigatorAddNewItem.PerformClick()
-        Assert.Equal(3, g.CurrentRow.Index)
+        ' Ajouter marks the new row, on the empty list too, and what is typed goes into it.
+        For Each m In {"f-aaaa", "f-bbbb", "f-cccc", "f-gabc"}
+            f.BindingNavigatorAddNewItem.PerformClick()
+            Type(g, g.CurrentRow.Index, "MATRICULDataGridViewTextBoxColumn", m)
+        Next
         Assert.Equal("4", f.BindingNavigatorPositionItem.Text)
-        Type(g, 3, "MATRICULDataGridViewTextBoxColumn", "f-gabc")
+        ' Typed in lower case, saved by Enregistrer with the last value still being typed.
         Type(g, 3, "TYPEDataGridViewTextBoxColumn", "dr400")
-        ' The last value still being typed is saved too.
         Type(g, 3, "HEURE_DC", "90", False)
         f.EnregistrerToolStripButton.PerformClick()
+        Assert.Equal("F-AAAA F-BBBB F-CCCC F-GABC", Db.Exec("SELECT group_concat(MATRICUL, ' ') FROM avion"))
         Assert.Equal("DR400", Db.Exec("SELECT T_YPE FROM avion WHERE MATRICUL = 'F-GABC'"))
         Assert.Equal(90.0, Db.Exec("SELECT HEURE_DC FROM avion WHERE MATRICUL = 'F-GABC'"))
         ' The grid shows the list's rows, no more.
@@ -84,7 +82,10 @@ Public Class TableFormsTests
         Assert.Equal(1, f.PaysBindingSource.Count)
         Assert.Equal(4, f.AirportBindingSource.Count)
 
-        ' The OACI filter, as it is typed.
+        ' The OACI filter, as it is typed; Ajouter marks the new row on a list filtered empty too.
+        f.ToolStripTBOACI.Text = "X"
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Assert.Equal(0, g.CurrentRow.Index)
         f.ToolStripTBOACI.Text = "L"
         f.ToolStripTBOACI.Text = "LFP"
         Assert.Equal(3, g.Rows.Count)
@@ -187,13 +188,20 @@ Public Class TableFormsTests
     <Fact>
     Public Sub Ledger_balance_delete_and_save_on_closing()
         Dim main = App.OpenCdv()
-        ' Two adjustment lines and a flight's line (its page and line).
-        Db.Exec("INSERT INTO Livre (NATURE, DEBIT, SOLDE) VALUES ('Frais', 10, 10)")
-        Db.Exec("INSERT INTO Livre (NATURE, CREDIT, SOLDE) VALUES ('Versement', '40', -30)")
-        Db.Exec("INSERT INTO Livre (P_AGE, LIGNE, NATURE, DEBIT, SOLDE) VALUES (6, 1, 'Vol Local', 100, 70)")
+        ' On the empty ledger, Ajouter marks the new line, saved on closing.
         main.ToolStripButton7.PerformClick()
         Dim f = App.Forms.Livre
         Dim g = f.DataGridView1
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Type(g, g.CurrentRow.Index, "NATUREDataGridViewTextBoxColumn", "Frais")
+        Type(g, 0, "DEBITDataGridViewTextBoxColumn", "10")
+        f.Close()
+        ' Then an adjustment line and a flight's line (its page and line).
+        Db.Exec("INSERT INTO Livre (NATURE, CREDIT, SOLDE) VALUES ('Versement', '40', -30)")
+        Db.Exec("INSERT INTO Livre (P_AGE, LIGNE, NATURE, DEBIT, SOLDE) VALUES (6, 1, 'Vol Local', 100, 70)")
+        main.ToolStripButton7.PerformClick()
+        f = App.Forms.Livre
+        g = f.DataGridView1
         Assert.Equal(2, f.LivreBindingSource.Position)
 
         ' A new line: its balance follows the line before.
