@@ -50,15 +50,7 @@ Public Class Saisie_avion
     End Sub
 
     Private Sub AvionBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles AvionBindingSource.ListChanged
-        ' Mono's grid adds a row for each ItemAdded, also for the second one that a new row raises
-        ' when it is committed, and its BindingSource.AddNew stays on the marked row; the grid keeps
-        ' the list's rows and the new row is marked, as on Windows.
-        If Me.DataGridView1.Rows.Count > AvionBindingSource.Count Then Me.DataGridView1.Rows.RemoveAt(Me.DataGridView1.Rows.Count - 1)
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
-            AvionBindingSource.Position = e.NewIndex
-            ' On an empty list the position is already on the new row, and the grid marks no row.
-            If Me.DataGridView1.CurrentRow Is Nothing Then Me.DataGridView1.CurrentCell = Me.DataGridView1(0, e.NewIndex)
-        End If
+        SuivreListe(Me.DataGridView1, Me.AvionBindingSource, e)
     End Sub
 
     Private Sub DataGridView1_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing

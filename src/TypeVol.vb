@@ -71,11 +71,7 @@ Public Class TypeVol
     End Sub
 
     Private Sub TypeVolBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TypeVolBindingSource.ListChanged
-        ' Mono's grid adds a row for each ItemAdded, also for the second one that a new row raises
-        ' when it is committed, and its BindingSource.AddNew stays on the marked row; the grid keeps
-        ' the list's rows and the new row is marked, as on Windows.
-        If DataGridView1.Rows.Count > TypeVolBindingSource.Count Then DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 1)
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then TypeVolBindingSource.Position = e.NewIndex
+        SuivreListe(DataGridView1, TypeVolBindingSource, e)
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
