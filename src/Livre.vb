@@ -20,6 +20,8 @@ Public Class Livre
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' With no line in the ledger there is nothing to delete.
+        If DataGridView1.CurrentRow Is Nothing Then Return
         ' Only rows whose page cell is empty may be deleted.
         If DataGridView1.CurrentRow.Cells("PAGEDataGridViewTextBoxColumn").Value.Equals(DBNull.Value) = False Then ' il ne s'agit pas d'un enregistrement de mouvement donc '
             MsgBox("Ce n'est pas un mouvement de régularisation, suppression impossible", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)

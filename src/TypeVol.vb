@@ -77,7 +77,10 @@ Public Class TypeVol
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         ' Runs before the navigator's own delete. Mono keeps the grid editing the removed row and
         ' writes that edit into the next row; the edit is dropped with its row, as on Windows.
+        ' Mono leaves no control focused once the edit box is gone; the grid takes the keyboard
+        ' back, as on Windows.
         DataGridView1.CancelEdit()
+        DataGridView1.Focus()
     End Sub
 
     Private Sub DataGridView1_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved

@@ -50,10 +50,21 @@ Partial Public Class cdv
                         ' A new logbook restarts at page 6. Pages advance by 2, so 6 through 156
                         ' gives 76 pages.
                         pagenum = 6
+                        ' The Carnet list is refilled to hold the new logbook, as Button2_Click does.
+                        vpremierefois = True
+                        Me.CarnetListeTableAdapter.Fill(Me.Carnet_de_volDataSet.CarnetListe)
+                        vpremierefois = False
                     End If
 
                 Else
-                    pagenum += 2
+                    ' Page 156 of a lower logbook continues on page 6 of the next one, as in
+                    ' Button2_Click.
+                    If pagenum = 156 Then
+                        nocarnet = nocarnet + 1
+                        pagenum = 6
+                    Else
+                        pagenum += 2
+                    End If
                 End If
                 ' If the new logbook is declined, page and logbook keep their values and the
                 ' cursor still goes to row 0, the line the entry form opens on.

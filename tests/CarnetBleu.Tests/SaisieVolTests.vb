@@ -193,6 +193,7 @@ Public Class SaisieVolTests
             c.NouveauVol.PerformClick()
             Dim s = Entry()
             Assert.Equal({"Fin de Carnet" & vbLf & "Voulez-vous Ouvrir un Nouveau Carnet ?", "Carnet 2 créé"}, p.Shown)
+            Assert.Equal({"2", "6", "2"}, {c.CBCarnet.Text, c.CBPage.Text, CStr(c.CBCarnet.Items.Count)})
             Fill(s, #3/1/2024#, "1.30")
             Save(c, s)
         End Using
@@ -201,6 +202,16 @@ Public Class SaisieVolTests
         ' Page 6 of logbook 2 is the last page in use: the next spread stays there.
         c.Button2.PerformClick()
         Assert.Equal({2, 6}, {CInt(c.nocarnet), c.pagenum})
+        ' From the full page 156 of logbook 1, now a lower logbook, the entry goes on to logbook 2.
+        c.Button1.PerformClick()
+        Assert.Equal({1, 156}, {CInt(c.nocarnet), c.pagenum})
+        Using p As New Prompts()
+            c.NouveauVol.PerformClick()
+            Dim s2 = Entry()
+            Assert.Empty(p.Shown)
+            Assert.Equal({"2", "6"}, {c.CBCarnet.Text, c.CBPage.Text})
+            Go(s2.Button1) : s2.Button1.PerformClick()
+        End Using
     End Sub
 
     ' "Clore la page" on page 156 of the last logbook opens logbook 2, shown in both combos; its

@@ -156,10 +156,12 @@ Public Class TableFormsTests
         Assert.Equal(9, g.Rows.Count)
         g.CurrentCell = g.Rows(3).Cells(0)
         Assert.False(f.BindingNavigatorDeleteItem.Available)
+        g.Focus()
         Type(g, 6, "Libelle", "XXX", False)
         Assert.True(f.BindingNavigatorDeleteItem.Available)
         f.BindingNavigatorDeleteItem.PerformClick()
         Assert.Equal("Voltige", g.Rows(6).Cells("Libelle").Value)
+        Assert.True(g.Focused)
         f.BindingNavigatorDeleteItem.PerformClick()
         f.EnregistrerToolStripButton.PerformClick()
         Assert.Equal("Largage", Db.Exec("SELECT group_concat(Libelle) FROM TypeVol WHERE Code > 6"))
@@ -192,6 +194,11 @@ Public Class TableFormsTests
         main.ToolStripButton7.PerformClick()
         Dim f = App.Forms.Livre
         Dim g = f.DataGridView1
+        ' Supprimer with no line does nothing.
+        Using p As New Prompts()
+            f.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Empty(p.Shown)
+        End Using
         f.BindingNavigatorAddNewItem.PerformClick()
         Type(g, g.CurrentRow.Index, "NATUREDataGridViewTextBoxColumn", "Frais")
         Type(g, 0, "DEBITDataGridViewTextBoxColumn", "10")
