@@ -57,6 +57,7 @@ Partial Public Class ChoixImpression
         If Key Is Nothing Then
             Return False
         Else
+            Key.Close()
             Return True
         End If
     End Function
@@ -137,8 +138,8 @@ Partial Public Class ChoixImpression
     End Sub
 
     Private Sub Cb_P_de_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cb_P_de.SelectedValueChanged
-        ' Page order is checked only when the logbook range itself is not reversed.
-        If Cb_C_de.SelectedValue <= Cb_C_a.SelectedValue _
+        ' Page order is checked only when both ends of the range are in the same logbook.
+        If Cb_C_de.SelectedValue = Cb_C_a.SelectedValue _
             And Cb_P_de.SelectedValue > Cb_P_a.SelectedValue _
             And Cb_P_de.SelectedValue <> Nothing _
             And Cb_P_a.SelectedValue <> Nothing Then
@@ -146,7 +147,9 @@ Partial Public Class ChoixImpression
                    MsgBoxStyle.Critical, "Erreur de Saisie")
             B_Excel.Enabled = False
             B_OpenOffice.Enabled = False
-        Else
+        ElseIf Not (Cb_C_de.SelectedValue > Cb_C_a.SelectedValue _
+            And Cb_C_a.SelectedValue <> Nothing _
+            And Cb_C_de.SelectedValue <> Nothing) Then
             If IsAppliInstalled("Excel.Application") Then
                 B_Excel.Enabled = True
             End If
@@ -157,7 +160,7 @@ Partial Public Class ChoixImpression
     End Sub
 
     Private Sub Cb_P_a_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cb_P_a.SelectedValueChanged
-        If Cb_C_de.SelectedValue <= Cb_C_a.SelectedValue _
+        If Cb_C_de.SelectedValue = Cb_C_a.SelectedValue _
             And Cb_P_de.SelectedValue > Cb_P_a.SelectedValue _
             And Cb_P_de.SelectedValue <> Nothing _
             And Cb_P_a.SelectedValue <> Nothing Then
@@ -165,7 +168,9 @@ Partial Public Class ChoixImpression
                    MsgBoxStyle.Critical, "Erreur de Saisie")
             B_Excel.Enabled = False
             B_OpenOffice.Enabled = False
-        Else
+        ElseIf Not (Cb_C_de.SelectedValue > Cb_C_a.SelectedValue _
+            And Cb_C_a.SelectedValue <> Nothing _
+            And Cb_C_de.SelectedValue <> Nothing) Then
             If IsAppliInstalled("Excel.Application") Then
                 B_Excel.Enabled = True
             End If

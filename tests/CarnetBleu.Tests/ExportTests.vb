@@ -79,7 +79,7 @@ Public Class ExportTests
     End Sub
 
     ' No flight on the page: refused with its message. A reversed range: its message, and Excel
-    ' can no longer be chosen.
+    ' can no longer be chosen. A range over two logbooks is not held to page order.
     <Fact>
     Public Sub Export_refuse()
         Db.Fresh()
@@ -92,6 +92,7 @@ Public Class ExportTests
         Vol(6, 1, #1/5/2024#, 1.3, 1.3, 1)
         Vol(8, 1, #1/6/2024#, 0.45, 2.15, 2)
         f = App.ShowCdv()
+        Db.Exec("INSERT INTO Pagecdv (NMRCARNET, P_AGE, LIGNE) VALUES (2, 6, 1)")
         Dim excel As Boolean = True
         ' The range is set from the dialog's own loop, where its message can be answered.
         Exporter(f, Sub(d) d.BeginInvoke(Sub()
@@ -99,6 +100,9 @@ Public Class ExportTests
                                              d.Cb_P_a.SelectedValue = 6.0
                                              d.Cb_P_de.SelectedValue = 8.0
                                              excel = d.B_Excel.Enabled
+                                             d.Cb_C_a.SelectedValue = 2
+                                             d.Cb_P_de.SelectedValue = 10.0
+                                             d.Cb_C_a.SelectedValue = 1
                                              d.Cancel_Button.PerformClick()
                                          End Sub), sortie, p)
         f.Dispose()
