@@ -28,7 +28,7 @@ Public Class Livre
             Return
         End If
         Dim intResultat As MsgBoxResult
-        intResultat = MessageBox.Show("Etes vous sûr de vouloir supprimer cet enregistrement ?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2, MessageBoxOptions.DefaultDesktopOnly, False)
+        intResultat = MessageBox.Show(Me, "Etes vous sûr de vouloir supprimer cet enregistrement ?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
         If intResultat = MsgBoxResult.Yes Then
             If Me.LivreBindingSource.Count > 0 Then
                 ' Mono keeps the grid editing the removed line and writes that edit into the next
@@ -63,7 +63,7 @@ Public Class Livre
             DataGridView1.Rows(e.RowIndex).Cells("DEBITDataGridViewTextBoxColumn").ReadOnly = False
             DataGridView1.Rows(e.RowIndex).Cells("CREDITDataGridViewTextBoxColumn").ReadOnly = False
             numRow = numRow - 1
-            soldePrecendant = DataGridView1.Rows(numRow).Cells("SOLDEDataGridViewTextBoxColumn").Value
+            soldePrecendant = Montant(DataGridView1.Rows(numRow).Cells("SOLDEDataGridViewTextBoxColumn").Value)
         End If
         Select Case DataGridView1.Columns(e.ColumnIndex).Name
             Case "DEBITDataGridViewTextBoxColumn"
@@ -71,16 +71,18 @@ Public Class Livre
                 If DataGridView1.Rows(e.RowIndex).Cells("DEBITDataGridViewTextBoxColumn").Value.Equals(DBNull.Value) = False Then
 
                     ' Debit adds to the previous row's balance and credit subtracts: previous 100
-                    ' with debit 30 gives 130, credit 30 gives 70. Later rows keep their old
-                    ' balances.
-                    solde = soldePrecendant + DataGridView1.Rows(e.RowIndex).Cells("DEBITDataGridViewTextBoxColumn").Value
+                    ' with debit 30 gives 130, credit 30 gives 70. The balances of later rows then
+                    ' move by as much as this one.
+                    solde = soldePrecendant + Montant(DataGridView1.Rows(e.RowIndex).Cells("DEBITDataGridViewTextBoxColumn").Value) - Montant(DataGridView1.Rows(e.RowIndex).Cells("CREDITDataGridViewTextBoxColumn").Value)
+                    MajSoldesSuivants(e.RowIndex, solde - Montant(DataGridView1.Rows(e.RowIndex).Cells("SOLDEDataGridViewTextBoxColumn").Value))
                     DataGridView1.Rows(e.RowIndex).Cells("SOLDEDataGridViewTextBoxColumn").Value = solde
                     DataGridView1.Rows(e.RowIndex).Cells("REGULDataGridViewTextBoxColumn").Value = True
                 End If
             Case "CREDITDataGridViewTextBoxColumn"
                 If DataGridView1.Rows(e.RowIndex).Cells("CREDITDataGridViewTextBoxColumn").Value.Equals(DBNull.Value) = False Then
 
-                    solde = soldePrecendant - DataGridView1.Rows(e.RowIndex).Cells("CREDITDataGridViewTextBoxColumn").Value
+                    solde = soldePrecendant + Montant(DataGridView1.Rows(e.RowIndex).Cells("DEBITDataGridViewTextBoxColumn").Value) - Montant(DataGridView1.Rows(e.RowIndex).Cells("CREDITDataGridViewTextBoxColumn").Value)
+                    MajSoldesSuivants(e.RowIndex, solde - Montant(DataGridView1.Rows(e.RowIndex).Cells("SOLDEDataGridViewTextBoxColumn").Value))
                     DataGridView1.Rows(e.RowIndex).Cells("SOLDEDataGridViewTextBoxColumn").Value = solde
                     DataGridView1.Rows(e.RowIndex).Cells("REGULDataGridViewTextBoxColumn").Value = True
                 End If
@@ -91,5 +93,23 @@ Public Class Livre
         End Select
 
 
+    End Sub
+
+    Private Function Montant(ByVal valeur As Object) As Double
+        If valeur Is Nothing OrElse valeur Is DBNull.Value Then Return 0
+        Return CDbl(valeur)
+    End Function
+
+    ''' <summary>
+    ''' Adds ecart to the balance of each row after rowIndex. A flight's line keeps its own rule
+    ''' (its debit is taken off, see SaisieVol.MajLivre), so the change is carried rather than
+    ''' each balance recomputed; a row with no balance keeps none.
+    ''' </summary>
+    Private Sub MajSoldesSuivants(ByVal rowIndex As Integer, ByVal ecart As Double)
+        For i As Integer = rowIndex + 1 To DataGridView1.Rows.Count - 1
+            If DataGridView1.Rows(i).IsNewRow Then Exit For
+            Dim cellule = DataGridView1.Rows(i).Cells("SOLDEDataGridViewTextBoxColumn")
+            If cellule.Value IsNot DBNull.Value Then cellule.Value = cellule.Value + ecart
+        Next
     End Sub
 End Class

@@ -239,8 +239,8 @@ Public Class TableFormsTests
         ' A line's nature still being typed is saved on closing.
         Type(g, 1, "NATUREDataGridViewTextBoxColumn", "Cotisation", False)
         f.Close()
-        Assert.Equal("70.0 100.0", Db.Exec("SELECT group_concat(SOLDE, ' ') FROM (SELECT SOLDE FROM Livre ORDER BY ID)"))
-        Assert.Equal("Cotisation", Db.Exec("SELECT NATURE FROM Livre WHERE SOLDE = 100"))
+        Assert.Equal("60.0 90.0", Db.Exec("SELECT group_concat(SOLDE, ' ') FROM (SELECT SOLDE FROM Livre ORDER BY ID)"))
+        Assert.Equal("Cotisation", Db.Exec("SELECT NATURE FROM Livre WHERE SOLDE = 90"))
         main.Dispose()
     End Sub
 
