@@ -10,7 +10,12 @@ Public Class SaisieAirport
     End Sub
 
     Private Sub ToolStripTBOACI_Textchanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTBOACI.TextChanged
-        ' ClearBeforeFill is set, so each keystroke reloads Airport and drops unsaved rows.
+        ' ClearBeforeFill is set, so pending rows are saved before each keystroke reloads Airport.
+        ' Mono's Validate does nothing: the grid's EndEdit pushes the cell, as .NET's Validate does.
+        Me.DataGridView1.EndEdit()
+        Me.Validate()
+        Me.AirportBindingSource.EndEdit()
+        TableAdapterManager1.UpdateAll(Me.Carnet_de_volDataSet)
         Me.AirportTableAdapter.FillByOaciLike(Me.Carnet_de_volDataSet.Airport, Me.ToolStripTBOACI.Text)
     End Sub
 
@@ -34,7 +39,7 @@ Public Class SaisieAirport
     ''' </summary>
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         Dim result As MsgBoxResult
-        result = MessageBox.Show("Etes vous sûr de vouloir supprimer cet enregistrement ?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, MessageBoxOptions.DefaultDesktopOnly, False)
+        result = MessageBox.Show(Me, "Etes vous sûr de vouloir supprimer cet enregistrement ?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
         If result = MsgBoxResult.Yes Then
             'supprimer 
             If AirportBindingSource.Count > 0 Then
