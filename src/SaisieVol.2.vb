@@ -36,7 +36,7 @@ Partial Public Class SaisieVol
         If Me.Carnet_de_volDataSet.Pagecdv.Count = 0 Then
             recnew = 1
         Else
-            If cdv.DataGridView15.CurrentRow.Cells("D_ATE").Value Is DBNull.Value Then
+            If Me.Carnet_de_volDataSet.Pagecdv.Rows(0)("D_ATE") Is DBNull.Value Then
                 recnew = 1
             Else
                 recnew = 0
