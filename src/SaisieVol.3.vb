@@ -263,7 +263,7 @@ Partial Public Class SaisieVol
     ''' buttons are cleared so that no quick-pick stays checked beside it.
     ''' </summary>
     Private Sub Immat_SelectedLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBImmat.Leave
-        If CBImmat.SelectedValue <> "" Or CBImmat.SelectedValue IsNot Nothing Then
+        If CBImmat.SelectedValue IsNot Nothing AndAlso CBImmat.SelectedValue <> "" Then
             RBImmat1.Checked = False
             RBImmat2.Checked = False
             RBImmat3.Checked = False

@@ -124,7 +124,7 @@ Public Class SaisieVolTests
 
     ' Line 1 edited by a double-click: its new time carries into the totals of line 2 and its
     ' ledger line; line 2 opened by EditVol and left by Button1 stays as it was; saved with only
-    ' its remark changed, it keeps its cost and its ledger debit.
+    ' its remark changed, it keeps its time, its aircraft, its cost and its ledger debit.
     <Fact>
     Public Sub Edit_flight_and_back()
         Dim c = OpenWithAircraft()
@@ -155,7 +155,7 @@ Public Class SaisieVolTests
         s = Entry()
         Go(s.TextBox2, "Retour")
         Save(c, s)
-        Assert.Equal("Retour 90.0", Line("OBS || ' ' || COUT", 6, 2))
+        Assert.Equal("Retour 90.0 0.45 FGABC", Line("OBS || ' ' || COUT || ' ' || JSOLO || ' ' || MATRICULE", 6, 2))
         Assert.Equal("90.0 -330.0", Db.Exec("SELECT DEBIT || ' ' || SOLDE FROM Livre WHERE LIGNE = 2"))
     End Sub
 
