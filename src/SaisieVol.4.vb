@@ -100,6 +100,8 @@ Partial Public Class SaisieVol
             ' temps_total must already be set here. ToString on Nothing throws, and CDbl throws on
             ' non-numeric text.
             total = CDbl(temps_total.ToString)
+            somme = ""
+            ctrl_temps(temps_total.ToString, somme)
             DataGridView1.CurrentRow.Cells("ITTDataGridViewTextBoxColumn").Value = total
             DataGridView1.CurrentRow.Cells("ITTtxtDataGridViewTextBoxColumn").Value = somme
         End If
