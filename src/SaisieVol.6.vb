@@ -73,10 +73,10 @@ Partial Public Class SaisieVol
         End If
         ' The entry at index 5 of the nature list is exempt from the flight-time check.
         If CBNature.SelectedIndex <> 5 Then
-            ' Comparing Text with 0 converts the text to a number, so "0.00" counts as zero. Only
+            ' Val converts the text to a number, so "0.00" and an empty box count as zero. Only
             ' the day/night pair of the current role is tested; roles I, MCB and MDC are not
             ' checked here.
-            If (((TBFONCTION.Text = "CB") And ((TimeJourCB.Text = 0) And (TimeNuitCB.Text = 0))) Or (((TBFONCTION.Text = "PE") And ((TimeJourDC.Text = 0) And (TimeNuitDC.Text = 0))) Or (((TBFONCTION.Text = "CP") And ((TimeJourCP.Text = 0) And (TimeNuitCP.Text = 0))) Or ((TBFONCTION.Text = "EQ") And ((TimeJourEQ.Text = 0) And (TimeNuitEQ.Text = 0)))))) Then
+            If (((TBFONCTION.Text = "CB") And ((Val(TimeJourCB.Text) = 0) And (Val(TimeNuitCB.Text) = 0))) Or (((TBFONCTION.Text = "PE") And ((Val(TimeJourDC.Text) = 0) And (Val(TimeNuitDC.Text) = 0))) Or (((TBFONCTION.Text = "CP") And ((Val(TimeJourCP.Text) = 0) And (Val(TimeNuitCP.Text) = 0))) Or ((TBFONCTION.Text = "EQ") And ((Val(TimeJourEQ.Text) = 0) And (Val(TimeNuitEQ.Text) = 0)))))) Then
                 txterror = txterror + "Saisir un Temps de vol Jour ou Nuit" + Microsoft.VisualBasic.vbLf
                 If testkp = 0 Then
                     ' A missing time reuses code 7 and puts focus on ComboBox1, not on a time box.
@@ -99,85 +99,86 @@ Partial Public Class SaisieVol
     End Sub
     ''' <summary>
     ''' Writes into row nr of dttmaj the running totals for dtrs: each column is the previous total
-    ''' in dtrp plus this row's own value. A column whose previous total is null or zero is skipped,
+    ''' in dtrp plus this row's own value. A column whose previous total is null is skipped,
     ''' so its stored total stays as it was.
     ''' </summary>
     Private Sub calcul_total(ByVal dtrp As System.Data.DataRow, ByVal dtrs As System.Data.DataRow, ByRef dttmaj As System.Data.DataTable, ByVal nr As Long)
         Dim temps As String = ""
         Dim mnoc As Integer = cdv.nocarnet
-        If Not ((dtrp.Item("TJ_SOLO") Is DBNull.Value) Or (dtrp.Item("TJ_SOLO") = 0)) Then
+        If Not (dtrp.Item("TJ_SOLO") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("JSOLO").ToString, dtrp.Item("TJ_SOLO").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TJ_SOLO") = temps
         End If
-        If Not ((dtrp.Item("TN_SOLO") Is DBNull.Value) Or (dtrp.Item("TN_SOLO") = 0)) Then
+        If Not (dtrp.Item("TN_SOLO") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("NSOLO").ToString, dtrp.Item("TN_SOLO").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TN_SOLO") = temps
         End If
-        If Not ((dtrp.Item("TJ_DC") Is DBNull.Value) Or (dtrp.Item("TJ_DC") = 0)) Then
+        If Not (dtrp.Item("TJ_DC") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("JDC").ToString, dtrp.Item("TJ_DC").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TJ_DC") = temps
         End If
-        If Not ((dtrp.Item("TN_DC") Is DBNull.Value) Or (dtrp.Item("TN_DC") = 0)) Then
+        If Not (dtrp.Item("TN_DC") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("NDC").ToString, dtrp.Item("TN_DC").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TN_DC") = temps
         End If
-        If Not ((dtrp.Item("TMJ_CP") Is DBNull.Value) Or (dtrp.Item("TMJ_CP") = 0)) Then
+        If Not (dtrp.Item("TMJ_CP") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("MJCP").ToString, dtrp.Item("TMJ_CP").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TMJ_CP") = temps
         End If
-        If Not ((dtrp.Item("TMN_CP") Is DBNull.Value) Or (dtrp.Item("TMN_CP") = 0)) Then
+        If Not (dtrp.Item("TMN_CP") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("MNCP").ToString, dtrp.Item("TMN_CP").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TMN_CP") = temps
         End If
-        If Not ((dtrp.Item("TMJ_CB") Is DBNull.Value) Or (dtrp.Item("TMJ_CB") = 0)) Then
+        If Not (dtrp.Item("TMJ_CB") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("MJCB").ToString, dtrp.Item("TMJ_CB").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TMJ_CB") = temps
         End If
-        If Not ((dtrp.Item("TMN_CB") Is DBNull.Value) Or (dtrp.Item("TMN_CB") = 0)) Then
+        If Not (dtrp.Item("TMN_CB") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("MNCB").ToString, dtrp.Item("TMN_CB").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TMN_CB") = temps
         End If
-        If Not ((dtrp.Item("TMJ_DC") Is DBNull.Value) Or (dtrp.Item("TMJ_DC") = 0)) Then
+        If Not (dtrp.Item("TMJ_DC") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("MJDC").ToString, dtrp.Item("TMJ_DC").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TMJ_DC") = temps
         End If
-        If Not ((dtrp.Item("TMN_DC") Is DBNull.Value) Or (dtrp.Item("TMN_DC") = 0)) Then
+        If Not (dtrp.Item("TMN_DC") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("MNDC").ToString, dtrp.Item("TMN_DC").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TMN_DC") = temps
         End If
-        If Not ((dtrp.Item("TEQJ") Is DBNull.Value) Or (dtrp.Item("TEQJ") = 0)) Then
+        If Not (dtrp.Item("TEQJ") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("EQJ").ToString, dtrp.Item("TEQJ").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TEQJ") = temps
         End If
-        If Not ((dtrp.Item("TEQN") Is DBNull.Value) Or (dtrp.Item("TEQN") = 0)) Then
+        If Not (dtrp.Item("TEQN") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("EQN").ToString, dtrp.Item("TEQN").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TEQN") = temps
         End If
-        If Not ((dtrp.Item("TINSDC") Is DBNull.Value) Or (dtrp.Item("TINSDC") = 0)) Then
+        If Not (dtrp.Item("TINSDC") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("INSDC").ToString, dtrp.Item("TINSDC").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TINSDC") = temps
         End If
-        If Not ((dtrp.Item("TINSSOLO") Is DBNull.Value) Or (dtrp.Item("TINSSOLO") = 0)) Then
+        If Not (dtrp.Item("TINSSOLO") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("INSSOLO").ToString, dtrp.Item("TINSSOLO").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TINSSOLO") = temps
         End If
-        If Not ((dtrp.Item("TSIMU") Is DBNull.Value) Or (dtrp.Item("TSIMU") = 0)) Then
+        If Not (dtrp.Item("TSIMU") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("SIMU").ToString, dtrp.Item("TSIMU").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TSIMU") = temps
         End If
-        If Not ((dtrp.Item("TIFR") Is DBNull.Value) Or (dtrp.Item("TIFR") = 0)) Then
-            ' IFR is combined with + rather than through calcul_tps_carsep, so the result depends
-            ' on the types of the two column values.
-            temps = dtrs.Item("IFR") + dtrp.Item("TIFR")
+        If Not (dtrp.Item("TIFR") Is DBNull.Value) Then
+            ' IFR is combined with + rather than through calcul_tps_carsep; Val makes an empty
+            ' IFR count as 0.
+            temps = Val(dtrs.Item("IFR").ToString) + dtrp.Item("TIFR")
             dttmaj.Rows(nr).Item("TIFR") = temps
         End If
-        If Not ((dtrp.Item("TITT") Is DBNull.Value) Or (dtrp.Item("TITT") = 0)) Then
+        If Not (dtrp.Item("TITT") Is DBNull.Value) Then
             calcul_tps_carsep(temps, dtrs.Item("ITT").ToString, dtrp.Item("TITT").ToString, ".", "+"c)
             dttmaj.Rows(nr).Item("TITT") = temps
         End If
-        If Not ((dtrp.Item("T_ATT") Is DBNull.Value) Or (dtrp.Item("T_ATT") = 0)) Then
-            ' Landings are also combined with + rather than through calcul_tps_carsep.
-            temps = dtrs.Item("ATTERRO") + dtrp.Item("T_ATT")
+        If Not (dtrp.Item("T_ATT") Is DBNull.Value) Then
+            ' Landings are also combined with + rather than through calcul_tps_carsep, and an empty
+            ' count (a Simulateur line) counts as 0.
+            temps = Val(dtrs.Item("ATTERRO").ToString) + dtrp.Item("T_ATT")
             dttmaj.Rows(nr).Item("T_ATT") = temps
         End If
     End Sub
@@ -215,6 +216,7 @@ Partial Public Class SaisieVol
             Catch ex As Exception
                 MsgBox("Update failed")
                 FindErrors()
+                Exit Sub
             End Try
             ' Totals are recomputed only for an existing line (recnew = 0), and only when the user
             ' edited a time, IFR or landing box.
