@@ -105,6 +105,8 @@ Partial Public Class SaisieVol
             ' the next Leave reads it as "" and then as "0.00".
             DataGridView1.CurrentRow.Cells("JSOLOtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("JSOLODataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value1, ".", "-"c)
+            MaskedTextBox2.Text = temps_total
 
         End If
 
@@ -151,6 +153,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("NSOLOtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("NSOLODataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value1, ".", "-"c)
+            MaskedTextBox2.Text = temps_total
 
         End If
 
@@ -195,6 +199,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("MJCPtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("MJCPDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value1, ".", "-"c)
+            MaskedTextBox2.Text = temps_total
 
         End If
     End Sub
@@ -238,6 +244,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("MNCPtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("MNCPDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value1, ".", "-"c)
+            MaskedTextBox2.Text = temps_total
 
         End If
     End Sub
@@ -281,6 +289,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("JDCtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("JDCDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value1, ".", "-"c)
+            MaskedTextBox2.Text = temps_total
 
         End If
     End Sub
@@ -324,6 +334,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("NDCtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("NDCDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value1, ".", "-"c)
+            MaskedTextBox2.Text = temps_total
 
         End If
     End Sub
@@ -367,6 +379,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("EQJtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("EQJDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value1, ".", "-"c)
+            MaskedTextBox2.Text = temps_total
 
         End If
     End Sub
@@ -411,6 +425,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("EQNtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("EQNDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value1, ".", "-"c)
+            MaskedTextBox2.Text = temps_total
 
         End If
     End Sub
@@ -454,6 +470,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("INSSOLOtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("INSSOLODataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value1, ".", "-"c)
+            MaskedTextBox2.Text = temps_total
 
         End If
     End Sub
@@ -496,6 +514,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("INSDCtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("INSDCDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value1, ".", "-"c)
+            MaskedTextBox2.Text = temps_total
 
         End If
     End Sub
