@@ -45,6 +45,7 @@ Partial Public Class SaisieVol
         ' A whole number gets ".00", e.g. "2" becomes "2.00".
         If larg = 0 Then
             TimeJourMDC.Text = TimeJourMDC.Text & ".00"
+            larg = InStr(TimeJourMDC.Text, ".")
         End If
         ' The digits after the dot. An odd count gets a trailing zero, so "1.5" becomes "1.50".
         oldval = Mid(TimeJourMDC.Text, larg + 1)
@@ -65,6 +66,8 @@ Partial Public Class SaisieVol
             ' A zero time empties both cells, storing DBNull rather than "0.00".
             DataGridView1.CurrentRow.Cells("MJDCtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("MJDCDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value, ".", "-")
+            MaskedTextBox2.Text = temps_total
         End If
 
     End Sub
@@ -88,6 +91,7 @@ Partial Public Class SaisieVol
         End If
         If larg = 0 Then
             TimeNuitMDC.Text = TimeNuitMDC.Text & ".00"
+            larg = InStr(TimeNuitMDC.Text, ".")
         End If
         oldval = Mid(TimeNuitMDC.Text, larg + 1)
         If oldval <> "00" And oldval.Length Mod 2 <> 0 Then
@@ -103,6 +107,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("MNDCtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("MNDCDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value, ".", "-")
+            MaskedTextBox2.Text = temps_total
         End If
 
     End Sub
@@ -126,6 +132,7 @@ Partial Public Class SaisieVol
         End If
         If larg = 0 Then
             TimeJourMCB.Text = TimeJourMCB.Text & ".00"
+            larg = InStr(TimeJourMCB.Text, ".")
         End If
         oldval = Mid(TimeJourMCB.Text, larg + 1)
         If oldval <> "00" And oldval.Length Mod 2 <> 0 Then
@@ -141,6 +148,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("MJCBtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("MJCBDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value, ".", "-")
+            MaskedTextBox2.Text = temps_total
         End If
 
     End Sub
@@ -154,7 +163,7 @@ Partial Public Class SaisieVol
         If value = "" Then
             value = "0.00"
         End If
-        If TimeNuitMCB.Text = "0" Then
+        If TimeNuitMCB.Text = "0" Or TimeNuitMCB.Text = "" Then
             TimeNuitMCB.Text = "0.00"
         End If
         larg = InStr(TimeNuitMCB.Text, ".")
@@ -164,6 +173,7 @@ Partial Public Class SaisieVol
         End If
         If larg = 0 Then
             TimeNuitMCB.Text = TimeNuitMCB.Text & ".00"
+            larg = InStr(TimeNuitMCB.Text, ".")
         End If
         oldval = Mid(TimeNuitMCB.Text, larg + 1)
         If oldval <> "00" And oldval.Length Mod 2 <> 0 Then
@@ -179,6 +189,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("MNCBtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("MNCBDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value, ".", "-")
+            MaskedTextBox2.Text = temps_total
         End If
 
     End Sub
@@ -202,6 +214,7 @@ Partial Public Class SaisieVol
         End If
         If larg = 0 Then
             TimeSIMU.Text = TimeSIMU.Text & ".00"
+            larg = InStr(TimeSIMU.Text, ".")
         End If
         oldval = Mid(TimeSIMU.Text, larg + 1)
         If oldval <> "00" And oldval.Length Mod 2 <> 0 Then
@@ -217,6 +230,8 @@ Partial Public Class SaisieVol
         Else
             DataGridView1.CurrentRow.Cells("SIMUtxtDataGridViewTextBoxColumn").Value = ""
             DataGridView1.CurrentRow.Cells("SIMUDataGridViewTextBoxColumn").Value = DBNull.Value
+            calcul_tps_carsep(temps_total, temps_total, value, ".", "-")
+            MaskedTextBox2.Text = temps_total
         End If
 
     End Sub
