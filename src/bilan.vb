@@ -16,9 +16,9 @@ Public Class bilan
         Me.Classe_avionTableAdapter.Fill(Me.Carnet_de_volDataSet1.Classe_avion)
         Me.Matricule_avionTableAdapter.Fill(Me.Carnet_de_volDataSet1.Matricule_avion)
         Me.Type_avionTableAdapter.Fill(Me.Carnet_de_volDataSet.Type_avion)
-        ' These date assignments fire the TextChanged handlers, which call Lance_query. No
-        ' aircraft filter button is checked yet, so those early calls only run the dual-flight
-        ' lookup and never parse the still-empty other date box.
+        ' These date assignments fire the TextChanged handlers. The masked boxes' handlers wait
+        ' until both boxes hold a date; the pickers' handlers call Lance_query, and as no aircraft
+        ' filter button is checked yet, those early calls only run the dual-flight lookup.
         Me.DTEDEB.Text = CDate("01/01/" & CStr(DateAndTime.Year(Now)))
         Me.DateTimePicker1.Text = CDate("01/01/" & CStr(DateAndTime.Year(Now)))
         Me.DTEFIN.Text = CStr(DateAndTime.Today)
@@ -218,12 +218,14 @@ Public Class bilan
     ''' Both masked boxes are read together so an edit to either end keeps the other bound as it is.
     ''' </summary>
     Private Sub MaskedTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTEDEB.TextChanged
+        If Not (IsDate(Me.DTEDEB.Text) AndAlso IsDate(Me.DTEFIN.Text)) Then Exit Sub
         Global_date_deb = Me.DTEDEB.Text
         Global_date_fin = Me.DTEFIN.Text
         Lance_query()
     End Sub
 
     Private Sub MaskedTextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTEFIN.TextChanged
+        If Not (IsDate(Me.DTEDEB.Text) AndAlso IsDate(Me.DTEFIN.Text)) Then Exit Sub
         Global_date_deb = Me.DTEDEB.Text
         Global_date_fin = Me.DTEFIN.Text
         Lance_query()
