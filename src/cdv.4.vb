@@ -192,10 +192,11 @@ Partial Public Class cdv
             tr &= ";"
             st.AppendLine(tr)
 
-            ' Only the dialog's FileName is joined to the Edition folder under the program
-            ' directory. That folder must already exist, and any file of that name is overwritten.
+            ' A full path from the dialog's FileName is used as is; a bare name is joined to the
+            ' Edition folder under the program directory, which must already exist. Any file of
+            ' that name is overwritten.
             ' Encoding.Default is the system ANSI code page.
-            System.IO.File.WriteAllText(My.Application.Info.DirectoryPath & "\Edition\" & Me.SaveFileDialog2.FileName, st.ToString, System.Text.Encoding.Default)
+            System.IO.File.WriteAllText(System.IO.Path.Combine(My.Application.Info.DirectoryPath & "\Edition", Me.SaveFileDialog2.FileName), st.ToString, System.Text.Encoding.Default)
 
 
         Catch ex As Exception
