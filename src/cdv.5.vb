@@ -62,7 +62,7 @@ Partial Public Class cdv
             Dim rempreportdeb As Boolean = True
             Dim rempentete As Boolean = False
             Dim fileReader As String = ""
-            Dim nbrligne As ULong
+            Dim nbrligne As Integer
 
             For nbrligne = 0 To TableCarnet.Rows.Count - 1
 
@@ -324,6 +324,7 @@ Partial Public Class cdv
         If subkey Is Nothing Then
             Return False
         Else
+            subkey.Close()
             Return True
         End If
 
