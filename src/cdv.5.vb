@@ -284,7 +284,7 @@ Partial Public Class cdv
             ' The file is written only after every line is built, so a failure never leaves a
             ' partial file. Encoding.Default is the system ANSI code page, so readers must use it
             ' too.
-            File.WriteAllText(My.Application.Info.DirectoryPath & "\Edition\" & SaveFileDialog2.FileName, texte.ToString, System.Text.Encoding.Default)
+            File.WriteAllText(Path.Combine(My.Application.Info.DirectoryPath & "\Edition", SaveFileDialog2.FileName), texte.ToString, System.Text.Encoding.Default)
 
         Catch ex As Exception
             MessageBox.Show(String.Format("{0}{1}{1}{2}", ex.Message, Environment.NewLine, ex.StackTrace))
