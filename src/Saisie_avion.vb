@@ -13,9 +13,9 @@ Public Class Saisie_avion
 
         ' Button2 makes No the default, so pressing Enter keeps the record. The DialogResult is
         ' compared as a MsgBoxResult; both give Yes the value 6.
-        rep = MessageBox.Show("Etes vous sûr de vouloir supprimer cet enregistrement ?", "", _
+        rep = MessageBox.Show(Me, "Etes vous sûr de vouloir supprimer cet enregistrement ?", "", _
                 MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, _
-                MessageBoxDefaultButton.Button2, MessageBoxOptions.DefaultDesktopOnly, False)
+                MessageBoxDefaultButton.Button2)
 
         If rep = MsgBoxResult.Yes Then
             ' RemoveAt would throw on an empty list.

@@ -429,11 +429,10 @@ Partial Public Class cdv
 
             Dim ret As MsgBoxResult
             ' The question defaults to No (Button2).
-            ret = MessageBox.Show("Etes Vous Sûr de Vouloir Supprimer la Ligne " + Me.DataGridView15.CurrentRow.Cells("LIGNE").Value.ToString + " du " + Me.DataGridView15.CurrentRow.Cells("D_ATE").Value + " ?", "",
+            ret = MessageBox.Show(Me, "Etes Vous Sûr de Vouloir Supprimer la Ligne " + Me.DataGridView15.CurrentRow.Cells("LIGNE").Value.ToString + " du " + Me.DataGridView15.CurrentRow.Cells("D_ATE").Value + " ?", "",
                                         MessageBoxButtons.YesNo,
                                         MessageBoxIcon.Exclamation,
-                                        MessageBoxDefaultButton.Button2,
-                                        MessageBoxOptions.DefaultDesktopOnly, False)
+                                        MessageBoxDefaultButton.Button2)
 
             ' MessageBox returns a DialogResult. DialogResult.Yes and MsgBoxResult.Yes both equal
             ' 6, so the comparison holds.
@@ -580,11 +579,10 @@ Partial Public Class cdv
 
 
             Dim ret As MsgBoxResult
-            ret = MessageBox.Show("Etes Vous Sûr de Vouloir Supprimer la Ligne " + Me.DataGridView15.CurrentRow.Cells("LIGNE").Value.ToString + " du " + Me.DataGridView15.CurrentRow.Cells("D_ATE").Value + " ?", "",
+            ret = MessageBox.Show(Me, "Etes Vous Sûr de Vouloir Supprimer la Ligne " + Me.DataGridView15.CurrentRow.Cells("LIGNE").Value.ToString + " du " + Me.DataGridView15.CurrentRow.Cells("D_ATE").Value + " ?", "",
                                         MessageBoxButtons.YesNo,
                                         MessageBoxIcon.Exclamation,
-                                        MessageBoxDefaultButton.Button2,
-                                        MessageBoxOptions.DefaultDesktopOnly, False)
+                                        MessageBoxDefaultButton.Button2)
 
             If ret = MsgBoxResult.Yes Then
 
