@@ -157,6 +157,15 @@ Public Class SaisieVolTests
         Save(c, s)
         Assert.Equal("Retour 90.0 0.45 FGABC", Line("OBS || ' ' || COUT || ' ' || JSOLO || ' ' || MATRICULE", 6, 2))
         Assert.Equal("90.0 -330.0", Db.Exec("SELECT DEBIT || ' ' || SOLDE FROM Livre WHERE LIGNE = 2"))
+
+        ' Line 1's time moved from day to night: line 2's day total no longer counts it.
+        DoubleClick(c, 0)
+        s = Entry()
+        Go(s.TimeJourCB, "0") : s.TimeJourCB.Modified = True
+        Go(s.TimeNuitCB, "2.00")
+        Go(s.Mtatterro)
+        Save(c, s)
+        Assert.Equal("0.45 0.45", Line("JSOLO || ' ' || TJ_SOLO", 6, 2))
     End Sub
 
     ' Lines from ligne to 14 of a page closed as ToolStripButton11 leaves them (nothing flown).
@@ -363,9 +372,13 @@ Public Class SaisieVolTests
         Go(s.TimeINSDC, "1.00")
         Go(s.TimeSIMU, "0.30")
         Go(s.TimeINSDC, "1.10")
+        Go(s.TimeSIMU, "0")
+        Go(s.Mtatterro)
+        Assert.Equal("1.10", s.MaskedTextBox2.Text)
+        Go(s.TimeSIMU, "0.30")
         Go(s.Mtatterro)
         Assert.Equal("1.40", s.MaskedTextBox2.Text)
         Save(c, s)
-        Assert.Equal("I MARTIN 0.0 1.1 1.1 0.3 0.3 1.4", Line("FONCTION || ' ' || ELEVE || ' ' || COUT || ' ' || INSDC || ' ' || TINSDC || ' ' || SIMU || ' ' || TSIMU || ' ' || ITT", 6, 1))
+        Assert.Equal("I MARTIN 0.0 1.1 1.1 0.3 0.3 1.4 1h 40m", Line("FONCTION || ' ' || ELEVE || ' ' || COUT || ' ' || INSDC || ' ' || TINSDC || ' ' || SIMU || ' ' || TSIMU || ' ' || ITT || ' ' || ITTtxt", 6, 1))
     End Sub
 End Class

@@ -113,6 +113,16 @@ Public Class TableFormsTests
         Assert.Equal("Le Bourget", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPB'"))
         Assert.Equal("Orly", Db.Exec("SELECT Libelle FROM Airport WHERE OACI = 'LFPO'"))
         Assert.Equal("EGLL LFPB LFPO", Db.Exec("SELECT group_concat(OACI, ' ') FROM (SELECT OACI FROM Airport ORDER BY OACI)"))
+
+        ' A code still being typed in a new row is saved before the filter reloads the list.
+        main.ToolStripButton6.PerformClick()
+        f = App.Forms.SaisieAirport
+        g = f.DataGridView1
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Type(g, 3, "OACIDataGridViewTextBoxColumn", "LFPN", False)
+        f.ToolStripTBOACI.Text = "E"
+        Assert.Equal(1L, Db.Exec("SELECT COUNT(*) FROM Airport WHERE OACI = 'LFPN'"))
+        f.Close()
         main.Dispose()
     End Sub
 
@@ -241,6 +251,17 @@ Public Class TableFormsTests
         f.Close()
         Assert.Equal("60.0 90.0", Db.Exec("SELECT group_concat(SOLDE, ' ') FROM (SELECT SOLDE FROM Livre ORDER BY ID)"))
         Assert.Equal("Cotisation", Db.Exec("SELECT NATURE FROM Livre WHERE SOLDE = 90"))
+
+        ' After a line with no balance, a new line starts from zero and counts both its amounts.
+        Db.Exec("INSERT INTO Livre (NATURE) VALUES ('Note')")
+        main.ToolStripButton7.PerformClick()
+        f = App.Forms.Livre
+        g = f.DataGridView1
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Type(g, 3, "DEBITDataGridViewTextBoxColumn", "20")
+        Type(g, 3, "CREDITDataGridViewTextBoxColumn", "5")
+        Assert.Equal(15.0, g.Rows(3).Cells("SOLDEDataGridViewTextBoxColumn").Value)
+        f.Close()
         main.Dispose()
     End Sub
 
