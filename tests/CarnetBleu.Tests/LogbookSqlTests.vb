@@ -13,7 +13,7 @@ Public Class LogbookSqlTests
         Db.Exec(Flight, #1/5/2024#, 1.3, 0.45, 1, 1.3, 0.45, 1, 1)
         Db.Exec(Flight, #1/6/2024#, 0.45, 0.3, 2, 2.15, 1.15, 3, 2)
 
-        ' The running totals of line 2, as cdv shows them (cdv.5.vb).
+        ' The running totals of line 2, as cdv shows them (cdv.LogbookExportAndStartup.vb).
         Dim perf = New TotalcdvTableAdapter().GetDataByPerf(1, 6, 2)(0)
         Assert.Equal({"2h 15", "1h 15", "3"}, {perf.SJDCtxt, perf.SJSOLOtxt, perf.SATTERROtxt})
         ' The totals summed over the flights, up to page 6.
