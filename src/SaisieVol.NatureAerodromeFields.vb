@@ -379,8 +379,9 @@ Partial Public Class SaisieVol
         End If
     End Sub
     ''' <summary>
-    ''' Clears the current row to DBNull while keeping P_AGE, LIGNE, CLOTURE and NMRCARNET, so the
-    ''' row keeps its page, line and carnet number.
+    ''' Clears cells of the current row to DBNull, except P_AGE, LIGNE, CLOTURE and NMRCARNET. Only
+    ''' as many cells as the grid has selected are visited: at opening that is the first, P_AGE, so
+    ''' a flight opened for editing keeps its values, which the form saves back.
     ''' </summary>
     Private Sub razdatagv()
         Dim acr As DataGridViewRow = DataGridView1.CurrentRow
