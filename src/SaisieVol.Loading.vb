@@ -121,7 +121,7 @@ Partial Public Class SaisieVol
     ''' ledger line before the flight's (GetSolde). Example: a previous balance of 1500.00 and a
     ''' cost of 120.50 give a new SOLDE of 1379.50. Format rounds the result to two decimals before
     ''' it is converted back to Double. An empty or non-numeric MTCout.Text throws when it is
-    ''' converted.
+    ''' converted. When an edited flight's balance changes, the later lines move by as much.
     ''' </summary>
     Private Sub MajLivre()
         Dim ligliv As Carnet_de_volDataSet.LivreRow
@@ -145,10 +145,17 @@ Partial Public Class SaisieVol
             ' on met lma table livre à jour à partir du monid de la ligne actuelle du cdv
             ' il faut modifier le solde de la ligne du débit du vol
             ligliv = LivreTableAdapter1.GetDataByPagLigne(cdv.pagenum, cdv.monid + 1, cdv.nocarnet).Rows(0)
+            Dim ecart As Double = nwsolde - ligliv.SOLDE
             ligliv.DEBIT = MTCout.Text
             ligliv.D_ATE = Datevol.Text
             ligliv.SOLDE = nwsolde
             rslt = Me.LivreTableAdapter1.Update(ligliv)
+            ' The balances of the later lines move by as much as this one.
+            LivreTableAdapter1.Fill(Me.Carnet_de_volDataSet.Livre)
+            For Each suivante As Carnet_de_volDataSet.LivreRow In Me.Carnet_de_volDataSet.Livre.Select("ID > " & ligliv.ID)
+                If Not suivante.IsSOLDENull Then suivante.SOLDE += ecart
+            Next
+            LivreTableAdapter1.Update(Me.Carnet_de_volDataSet.Livre)
         End If
     End Sub
 

@@ -139,7 +139,7 @@ Public Class SaisieVolTests
         Save(c, s)
         Assert.Equal("2.0 2.0 240.0", Line("JSOLO || ' ' || TJ_SOLO || ' ' || COUT", 6, 1))
         Assert.Equal("0.45 2.45 2", Line("JSOLO || ' ' || TJ_SOLO || ' ' || T_ATT", 6, 2))
-        Assert.Equal("240.0 -240.0", Db.Exec("SELECT DEBIT || ' ' || SOLDE FROM Livre WHERE LIGNE = 1"))
+        Assert.Equal("240.0 -240.0|90.0 -330.0", Db.Exec("SELECT group_concat(DEBIT || ' ' || SOLDE, '|') FROM Livre"))
 
         c.DataGridView15.CurrentCell = c.DataGridView15(3, 1)
         c.EditVol.PerformClick()
@@ -225,7 +225,7 @@ Public Class SaisieVolTests
 
     ' "Clore la page" on page 156 of the last logbook opens logbook 2, shown in both combos; its
     ' first flight carries the totals of page 156. A flight of logbook 1 edited afterwards updates
-    ' its own ledger line, not logbook 2's line of the same page and line.
+    ' its own ledger line, not logbook 2's line of the same page and line, whose balance follows.
     <Fact>
     Public Sub Flight_after_closing_the_last_page()
         Logbook()
@@ -249,7 +249,7 @@ Public Class SaisieVolTests
         Go(s.TimeJourCB, "2.00") : s.TimeJourCB.Modified = True
         Go(s.Mtatterro)
         Save(c, s)
-        Assert.Equal("1 240.0 -240.0|2 120.0 -300.0", Db.Exec("SELECT group_concat(NMRCARNET || ' ' || DEBIT || ' ' || SOLDE, '|') FROM Livre"))
+        Assert.Equal("1 240.0 -240.0|2 120.0 -360.0", Db.Exec("SELECT group_concat(NMRCARNET || ' ' || DEBIT || ' ' || SOLDE, '|') FROM Livre"))
     End Sub
 
     ' A flight on line 2 of page 156 follows line 1 of its own logbook.
