@@ -66,21 +66,13 @@ Public Class Livre
             soldePrecendant = Montant(DataGridView1.Rows(numRow).Cells("SOLDEDataGridViewTextBoxColumn").Value)
         End If
         Select Case DataGridView1.Columns(e.ColumnIndex).Name
-            Case "DEBITDataGridViewTextBoxColumn"
+            Case "DEBITDataGridViewTextBoxColumn", "CREDITDataGridViewTextBoxColumn"
 
-                If DataGridView1.Rows(e.RowIndex).Cells("DEBITDataGridViewTextBoxColumn").Value.Equals(DBNull.Value) = False Then
+                If DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value.Equals(DBNull.Value) = False Then
 
                     ' Debit adds to the previous row's balance and credit subtracts: previous 100
                     ' with debit 30 gives 130, credit 30 gives 70. The balances of later rows then
                     ' move by as much as this one.
-                    solde = soldePrecendant + Montant(DataGridView1.Rows(e.RowIndex).Cells("DEBITDataGridViewTextBoxColumn").Value) - Montant(DataGridView1.Rows(e.RowIndex).Cells("CREDITDataGridViewTextBoxColumn").Value)
-                    MajSoldesSuivants(e.RowIndex, solde - Montant(DataGridView1.Rows(e.RowIndex).Cells("SOLDEDataGridViewTextBoxColumn").Value))
-                    DataGridView1.Rows(e.RowIndex).Cells("SOLDEDataGridViewTextBoxColumn").Value = solde
-                    DataGridView1.Rows(e.RowIndex).Cells("REGULDataGridViewTextBoxColumn").Value = True
-                End If
-            Case "CREDITDataGridViewTextBoxColumn"
-                If DataGridView1.Rows(e.RowIndex).Cells("CREDITDataGridViewTextBoxColumn").Value.Equals(DBNull.Value) = False Then
-
                     solde = soldePrecendant + Montant(DataGridView1.Rows(e.RowIndex).Cells("DEBITDataGridViewTextBoxColumn").Value) - Montant(DataGridView1.Rows(e.RowIndex).Cells("CREDITDataGridViewTextBoxColumn").Value)
                     MajSoldesSuivants(e.RowIndex, solde - Montant(DataGridView1.Rows(e.RowIndex).Cells("SOLDEDataGridViewTextBoxColumn").Value))
                     DataGridView1.Rows(e.RowIndex).Cells("SOLDEDataGridViewTextBoxColumn").Value = solde
