@@ -136,17 +136,19 @@ Public Class CdvTests
         Clos(1, 6, 3, 2.15, 2)
         Vol(1, 8, 1, 1.0, 3.15, 3)
         Vol(1, 8, 2, 0.3, 3.45, 4)
+        ' A night line whose other night column holds nothing.
+        Db.Exec("UPDATE Pagecdv SET EQN=0.3, NDC=NULL WHERE NMRCARNET=1 AND P_AGE=8 AND LIGNE=2")
         Dim f = App.ShowCdv()
         Dim clic = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         f.TabControl1.SelectedIndex = 1
         Application.DoEvents()
         clic.Invoke(f.TabControl1, {EventArgs.Empty})
-        Assert.Equal({"2", "4"}, {f.repattjour.Text, f.totjour.Text})
+        Assert.Equal({"2", "3", "1"}, {f.repattjour.Text, f.totjour.Text, f.totnuit.Text})
         f.TabControl1.SelectedIndex = 2
         clic.Invoke(f.TabControl1, {EventArgs.Empty})
         Application.DoEvents()
         Assert.Equal("DR400", f.DataGridView60.Rows(0).Cells("TYPEDataGridViewTextBoxColumn11").Value)
-        Assert.Equal("3h 45m", f.DataGridView60.Rows(0).Cells("Tot_H").FormattedValue)
+        Assert.Equal("4h 15m", f.DataGridView60.Rows(0).Cells("Tot_H").FormattedValue)
         Fermer(f)
     End Sub
 
