@@ -2,9 +2,9 @@ Partial Public Class SaisieVol
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Checks a hours.minutes string and builds its "Xh YYm" text in chtxt. The checks only show a
-    ''' message box and never stop the caller, so chtxt is still built and the value is still
-    ''' written. An empty chaine leaves chtxt as it was.
+    ''' Checks a hours.minutes string and builds its "Xh YYm" text in chtxt. A value that fails a
+    ''' check is shown in a message box and replaced by "0.00", which the callers take as no time.
+    ''' An empty chaine leaves chtxt as it was.
     ''' </summary>
     Private Sub ctrl_temps(ByRef chaine As String, ByRef chtxt As String) 'Contrôle de formatage des cellules
         Dim valeur As String
@@ -12,8 +12,8 @@ Partial Public Class SaisieVol
 
         If chaine <> "" Then
             If IsNumeric(chaine) Then
-                ' A negative value is reported, but processing continues.
-                If CDec(chaine) < 0 Then MsgBox("Valeur négative interdite", MsgBoxStyle.Critical)
+                ' A negative value is reported and becomes "0.00".
+                If CDec(chaine) < 0 Then MsgBox("Valeur négative interdite", MsgBoxStyle.Critical) : chaine = "0.00"
                 Pos = InStr(chaine, ".")
                 ' Strings shorter than three characters, such as "5" or "1.", skip the minutes
                 ' checks.
@@ -23,16 +23,18 @@ Partial Public Class SaisieVol
                     ' reported as a format error.
                     If valeur.Length > 2 Then
                         MsgBox("Le temps doit être saisi au format heure.minutes", MsgBoxStyle.Critical)
+                        chaine = "0.00"
                     ElseIf valeur.Length > 0 Then
-                        If CInt(valeur) >= 60 Then MsgBox("Le temps doit être saisi au format heure.minutes", MsgBoxStyle.Critical)
+                        If CInt(valeur) >= 60 Then MsgBox("Le temps doit être saisi au format heure.minutes", MsgBoxStyle.Critical) : chaine = "0.00"
                     End If
                 End If
             Else
                 MsgBox("Le temps doit être saisi au format heure.minutes", MsgBoxStyle.Critical)
+                chaine = "0.00"
             End If
         End If
 
-        ' This runs even when a check above has shown an error.
+        ' After a failed check this builds the text of "0.00".
         If chaine <> "" Then
             'Création champ texte
             Pos = InStr(chaine, ".")

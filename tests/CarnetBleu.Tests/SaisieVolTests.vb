@@ -378,6 +378,15 @@ Public Class SaisieVolTests
         Go(s.TimeSIMU, "0.30")
         Go(s.Mtatterro)
         Assert.Equal("1.40", s.MaskedTextBox2.Text)
+        ' A time of 60 minutes or more is refused: the box goes back to no time, out of the total.
+        Using p As New Prompts()
+            Go(s.TimeINSDC, "1.75")
+            Go(s.Mtatterro)
+            Assert.Equal({"Le temps doit être saisi au format heure.minutes"}, p.Shown)
+        End Using
+        Assert.Equal({"0.00", "0.30"}, {s.TimeINSDC.Text, s.MaskedTextBox2.Text})
+        Go(s.TimeINSDC, "1.10")
+        Go(s.Mtatterro)
         Save(c, s)
         Assert.Equal("I MARTIN 0.0 1.1 1.1 0.3 0.3 1.4 1h 40m", Line("FONCTION || ' ' || ELEVE || ' ' || COUT || ' ' || INSDC || ' ' || TINSDC || ' ' || SIMU || ' ' || TSIMU || ' ' || ITT || ' ' || ITTtxt", 6, 1))
     End Sub
